@@ -1,0 +1,284 @@
+Partial Public Class Beräkning_heatinput
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Each Try block below handles one radio button choice and has its own catch, so a bad entry
+    ''' in one block shows a message and the later blocks still get their turn. Button1.Hide() makes
+    ''' Button1.CanSelect false, so once one block completes, every later block in the same click is
+    ''' skipped. A block that throws before its Hide leaves the button visible for another try.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim savemete As String = ""
+        Dim kallaKontrollerad As Boolean
+        Dim veda As Boolean = False
+        kallaKontrollerad = False
+        Try
+            If RadioButton2.Checked = True And Button1.CanSelect = True Then
+                RadioButton4.Show()
+                RadioButton4.Text = "Gör om till WPS"
+                RadioButton4.BackColor = Color.GreenYellow
+                RadioButton4.ForeColor = Color.Black
+                Dim tighsval As Single
+                ' The text boxes are converted to numbers implicitly. An empty or non-numeric
+                ' field throws and lands in the catch, but a zero in TextBox14A divides to
+                ' infinity without throwing. Example: 100 * 20 * 60 / 300 * 0.001 = 0.4, and with
+                ' TextBox5A = 0.6 TextBox17A becomes 0.24.
+                tighsval = (TextBox9A.Text * TextBox11A.Text * TextBox3B.Text / TextBox14A.Text * 0.001)
+                TextBox17A.Text = tighsval * TextBox5A.Text
+                ' This overwrites TextBox14A with a speed, so it must come after the line above
+                ' that still reads it as the entered value. With 300 and 60 in TextBox3B it gives
+                ' 300 / 60 * 60 = 300, shown in mm/min per the label.
+                TextBox14A.Text = TextBox14A.Text / TextBox3B.Text * 60
+                TextBox14A.Text = FormatNumber(TextBox14A.Text, 1)
+                TextBox17A.Text = FormatNumber(TextBox17A.Text, 2)
+                Label14A.Text = "Svetshastighet mm min"
+                Button1.Hide()
+            End If
+        Catch ex As Exception
+            MsgBox("OBS Ni har förmodligen glömt att fylla i amperen,volten,svetslängd eller tid")
+        End Try
+        Try
+            If RadioButton12.Checked = True And Button1.CanSelect = True Then
+                ' Set before any parsing, so even if this block fails, the RadioButton13 block
+                ' below cannot run in the same click.
+                kallaKontrollerad = True
+                Dim tighsval As Single
+                tighsval = (TextBox9A.Text * TextBox10A.Text * TextBox3B.Text / TextBox14A.Text * 0.001)
+                ' Copied before TextBox14A is turned into a speed, so the second pass starts from
+                ' the same entered value.
+                TextBox15A.Text = TextBox14A.Text
+                TextBox17A.Text = tighsval * TextBox5A.Text
+                TextBox14A.Text = TextBox14A.Text / TextBox3B.Text * 60
+                TextBox14A.Text = FormatNumber(TextBox14A.Text, 1)
+                TextBox17A.Text = FormatNumber(TextBox17A.Text, 2)
+                Label14A.Text = "Svetshastighet mm min"
+                ' Clears the selection so the value kept in savemete can be written as text at the
+                ' end of the method.
+                ComboBox1A.SelectedItem = Nothing
+                Button1.Hide()
+                RadioButton13.Select()
+                savemete = "138"
+            End If
+        Catch ex As Exception
+            MsgBox("OBS Ni har förmodligen glömt att fylla i amperen,volten,svetslängd eller tid")
+        End Try
+        Try
+            ' kallaKontrollerad keeps this block from running after the RadioButton12 block has
+            ' selected RadioButton13 in the same click.
+            If RadioButton13.Checked = True And Button1.CanSelect = True And kallaKontrollerad = False Then
+
+                Dim tighsval As Single
+                tighsval = (TextBox11A.Text * TextBox12A.Text * TextBox3B.Text / TextBox15A.Text * 0.001)
+                TextBox18A.Text = tighsval * TextBox5A.Text
+                TextBox15A.Text = TextBox15A.Text / TextBox3B.Text * 60
+                TextBox15A.Text = FormatNumber(TextBox15A.Text, 1)
+                TextBox18A.Text = FormatNumber(TextBox18A.Text, 2)
+                Label14A.Text = "Svetshastighet mm min"
+                Button1.Hide()
+                RadioButton12.Select()
+                Button21.Show()
+                Button21.Select()
+
+            End If
+        Catch ex As Exception
+            MsgBox("OBS Ni har förmodligen glömt att fylla i amperen,volten,svetslängd eller tid")
+        End Try
+        Try
+            If RadioButton14.Checked = True And Button1.CanSelect = True Then
+                ' Plays the same role as kallaKontrollerad, for the RadioButton15 block below.
+                veda = True
+                Dim tighsval As Single
+                tighsval = (TextBox9A.Text * TextBox10A.Text * TextBox3B.Text / TextBox14A.Text * 0.001)
+                TextBox15A.Text = TextBox14A.Text
+                TextBox17A.Text = tighsval * TextBox5A.Text
+                TextBox14A.Text = TextBox14A.Text / TextBox3B.Text * 60
+                TextBox14A.Text = FormatNumber(TextBox14A.Text, 1)
+                TextBox17A.Text = FormatNumber(TextBox17A.Text, 2)
+                Label14A.Text = "Svetshastighet mm min"
+                ComboBox1A.SelectedItem = Nothing
+                Button1.Hide()
+                RadioButton15.Select()
+                savemete = "121"
+
+            End If
+        Catch ex As Exception
+            MsgBox("OBS Ni har förmodligen glömt att fylla i amperen,volten,svetslängd eller tid")
+        End Try
+        Try
+            If RadioButton15.Checked = True And Button1.CanSelect = True And veda = False Then
+                Dim tighsval As Single
+                tighsval = (TextBox11A.Text * TextBox12A.Text * TextBox3B.Text / TextBox15A.Text * 0.001)
+                TextBox18A.Text = tighsval * TextBox5A.Text
+                TextBox15A.Text = TextBox15A.Text / TextBox3B.Text * 60
+                TextBox15A.Text = FormatNumber(TextBox15A.Text, 1)
+                TextBox18A.Text = FormatNumber(TextBox18A.Text, 2)
+                Label14A.Text = "Svetshastighet mm min"
+                Button1.Hide()
+                RadioButton14.Select()
+
+                Button21.Show()
+                Button21.Select()
+
+            End If
+        Catch ex As Exception
+            MsgBox("OBS Ni har förmodligen glömt att fylla i amperen,volten,svetslängd eller tid")
+        End Try
+        Try
+            If RadioButton3.Checked = True And Button1.CanSelect = True Then
+                TextBox10A.Text = TextBox10A.Text
+                TextBox9A.Text = TextBox9A.Text
+                TextBox12A.Text = TextBox12A.Text
+                TextBox11A.Text = TextBox11A.Text
+                'backing
+                Dim increas1 As Single
+                ' Spreads TextBox17A by the percentage in TextBox4B. With 1.00 and 10, increas1 =
+                ' 0.1, TextBox18A = 1.10 and TextBox17A = 0.90. TextBox18A has to be set before
+                ' TextBox17A is lowered.
+                increas1 = TextBox17A.Text * TextBox4B.Text * 0.01
+                TextBox18A.Text = TextBox17A.Text + increas1
+                TextBox17A.Text = TextBox17A.Text - increas1
+                ' tigrot
+                Dim calcEtkr As Single
+                ' Speed is worked back from heat input as 0.06 * product / (heat input /
+                ' TextBox5A). With 100 and 20 the product is 2000, times 0.06 gives 120. With 1.2
+                ' / 0.6 = 2, the speed is 60.
+                calcEtkr = TextBox10A.Text * TextBox12A.Text * 0.06
+                Dim calcEtkf As Single
+                calcEtkf = TextBox9A.Text * TextBox11A.Text * 0.06
+                Dim calcErot As Single
+                calcErot = TextBox17A.Text / TextBox5A.Text
+                Dim calcErotf As Single
+                calcErotf = TextBox18A.Text / TextBox5A.Text
+                TextBox14A.Text = calcEtkr / calcErotf
+                TextBox15A.Text = calcEtkf / calcErot
+                TextBox14A.Text = FormatNumber(TextBox14A.Text, 1)
+                TextBox15A.Text = FormatNumber(TextBox15A.Text, 1)
+                TextBox17A.Text = FormatNumber(TextBox17A.Text, 2)
+                TextBox18A.Text = FormatNumber(TextBox18A.Text, 2)
+                Button1.Hide()
+                Dim temp As Single
+                temp = calcEtkr / calcErotf
+                Dim temp2 As Single
+                temp2 = calcEtkf / calcErot
+                ' After this If, TextBox14A holds the smaller speed and TextBox15A the larger.
+                ' When temp < temp2, the assignments above already leave them in that order.
+                If temp >= temp2 Then
+                    TextBox15A.Text = temp
+                    TextBox14A.Text = temp2
+                    TextBox14A.Text = FormatNumber(TextBox14A.Text, 1)
+                    TextBox15A.Text = FormatNumber(TextBox15A.Text, 1)
+
+                End If
+
+            End If
+
+        Catch ex As Exception
+            MsgBox("OBS fyll i alla markerade rutor")
+
+        End Try
+
+        Try
+            If RadioButton4.Checked = True And Button1.CanSelect = True Then
+
+                ' CDbl is needed because + on two strings would join them instead of adding them.
+                ' The minus on the next line converts to numbers by itself. TextBox10A is taken
+                ' from TextBox9A before TextBox9A is lowered, and TextBox12A from TextBox11A the
+                ' same way.
+                TextBox10A.Text = CDbl(TextBox9A.Text) + CDbl(TextBox1B.Text)
+                TextBox9A.Text = TextBox9A.Text - TextBox11B.Text
+                TextBox12A.Text = CDbl(TextBox11A.Text) + CDbl(TextBox2B.Text)
+                TextBox11A.Text = TextBox11A.Text - TextBox12B.Text
+                'backing
+                Dim increas1 As Single
+                increas1 = TextBox17A.Text * TextBox4B.Text * 0.01
+                TextBox18A.Text = TextBox17A.Text + increas1
+                TextBox17A.Text = TextBox17A.Text - increas1
+                ' tigrot
+                Dim calcEtkr As Single
+                calcEtkr = TextBox10A.Text * TextBox12A.Text * 0.06
+                Dim calcEtkf As Single
+                calcEtkf = TextBox9A.Text * TextBox11A.Text * 0.06
+                Dim calcErot As Single
+                calcErot = TextBox17A.Text / TextBox5A.Text
+                Dim calcErotf As Single
+                calcErotf = TextBox18A.Text / TextBox5A.Text
+                TextBox14A.Text = calcEtkr / calcErotf
+                TextBox15A.Text = calcEtkf / calcErot
+                TextBox14A.Text = FormatNumber(TextBox14A.Text, 1)
+                TextBox15A.Text = FormatNumber(TextBox15A.Text, 1)
+                TextBox17A.Text = FormatNumber(TextBox17A.Text, 2)
+                TextBox18A.Text = FormatNumber(TextBox18A.Text, 2)
+                Button1.Hide()
+                Dim temp As Single
+                temp = calcEtkr / calcErotf
+                Dim temp2 As Single
+                temp2 = calcEtkf / calcErot
+                If temp >= temp2 Then
+                    TextBox15A.Text = temp
+                    TextBox14A.Text = temp2
+                    TextBox14A.Text = FormatNumber(TextBox14A.Text, 1)
+                    TextBox15A.Text = FormatNumber(TextBox15A.Text, 1)
+                    TextBox3B.Clear()
+                    Label3B.ResetText()
+                End If
+            End If
+        Catch ex As Exception
+            MsgBox("OBS fyll i alla markerade rutor")
+
+        End Try
+
+        Try
+            If RadioButton5.Checked = True And Button1.CanSelect = True Then
+                ' The same widening as the RadioButton4 block, without clearing TextBox3B and
+                ' Label3B afterwards.
+                TextBox10A.Text = CDbl(TextBox9A.Text) + CDbl(TextBox1B.Text)
+                TextBox9A.Text = TextBox9A.Text - TextBox11B.Text
+                TextBox12A.Text = CDbl(TextBox11A.Text) + CDbl(TextBox2B.Text)
+                TextBox11A.Text = TextBox11A.Text - TextBox12B.Text
+                'backing
+                Dim increas1 As Single
+                increas1 = TextBox17A.Text * TextBox4B.Text * 0.01
+                TextBox18A.Text = TextBox17A.Text + increas1
+                TextBox17A.Text = TextBox17A.Text - increas1
+                ' tigrot
+                Dim calcEtkr As Single
+                calcEtkr = TextBox10A.Text * TextBox12A.Text * 0.06
+                Dim calcEtkf As Single
+                calcEtkf = TextBox9A.Text * TextBox11A.Text * 0.06
+                Dim calcErot As Single
+                calcErot = TextBox17A.Text / TextBox5A.Text
+                Dim calcErotf As Single
+                calcErotf = TextBox18A.Text / TextBox5A.Text
+                TextBox14A.Text = calcEtkr / calcErotf
+                TextBox15A.Text = calcEtkf / calcErot
+                TextBox14A.Text = FormatNumber(TextBox14A.Text, 1)
+                TextBox15A.Text = FormatNumber(TextBox15A.Text, 1)
+                TextBox17A.Text = FormatNumber(TextBox17A.Text, 2)
+                TextBox18A.Text = FormatNumber(TextBox18A.Text, 2)
+                Button1.Hide()
+                Dim temp As Single
+                temp = calcEtkr / calcErotf
+                Dim temp2 As Single
+                temp2 = calcEtkf / calcErot
+                If temp >= temp2 Then
+                    TextBox15A.Text = temp
+                    TextBox14A.Text = temp2
+                    TextBox14A.Text = FormatNumber(TextBox14A.Text, 1)
+                    TextBox15A.Text = FormatNumber(TextBox15A.Text, 1)
+
+                End If
+            End If
+
+        Catch ex As Exception
+            MsgBox("OBS  rensa raden och skriv in nya värden")
+
+        End Try
+
+        ' Written last, after every block has run, so the value is not lost to the
+        ' ComboBox1A.SelectedItem reset inside the blocks.
+        If savemete <> "" Then
+            ComboBox1A.Text = savemete
+        End If
+    End Sub
+
+End Class

@@ -1,0 +1,264 @@
+Imports Rhino
+Imports System.ServiceModel
+Imports System.Web.Services
+Imports Microsoft.Win32
+Imports System.Security.Cryptography
+Imports System.Object
+Imports System.Math
+Imports System.Data.SqlClient
+
+Partial Public Class Beräkning_heatinput
+    Inherits System.Windows.Forms.Form
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+
+        Dim manuell As String = ""
+        'Manuell
+        Try
+            If RadioButton2.Checked = True And Button4.CanSelect() Then
+                RadioButton4.Show()
+                RadioButton4.Text = "Gör om till WPS"
+                RadioButton4.BackColor = System.Drawing.Color.GreenYellow
+                RadioButton4.ForeColor = System.Drawing.Color.Black
+                'Svetshastighet i mm(min)
+                Dim Svetshastighet As Single 'skapa variabel
+                ' Current × voltage × time / run length / 1000, then scaled by TextBox50A. For
+                ' example 200 A, 25 V, 60 s, 300 mm and 0.8 give 1.0 × 0.8 = 0.80.
+                Svetshastighet = (TextBox54A.Text * TextBox56A.Text * TextBox3B.Text / TextBox59A.Text) * 0.001
+                TextBox62A.Text = Svetshastighet * TextBox50A.Text
+                ' TextBox59A holds the run length until here. It must be read above before it is
+                ' overwritten with the speed: 300 mm over 60 s gives 300 mm/min.
+                TextBox59A.Text = TextBox59A.Text / TextBox3B.Text * 60
+                TextBox59A.Text = FormatNumber(TextBox59A.Text, 1)
+                TextBox62A.Text = FormatNumber(TextBox62A.Text, 2)
+                Label14A.Text = ("Svetshastighet mm min")
+                ' Once Button4 is hidden, CanSelect returns false, so none of the later blocks run
+                ' in this click.
+                Button4.Hide()
+            End If
+        Catch ex As Exception
+            ' An empty or non-numeric box throws and shows this message. A zero time or length
+            ' divides to Infinity instead and shows no message.
+            MsgBox("OBS Ni har förmodligen glömt att fylla i amperen,volten,svetslängd eller tid")
+        End Try
+        Try
+            If RadioButton12.Checked = True And Button4.CanSelect() Then
+                Dim Svetshastighet As Single 'skapa variabel
+                Svetshastighet = (TextBox54A.Text * TextBox55A.Text * TextBox3B.Text / TextBox59A.Text) * 0.001
+                ' The run length is copied into TextBox60A before TextBox59A becomes a speed. The
+                ' second-run block divides by TextBox60A and reuses the time in TextBox3B.
+                TextBox60A.Text = TextBox59A.Text
+                TextBox62A.Text = Svetshastighet * TextBox50A.Text
+                TextBox59A.Text = TextBox59A.Text / TextBox3B.Text * 60
+                TextBox59A.Text = FormatNumber(TextBox59A.Text, 1)
+                TextBox62A.Text = FormatNumber(TextBox62A.Text, 2)
+                Label14A.Text = ("Svetshastighet mm min")
+                ' The selection is cleared so that the text set at the end of the method stands on
+                ' its own.
+                ComboBox4A.SelectedItem = Nothing
+                Button4.Hide()
+                ' Selecting RadioButton13 checks it, so the second-run block below would also fire
+                ' in this same click if Button4.Hide had not just made CanSelect false. Keep the
+                ' Hide before this point.
+                RadioButton13.Select()
+                manuell = 138 'tjockplåt manuell
+            End If
+        Catch ex As Exception
+            MsgBox("OBS Ni har förmodligen glömt att fylla i amperen,volten,svetslängd eller tid")
+        End Try
+        Try
+            If RadioButton13.Checked = True And Button4.CanSelect() Then
+                Dim Svetshastighet As Single 'skapa variabel
+                ' The second run takes its current and voltage from TextBox56A and TextBox57A and
+                ' its length from TextBox60A. TextBox60A is then overwritten with that run's
+                ' speed.
+                Svetshastighet = (TextBox56A.Text * TextBox57A.Text * TextBox3B.Text / TextBox60A.Text * 0.001)
+                TextBox63A.Text = Svetshastighet * TextBox50A.Text
+                TextBox60A.Text = TextBox60A.Text / TextBox3B.Text * 60
+                TextBox60A.Text = FormatNumber(TextBox60A.Text, 1)
+                TextBox63A.Text = FormatNumber(TextBox63A.Text, 2)
+                Label14A.Text = ("Svetshastighet mm min")
+                Button4.Hide()
+                RadioButton12.Select()
+                Button24.Show()
+                Button24.Select()
+            End If
+        Catch ex As Exception
+            MsgBox("OBS Ni har förmodligen glömt att fylla i amperen,volten,svetslängd eller tid")
+        End Try
+        'Zig zag
+        Try
+            If RadioButton14.Checked = True And Button4.CanSelect() Then
+                Dim Svetshastighet As Single 'skapa variabel
+                Svetshastighet = (TextBox54A.Text * TextBox55A.Text * TextBox3B.Text / TextBox59A.Text) * 0.001
+                TextBox60A.Text = TextBox59A.Text
+                TextBox62A.Text = Svetshastighet * TextBox50A.Text
+                TextBox59A.Text = TextBox59A.Text / TextBox3B.Text * 60
+                TextBox59A.Text = FormatNumber(TextBox59A.Text, 1)
+                TextBox62A.Text = FormatNumber(TextBox62A.Text, 2)
+                Label14A.Text = ("Svetshastighet mm min")
+                ComboBox4A.SelectedItem = Nothing
+                Button4.Hide()
+                RadioButton15.Select()
+                manuell = 121
+            End If
+        Catch ex As Exception
+            MsgBox("OBS Ni har förmodligen glömt att fylla i amperen,volten,svetslängd eller tid")
+        End Try
+        Try
+            If RadioButton15.Checked = True And Button4.CanSelect() Then
+                Dim Svetshastighet As Single 'skapa variabel
+                Svetshastighet = (TextBox56A.Text * TextBox57A.Text * TextBox3B.Text / TextBox60A.Text * 0.001)
+                TextBox63A.Text = Svetshastighet * TextBox50A.Text
+                TextBox60A.Text = TextBox60A.Text / TextBox3B.Text * 60
+                TextBox60A.Text = FormatNumber(TextBox60A.Text, 1)
+                TextBox63A.Text = FormatNumber(TextBox63A.Text, 2)
+                Label14A.Text = ("Svetshastighet mm min")
+                Button4.Hide()
+                RadioButton14.Select()
+                Button24.Show()
+                Button24.Select()
+            End If
+        Catch ex As Exception
+            MsgBox("OBS Ni har förmodligen glömt att fylla i amperen,volten,svetslängd eller tid")
+        End Try
+        'Gör om till WPS
+        Try
+            If RadioButton3.Checked = True And Button4.CanSelect() Then
+                TextBox55A.Text = TextBox55A.Text
+                TextBox54A.Text = TextBox54A.Text
+                TextBox57A.Text = TextBox57A.Text
+                TextBox56A.Text = TextBox56A.Text
+
+                Dim Procent As Single = TextBox62A.Text * TextBox4B.Text * 0.01
+                ' The upper value is built from TextBox62A before TextBox62A is lowered. With 1.00
+                ' and 10 %, this gives 1.10 and 0.90.
+                TextBox63A.Text = TextBox62A.Text + Procent
+                TextBox62A.Text = TextBox62A.Text - Procent
+
+                ' In this mode the current and voltage boxes are used as entered, with no
+                ' tolerance added or taken off.
+                Dim faktor6 As Single = TextBox55A.Text * TextBox57A.Text * 0.06
+                Dim faktor62 As Single
+                Dim faktor63 As Single
+                Dim faktor5 As Single = TextBox54A.Text * TextBox56A.Text * 0.06
+                faktor62 = TextBox62A.Text / TextBox50A.Text
+                faktor63 = TextBox63A.Text / TextBox50A.Text
+                TextBox59A.Text = faktor6 / faktor63
+                TextBox60A.Text = faktor5 / faktor62
+                TextBox59A.Text = FormatNumber(TextBox59A.Text, 1)
+                TextBox60A.Text = FormatNumber(TextBox60A.Text, 1)
+                TextBox62A.Text = FormatNumber(TextBox62A.Text, 2)
+                TextBox63A.Text = FormatNumber(TextBox63A.Text, 2)
+                Button4.Hide()
+                Dim total0 As Single = faktor6 / faktor63
+                Dim total1 As Single = faktor5 / faktor62
+                If total0 >= total1 Then
+                    TextBox60A.Text = total0
+                    TextBox59A.Text = total1
+                    TextBox59A.Text = FormatNumber(TextBox59A.Text, 1)
+                    TextBox60A.Text = FormatNumber(TextBox60A.Text, 1)
+                End If
+            End If
+        Catch ex As Exception
+            MsgBox("OBS fyll i alla markerade rutor")
+        End Try
+        Try
+            If RadioButton4.Checked = True And Button4.CanSelect() Then
+                ' CDbl is needed here because + on two Text strings would join them. The
+                ' subtraction below converts implicitly.
+                TextBox55A.Text = CDbl(TextBox54A.Text) + CDbl(TextBox1B.Text)
+                ' TextBox54A must be read for the upper value above before it is lowered here. The
+                ' same holds for TextBox56A at the next pair.
+                TextBox54A.Text = TextBox54A.Text - TextBox11B.Text
+                TextBox57A.Text = CDbl(TextBox56A.Text) + CDbl(TextBox2B.Text)
+                TextBox56A.Text = TextBox56A.Text - TextBox12B.Text
+
+                ' If this or a later conversion fails, the boxes above have already been rewritten
+                ' to tolerance values. A retry would then apply the tolerances again.
+                Dim Procent As Single = TextBox62A.Text * TextBox4B.Text * 0.01
+                TextBox63A.Text = TextBox62A.Text + Procent
+                TextBox62A.Text = TextBox62A.Text - Procent
+
+                ' The speed follows from the upper current, upper voltage and upper heat input:
+                ' 220 × 27 × 0.06 / (1.10 / 0.8) = 259.2 mm/min. With 180 A, 23 V and 0.90, the
+                ' lower values give 220.8.
+                Dim faktor6 As Single = TextBox55A.Text * TextBox57A.Text * 0.06
+                Dim faktor62 As Single
+                Dim faktor63 As Single
+                Dim faktor5 As Single
+                faktor62 = TextBox62A.Text / TextBox50A.Text
+                faktor63 = TextBox63A.Text / TextBox50A.Text
+                TextBox59A.Text = faktor6 / faktor63
+                faktor5 = TextBox54A.Text * TextBox56A.Text * 0.06
+                TextBox60A.Text = faktor5 / faktor62
+                TextBox59A.Text = FormatNumber(TextBox59A.Text, 1)
+                TextBox60A.Text = FormatNumber(TextBox60A.Text, 1)
+                TextBox62A.Text = FormatNumber(TextBox62A.Text, 2)
+                TextBox63A.Text = FormatNumber(TextBox63A.Text, 2)
+
+                Button4.Hide()
+                Dim total0 As Single = faktor6 / faktor63
+                Dim total1 As Single = faktor5 / faktor62
+                ' This keeps the lower speed in TextBox59A and the higher in TextBox60A, whichever
+                ' pair produced it.
+                If total0 >= total1 Then
+                    TextBox60A.Text = total0
+                    TextBox59A.Text = total1
+                    TextBox59A.Text = FormatNumber(TextBox59A.Text, 1)
+                    TextBox60A.Text = FormatNumber(TextBox60A.Text, 1)
+                    TextBox3B.Clear()
+                    Label3B.ResetText()
+                End If
+            End If
+        Catch ex As Exception
+            MsgBox("OBS fyll i alla markerade rutor")
+        End Try
+
+        Try
+            If RadioButton5.Checked = True And Button4.CanSelect() Then
+                TextBox55A.Text = CDbl(TextBox54A.Text) + CDbl(TextBox1B.Text)
+                TextBox54A.Text = TextBox54A.Text - TextBox11B.Text
+                TextBox57A.Text = CDbl(TextBox56A.Text) + CDbl(TextBox2B.Text)
+                TextBox56A.Text = TextBox56A.Text - TextBox12B.Text
+
+                Dim Procent As Single = TextBox62A.Text * TextBox4B.Text * 0.01
+                TextBox63A.Text = TextBox62A.Text + Procent
+                TextBox62A.Text = TextBox62A.Text - Procent
+
+                Dim faktor6 As Single = TextBox55A.Text * TextBox57A.Text * 0.06
+                Dim faktor62 As Single
+                Dim faktor63 As Single
+                Dim faktor5 As Single
+                faktor62 = TextBox62A.Text / TextBox50A.Text
+                faktor63 = TextBox63A.Text / TextBox50A.Text
+                TextBox59A.Text = faktor6 / faktor63
+                faktor5 = TextBox54A.Text * TextBox56A.Text * 0.06
+                TextBox60A.Text = faktor5 / faktor62
+                TextBox59A.Text = FormatNumber(TextBox59A.Text, 1)
+                TextBox60A.Text = FormatNumber(TextBox60A.Text, 1)
+                TextBox62A.Text = FormatNumber(TextBox62A.Text, 2)
+                TextBox63A.Text = FormatNumber(TextBox63A.Text, 2)
+
+                Button4.Hide()
+                Dim total0 As Single = faktor6 / faktor63
+                Dim total1 As Single = faktor5 / faktor62
+                If total0 >= total1 Then
+                    TextBox60A.Text = total0
+                    TextBox59A.Text = total1
+                    TextBox59A.Text = FormatNumber(TextBox59A.Text, 1)
+                    TextBox60A.Text = FormatNumber(TextBox60A.Text, 1)
+                End If
+            End If
+        Catch ex As Exception
+            MsgBox("OBS  rensa raden och skriv in nya värden")
+        End Try
+
+
+        ' Only the first-run blocks set manuell, so the combo box text changes only after one of
+        ' those runs.
+        If manuell <> "" Then
+            ComboBox4A.Text = manuell
+        End If
+    End Sub
+End Class

@@ -1,0 +1,4 @@
+Partial Class Beräkning_heatinput
+    Inherits System.Windows.Forms.Form
+
+End Class

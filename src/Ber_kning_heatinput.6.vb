@@ -1,0 +1,313 @@
+Partial Public Class Beräkning_heatinput
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Runs one step per click, chosen by the checked option. Every block tests Button5.CanSelect
+    ''' and ends with Button5.Hide(). A hidden button cannot be selected, so later blocks in the
+    ''' same click are skipped. Each block has its own Try, so a parse failure in one still lets the
+    ''' remaining blocks be tested.
+    ''' </summary>
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        Dim temp As String = ""
+
+        Try
+            If RadioButton2.Checked = True And Button5.CanSelect = True Then
+                RadioButton4.Show()
+                RadioButton4.Text = "Gör om till WPS"
+                RadioButton4.BackColor = Color.GreenYellow
+                RadioButton4.ForeColor = Color.Black
+                'Beräkning Puts(S/s) =Volts*Ampere*EtaFakt/S (J/mm)*0.001=(kJ/mm)
+                Dim S1 As Single
+                ' Text is converted to numbers implicitly, so empty or non-numeric input throws
+                ' and lands in the catch. A zero divisor does not throw: Double division gives
+                ' infinity or NaN. Example: 25 * 200 * 0.8 / 300 * 0.001 = 0.0133, then multiplied
+                ' by TextBox65A.
+                S1 = TextBox69A.Text * TextBox71A.Text * TextBox3B.Text / TextBox74A.Text * 0.001
+                '*0.001 för att omvandla till kJ/mm
+                TextBox77A.Text = S1 * TextBox65A.Text
+                'Beräkning av svetshastighet s (mm/min) = s (m/s) * 60
+                TextBox74A.Text = TextBox74A.Text / TextBox3B.Text * 60
+                TextBox74A.Text = FormatNumber(TextBox74A.Text, 1)
+                TextBox77A.Text = FormatNumber(TextBox77A.Text, 2)
+                Me.Label14A.Text = "Svetshastighet mm min"
+                Button5.Hide()
+            End If
+        Catch er As Exception
+            MsgBox("OBS Ni har förmodligen glömt att fylla i amperen,volten,svetslängd eller tid")
+        End Try
+
+        Try
+            If RadioButton12.Checked = True And Button5.CanSelect = True Then
+                'Beräkning Puts(S/s) =Volts*Ampere*EtaFakt/S (J/mm)*0.001=(kJ/mm)
+                Dim S1 As Single
+                S1 = TextBox69A.Text * TextBox70A.Text * TextBox3B.Text / TextBox74A.Text * 0.001
+                '*0.001 för att omvandla till kJ/mm
+                TextBox75A.Text = TextBox74A.Text
+                TextBox77A.Text = S1 * TextBox65A.Text
+                'Beräkning av svetshastighet s (mm/min) = s (m/s) * 60
+                TextBox74A.Text = TextBox74A.Text / TextBox3B.Text * 60
+                TextBox74A.Text = FormatNumber(TextBox74A.Text, 1)
+                TextBox77A.Text = FormatNumber(TextBox77A.Text, 2)
+                Me.Label14A.Text = "Svetshastighet mm min"
+                ' Clearing the selection empties the combo text; temp puts the process number back
+                ' at the end of the handler.
+                ComboBox5A.SelectedItem = Nothing
+                Button5.Hide()
+                ' Moves focus to the second-pass option for the next pass.
+                RadioButton13.Select()
+                temp = "138"
+            End If
+        Catch er As Exception
+            MsgBox("OBS Ni har förmodligen glömt att fylla i amperen,volten,svetslängd eller tid")
+        End Try
+
+
+        Try
+
+            If RadioButton13.Checked = True And Button5.CanSelect = True Then
+                'Beräkning Puts(S/s) =Volts*Ampere*EtaFakt/S (J/mm)*0.001=(kJ/mm)
+                Dim S1 As Single
+                ' Reads TextBox75A, which the first pass filled with its unconverted value.
+                S1 = TextBox71A.Text * TextBox72A.Text * TextBox3B.Text / TextBox75A.Text * 0.001
+                '*0.001 för att omvandla till kJ/mm
+                TextBox78A.Text = S1 * TextBox65A.Text
+                'Beräkning av svetshastighet s (mm/min) = s (m/s) * 60
+                TextBox75A.Text = TextBox75A.Text / TextBox3B.Text * 60
+                TextBox75A.Text = FormatNumber(TextBox75A.Text, 1)
+                TextBox78A.Text = FormatNumber(TextBox78A.Text, 2)
+                Me.Label14A.Text = "Svetshastighet mm min"
+                Button5.Hide()
+                RadioButton12.Select()
+                ' Button25 is shown only after a second pass completes.
+                Button25.Show()
+                Button25.Select()
+            End If
+        Catch er As Exception
+            MsgBox("OBS Ni har förmodligen glömt att fylla i amperen,volten,svetslängd eller tid")
+        End Try
+
+        Try
+
+            If RadioButton14.Checked = True And Button5.CanSelect = True Then
+                Dim S1 As Single
+                S1 = TextBox69A.Text * TextBox70A.Text * TextBox3B.Text / TextBox74A.Text * 0.001
+                '*0.001 för att omvandla till kJ/mm
+                TextBox75A.Text = TextBox74A.Text
+                TextBox77A.Text = S1 * TextBox65A.Text
+                'Beräkning av svetshastighet s (mm/min) = s (m/s) * 60
+                TextBox74A.Text = TextBox74A.Text / TextBox3B.Text * 60
+                TextBox74A.Text = FormatNumber(TextBox74A.Text, 1)
+                TextBox77A.Text = FormatNumber(TextBox77A.Text, 2)
+                Me.Label14A.Text = "Svetshastighet mm min"
+                ComboBox5A.SelectedItem = Nothing
+                Button5.Hide()
+                RadioButton15.Select()
+                temp = "121"
+            End If
+        Catch er As Exception
+            MsgBox("OBS Ni har förmodligen glömt att fylla i amperen,volten,svetslängd eller tid")
+        End Try
+
+
+        Try
+
+            If RadioButton15.Checked = True And Button5.CanSelect = True Then
+                Dim S1 As Single
+                S1 = TextBox71A.Text * TextBox72A.Text * TextBox3B.Text / TextBox75A.Text * 0.001
+                '*0.001 för att omvandla till kJ/mm
+                TextBox78A.Text = S1 * TextBox65A.Text
+                'Beräkning av svetshastighet s (mm/min) = s (m/s) * 60
+                TextBox75A.Text = TextBox75A.Text / TextBox3B.Text * 60
+                TextBox75A.Text = FormatNumber(TextBox75A.Text, 1)
+                TextBox78A.Text = FormatNumber(TextBox78A.Text, 2)
+                Me.Label14A.Text = "Svetshastighet mm min"
+                Button5.Hide()
+                RadioButton14.Select()
+                Button25.Show()
+                Button25.Select()
+            End If
+        Catch er As Exception
+            MsgBox("OBS Ni har förmodligen glömt att fylla i amperen,volten,svetslängd eller tid")
+        End Try
+
+        Try
+            If RadioButton3.Checked = True And Button5.CanSelect = True Then
+
+
+                TextBox70A.Text = TextBox70A.Text
+                TextBox69A.Text = TextBox69A.Text
+
+                TextBox72A.Text = TextBox72A.Text
+                TextBox71A.Text = TextBox71A.Text
+
+
+
+                ' Spreads the heat input by the percentage in TextBox4B. Example: 1.50 with 10
+                ' gives varde 0.15, so the upper value 1.65 goes to TextBox78A and the lower value
+                ' 1.35 to TextBox77A. TextBox78A is written first because both results must come
+                ' from the original TextBox77A.
+                Dim varde As Single = TextBox77A.Text * TextBox4B.Text * 0.01
+                TextBox78A.Text = TextBox77A.Text + varde
+                TextBox77A.Text = TextBox77A.Text - varde
+
+
+                ' Example: 200 * 25 * 0.06 = 300.
+                Dim Volume2 As Single = TextBox70A.Text * TextBox72A.Text * 0.06
+                Dim Volume1 As Single = TextBox69A.Text * TextBox71A.Text * 0.06
+
+                Dim trådmtr As Single
+                Dim trådmtr2 As Single
+                ' A zero in TextBox65A gives infinity here rather than an exception.
+                trådmtr = TextBox77A.Text / TextBox65A.Text  'kg/dm
+                trådmtr2 = TextBox78A.Text / TextBox65A.Text  'kg/dm
+
+
+                '***********************************************************************************************
+                '****************JÄMFÖR********HÖGSTA VÄRDET PÅ OMGÅNGSVOLYM MED TRÅDMÄNGD**********************
+
+                TextBox74A.Text = Volume2 / trådmtr2 'dm3 per /
+                TextBox75A.Text = Volume1 / trådmtr 'dm3 per /
+                TextBox74A.Text = FormatNumber(TextBox74A.Text, 1)
+                TextBox75A.Text = FormatNumber(TextBox75A.Text, 1)
+                TextBox77A.Text = FormatNumber(TextBox77A.Text, 2)
+                TextBox78A.Text = FormatNumber(TextBox78A.Text, 2)
+                Button5.Hide()
+
+                Dim volnum3 As Single = Volume2 / trådmtr2
+                Dim volnum4 As Single = Volume1 / trådmtr
+
+                ' After this, TextBox75A always holds the larger ratio and TextBox74A the smaller,
+                ' whichever pass produced it.
+                If volnum3 >= volnum4 Then
+                    TextBox75A.Text = volnum3
+                    TextBox74A.Text = volnum4
+                    TextBox74A.Text = FormatNumber(TextBox74A.Text, 1)
+                    TextBox75A.Text = FormatNumber(TextBox75A.Text, 1)
+                End If
+
+                '*********************************************************************************************
+                '*********************************************************************************************
+
+
+            End If
+
+        Catch er As Exception
+            MsgBox("OBS fyll i alla markerade rutor")
+        End Try
+
+        Try
+            If RadioButton4.Checked = True And Button5.CanSelect = True Then
+
+                ' CDbl forces numeric addition; + on two String values would join them as text.
+                ' The subtraction below needs no cast because - only works on numbers. TextBox70A
+                ' must be computed before TextBox69A is reduced, so it uses the unchanged value.
+                TextBox70A.Text = CDbl(TextBox69A.Text) + CDbl(TextBox1B.Text)
+                TextBox69A.Text = TextBox69A.Text - TextBox11B.Text
+
+                ' Same order: TextBox72A is taken from TextBox71A before TextBox71A is reduced.
+                TextBox72A.Text = CDbl(TextBox71A.Text) + CDbl(TextBox2B.Text)
+                TextBox71A.Text = TextBox71A.Text - TextBox12B.Text
+
+                Dim varde As Single = TextBox77A.Text * TextBox4B.Text * 0.01
+                TextBox78A.Text = TextBox77A.Text + varde
+                TextBox77A.Text = TextBox77A.Text - varde
+
+
+                Dim Volume2 As Single = TextBox70A.Text * TextBox72A.Text * 0.06
+                Dim Volume1 As Single = TextBox69A.Text * TextBox71A.Text * 0.06
+
+                Dim trådmtr As Single
+                Dim trådmtr2 As Single
+                trådmtr = TextBox77A.Text / TextBox65A.Text  'kg/dm
+                trådmtr2 = TextBox78A.Text / TextBox65A.Text  'kg/dm
+
+
+                '***********************************************************************************************
+                '****************JÄMFÖR********HÖGSTA VÄRDET PÅ OMGÅNGSVOLYM MED TRÅDMÄNGD**********************
+
+                TextBox74A.Text = Volume2 / trådmtr2 'dm3 per /
+                TextBox75A.Text = Volume1 / trådmtr 'dm3 per /
+                TextBox74A.Text = FormatNumber(TextBox74A.Text, 1)
+                TextBox75A.Text = FormatNumber(TextBox75A.Text, 1)
+                TextBox77A.Text = FormatNumber(TextBox77A.Text, 2)
+                TextBox78A.Text = FormatNumber(TextBox78A.Text, 2)
+                Button5.Hide()
+
+                Dim volnum3 As Single = Volume2 / trådmtr2
+                Dim volnum4 As Single = Volume1 / trådmtr
+
+
+                If volnum3 >= volnum4 Then
+                    TextBox75A.Text = volnum3
+                    TextBox74A.Text = volnum4
+                    TextBox74A.Text = FormatNumber(TextBox74A.Text, 1)
+                    TextBox75A.Text = FormatNumber(TextBox75A.Text, 1)
+                    TextBox3B.Clear()
+                    Label3B.ResetText()
+                End If
+
+            End If
+        Catch er As Exception
+            MsgBox("OBS fyll i alla markerade rutor")
+        End Try
+
+        Try
+            If RadioButton5.Checked = True And Button5.CanSelect = True Then
+
+                ' CDbl keeps + numeric, and TextBox70A must be set before TextBox69A is reduced.
+                TextBox70A.Text = CDbl(TextBox69A.Text) + CDbl(TextBox1B.Text)
+                TextBox69A.Text = TextBox69A.Text - TextBox11B.Text
+
+                TextBox72A.Text = CDbl(TextBox71A.Text) + CDbl(TextBox2B.Text)
+                TextBox71A.Text = TextBox71A.Text - TextBox12B.Text
+
+                Dim varde As Single = TextBox77A.Text * TextBox4B.Text * 0.01
+                TextBox78A.Text = TextBox77A.Text + varde
+                TextBox77A.Text = TextBox77A.Text - varde
+
+
+                Dim Volume2 As Single = TextBox70A.Text * TextBox72A.Text * 0.06
+                Dim Volume1 As Single = TextBox69A.Text * TextBox71A.Text * 0.06
+
+                Dim trådmtr As Single
+                Dim trådmtr2 As Single
+                trådmtr = TextBox77A.Text / TextBox65A.Text  'kg/dm
+                trådmtr2 = TextBox78A.Text / TextBox65A.Text  'kg/dm
+
+
+                '***********************************************************************************************
+                '****************JÄMFÖR********HÖGSTA VÄRDET PÅ OMGÅNGSVOLYM MED TRÅDMÄNGD**********************
+
+                TextBox74A.Text = Volume2 / trådmtr2 'dm3 per /
+                TextBox75A.Text = Volume1 / trådmtr 'dm3 per /
+                TextBox74A.Text = FormatNumber(TextBox74A.Text, 1)
+                TextBox75A.Text = FormatNumber(TextBox75A.Text, 1)
+                TextBox77A.Text = FormatNumber(TextBox77A.Text, 2)
+                TextBox78A.Text = FormatNumber(TextBox78A.Text, 2)
+                Button5.Hide()
+
+                Dim volnum3 As Single = Volume2 / trådmtr2
+                Dim volnum4 As Single = Volume1 / trådmtr
+
+
+                If volnum3 >= volnum4 Then
+                    TextBox75A.Text = volnum3
+                    TextBox74A.Text = volnum4
+                    TextBox74A.Text = FormatNumber(TextBox74A.Text, 1)
+                    TextBox75A.Text = FormatNumber(TextBox75A.Text, 1)
+                End If
+
+            End If
+        Catch er As Exception
+            ' A failure after the first assignment leaves the earlier fields already changed, so
+            ' the row has to be cleared and re-entered.
+            MsgBox("OBS  rensa raden och skriv in nya värden")
+        End Try
+        ' Checked after every block has run, so the process number set by a first pass survives
+        ' the cleared combo selection. Only the first-pass steps set temp.
+        If temp <> "" Then
+            ComboBox5A.Text = temp
+        End If
+    End Sub
+
+End Class
