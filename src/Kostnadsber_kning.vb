@@ -4,6 +4,7 @@ Partial Public Class Kostnadsberäkning
     Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
     Friend WithEvents ComboBox2 As System.Windows.Forms.ComboBox
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Private f As Object
 
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
         'Detta kolar för att man inte vill skriva in hela siffror tex 1,00 ger 1 osv som då ska läggas till i 

@@ -68,27 +68,27 @@ Partial Public Class WPS
                     ' Drawing coordinates use y = 150 for the bottom face and a scale of 3 pixels
                     ' per mm vertically. The top face lies at 150 - thickness * 3, so a thickness
                     ' of 10 puts it at y = 120. The joint is centred on x = 170.
-                    G.DrawLine(myPen, 55, 150 - CDbl(ComboBox26R.Text) * 3, 170 - TextBox208R.Text - TextBox209R.Text / 2 - rundung1b, 150 - CDbl(ComboBox26R.Text) * 3)
-                    G.DrawLine(myPen, 55, 150, 170 - TextBox209R.Text / 2 - TextBox208R.Text - rundung1, 150)
+                    G.DrawLine(myPen, 55, CSng(150 - CDbl(ComboBox26R.Text) * 3), CSng(170 - TextBox208R.Text - TextBox209R.Text / 2 - rundung1b), CSng(150 - CDbl(ComboBox26R.Text) * 3))
+                    G.DrawLine(myPen, 55, 150, CSng(170 - TextBox209R.Text / 2 - TextBox208R.Text - rundung1), 150)
                     ' Left end of the left plate, from the top face down to the bottom face at x =
                     ' 55.
-                    G.DrawLine(myPen, 55, 150 - CDbl(ComboBox26R.Text) * 3, 55, 150)
+                    G.DrawLine(myPen, 55, CSng(150 - CDbl(ComboBox26R.Text) * 3), 55, 150)
 
                     ' Horizontal terms such as TextBox208R and the halves of TextBox209R and
                     ' TextBox210R are used as pixels without the factor 3, while heights from
                     ' TextBox204R to TextBox207R are scaled by 3.
-                    G.DrawLine(myPen, 170 - TextBox208R.Text, 150 - TextBox205R.Text * 3, 170 - TextBox208R.Text - TextBox209R.Text / 2 - rundung1, 150)
-                    G.DrawLine(myPen, 170 - TextBox208R.Text - TextBox209R.Text / 2 - rundung1b, 150 - CDbl(ComboBox26R.Text) * 3, 170 - TextBox208R.Text, 150 - CDbl(ComboBox26R.Text) * 3 + (TextBox204R.Text * 3))
-                    G.DrawLine(myPen, 170 + TextBox208R.Text + (TextBox210R.Text / 2) + rundung1, 150 - CDbl(ComboBox26R.Text) * 3, 170 + TextBox208R.Text, 150 - CDbl(ComboBox26R.Text) * 3 + (TextBox206R.Text * 3))
-                    G.DrawLine(myPen, 170 + (TextBox210R.Text / 2) + TextBox208R.Text + rundung1, 150, 170 + TextBox208R.Text, 150 - TextBox207R.Text * 3)
-                    G.DrawLine(myPen, 170 - TextBox208R.Text, 150 - CDbl(ComboBox26R.Text) * 3 + (TextBox204R.Text * 3), 170 - TextBox208R.Text, 150 - TextBox205R.Text * 3)
-                    G.DrawLine(myPen, 170 + TextBox208R.Text, 150 - CDbl(ComboBox26R.Text) * 3 + (TextBox206R.Text * 3), 170 + TextBox208R.Text, 150 - TextBox207R.Text * 3)
+                    G.DrawLine(myPen, CSng(170 - TextBox208R.Text), CSng(150 - TextBox205R.Text * 3), CSng(170 - TextBox208R.Text - TextBox209R.Text / 2 - rundung1), 150)
+                    G.DrawLine(myPen, CSng(170 - TextBox208R.Text - TextBox209R.Text / 2 - rundung1b), CSng(150 - CDbl(ComboBox26R.Text) * 3), CSng(170 - TextBox208R.Text), CSng(150 - CDbl(ComboBox26R.Text) * 3 + (TextBox204R.Text * 3)))
+                    G.DrawLine(myPen, CSng(170 + TextBox208R.Text + (TextBox210R.Text / 2) + rundung1), CSng(150 - CDbl(ComboBox26R.Text) * 3), CSng(170 + TextBox208R.Text), CSng(150 - CDbl(ComboBox26R.Text) * 3 + (TextBox206R.Text * 3)))
+                    G.DrawLine(myPen, CSng(170 + (TextBox210R.Text / 2) + TextBox208R.Text + rundung1), 150, CSng(170 + TextBox208R.Text), CSng(150 - TextBox207R.Text * 3))
+                    G.DrawLine(myPen, CSng(170 - TextBox208R.Text), CSng(150 - CDbl(ComboBox26R.Text) * 3 + (TextBox204R.Text * 3)), CSng(170 - TextBox208R.Text), CSng(150 - TextBox205R.Text * 3))
+                    G.DrawLine(myPen, CSng(170 + TextBox208R.Text), CSng(150 - CDbl(ComboBox26R.Text) * 3 + (TextBox206R.Text * 3)), CSng(170 + TextBox208R.Text), CSng(150 - TextBox207R.Text * 3))
                     ' The right plate runs out to x = 280, mirroring the left plate around x =
                     ' 170.
-                    G.DrawLine(myPen, 170 + TextBox208R.Text + (TextBox210R.Text / 2) + rundung1, 150 - CDbl(ComboBox26R.Text) * 3, 280, 150 - CDbl(ComboBox26R.Text) * 3)
-                    G.DrawLine(myPen, 170 + TextBox208R.Text + (TextBox210R.Text / 2) + rundung1, 150, 280, 150)
+                    G.DrawLine(myPen, CSng(170 + TextBox208R.Text + (TextBox210R.Text / 2) + rundung1), CSng(150 - CDbl(ComboBox26R.Text) * 3), 280, CSng(150 - CDbl(ComboBox26R.Text) * 3))
+                    G.DrawLine(myPen, CSng(170 + TextBox208R.Text + (TextBox210R.Text / 2) + rundung1), 150, 280, 150)
                     ' Right end of the right plate, closing the outline.
-                    G.DrawLine(myPen, 280, 150 - CDbl(ComboBox26R.Text) * 3, 280, 150)
+                    G.DrawLine(myPen, 280, CSng(150 - CDbl(ComboBox26R.Text) * 3), 280, 150)
 
                     ' The dashed marks sit 8 pixels above the heights they label so that the text
                     ' lines up with the drawn edge.

@@ -425,4 +425,38 @@ Partial Public Class WPS
         If RadioButton9.Checked = True Then RadioButton10.Select()
 
     End Sub
+
+    ''' <summary>
+    ''' Writes the WPS file that loadwps reads: the elements WPS-SID1, WPS-SID2, FOG1, LOGO and
+    ''' RTBOX in that order, each holding the base64 of its whole stream.
+    ''' </summary>
+    Private Sub savefile(ByVal fileName As String, ByVal sid1 As MemoryStream, ByVal sid2 As StreamWriter, ByVal fog As MemoryStream, ByVal logo As MemoryStream, ByVal rtb As MemoryStream)
+        Dim namn() As String = {"WPS-SID1", "WPS-SID2", "FOG1", "LOGO", "RTBOX"}
+        Dim strömmar() As MemoryStream = {sid1, CType(sid2.BaseStream, MemoryStream), fog, logo, rtb}
+        Using x As New System.Xml.XmlTextWriter(fileName, System.Text.Encoding.UTF8)
+            ' Each element on a line of its own: loadwps seeks every element from the node after
+            ' the previous one, and would step past one that follows with no break between.
+            x.Formatting = System.Xml.Formatting.Indented
+            x.WriteStartDocument()
+            x.WriteStartElement("WPS")
+            For i As Integer = 0 To namn.Length - 1
+                Dim data() As Byte = strömmar(i).ToArray()
+                x.WriteStartElement(namn(i))
+                x.WriteBase64(data, 0, data.Length)
+                x.WriteFullEndElement()
+            Next
+            x.WriteEndElement()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Keeps a page-two value on one line of the file: "save" escapes its line breaks (and the
+    ''' escape character itself), "load" restores them. A missing line on load stays Nothing.
+    ''' </summary>
+    Private Function fixlb(ByVal mode As String, ByVal text As String) As String
+        If text Is Nothing Then Return Nothing
+        If mode = "save" Then Return text.Replace("\", "\\").Replace(vbCr, "\r").Replace(vbLf, "\n")
+        Return System.Text.RegularExpressions.Regex.Replace(text, "\\[\\rn]", _
+            Function(m) If(m.Value = "\r", vbCr, If(m.Value = "\n", vbLf, "\")))
+    End Function
 End Class

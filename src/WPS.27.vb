@@ -152,8 +152,8 @@ Partial Public Class WPS
         End If
     End Sub
     Private Sub ChecklistorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChecklistorToolStripMenuItem.Click
-        Dim N As New Checklista
-        Checklista.Show()
+        Dim N As New Lista1
+        Lista1.Show()
         ' Hide keeps this form and its entered data alive while the checklist is open. Show is
         ' called on the default instance, so the same Checklista window is reused while it stays
         ' open.

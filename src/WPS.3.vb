@@ -7,6 +7,27 @@ Partial Public Class WPS
     ''' Asks for a saved file and fills both form pages from it; if the dialog is cancelled, only
     ''' the page-two header copy at the end runs.
     ''' </summary>
+    ''' <summary>
+    ''' Blanks page one's fields, TextBox2–198 and ComboBox1–23, wherever they sit on the form. The
+    ''' caption labels keep their text, since the callers read them right after.
+    ''' </summary>
+    Private Sub cleanUpForAAWhile()
+        For i As Integer = 2 To 198
+            For Each c As Control In Controls.Find("TextBox" & i, True)
+                c.Text = String.Empty
+            Next
+        Next
+        For i As Integer = 1 To 23
+            For Each c As Control In Controls.Find("ComboBox" & i, True)
+                c.Text = String.Empty
+            Next
+        Next
+    End Sub
+
+    Private Sub cleanUpForBWhile()
+        cleanUpForAAWhile()
+    End Sub
+
     Public Sub loadwps()
         Dim openwps As New OpenFileDialog
         openwps.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments

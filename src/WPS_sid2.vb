@@ -1,0 +1,3 @@
+Public Class WPS_sid2
+
+End Class
