@@ -457,7 +457,7 @@ Partial Public Class WPS
     End Sub
 
 
-    Private Sub WPS_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub WPS_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The four lookup tables here are filled before the block below can point the connection
         ' string at the personal database copy.
         TillsatsmaterialDataGridView.Sort(TillsatsmaterialDataGridView.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
