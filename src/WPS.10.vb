@@ -853,7 +853,7 @@ Partial Public Class WPS
 
                 Dim bead2Start As New PointF(154 - (CDbl(TextBox201R.Text)) + CDbl(TextBox199R.Text), 123)
                 Dim bead2Mid As New PointF(170, 121)
-                Dim bead2End As New PointF(184 + (CDbl(TextBox201R.Text)) - (CDbl(TextBox199R.Text)), 123)
+                Dim bead2End As New PointF(184 + (CDbl(TextBox201R.Text)) - (CDbl(TextBox200R.Text)), 123)
                 Dim bead3Start As New PointF(147 - (CDbl(TextBox201R.Text)) + (CDbl(TextBox199R.Text)), 108)
 
                 Dim bead3Mid As New PointF(160, 110)

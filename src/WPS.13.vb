@@ -27,11 +27,11 @@ Partial Public Class WPS
                 If TextBox205R.Text = Nothing Then
                     TextBox205R.Text = 0
                 End If
-                If TextBox205R.Text = Nothing Then
-                    TextBox205R.Text = 0
+                If TextBox206R.Text = Nothing Then
+                    TextBox206R.Text = 0
                 End If
-                If TextBox205R.Text = Nothing Then
-                    TextBox205R.Text = 0
+                If TextBox207R.Text = Nothing Then
+                    TextBox207R.Text = 0
                 End If
                 ' Clearing the image first makes the following check always pass, so every click
                 ' starts from a blank bitmap rather than drawing over the previous sketch.

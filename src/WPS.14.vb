@@ -177,7 +177,7 @@ Partial Public Class WPS
 
                 Dim point18R4 As New PointF(154 - TextBox201R.Text + TextBox199R.Text, 123)
                 Dim point18R5 As New PointF(170, 121)
-                Dim point18R6 As New PointF(184 + TextBox201R.Text - TextBox199R.Text, 123)
+                Dim point18R6 As New PointF(184 + TextBox201R.Text - TextBox200R.Text, 123)
                 eGraphic.DrawString("2", drawFont, Brushes.Black, 168 - 2, 121 - 1)
 
                 ' The top group of curves shifts only with the gap value. Changing a bevel angle
@@ -244,7 +244,7 @@ Partial Public Class WPS
 
                 Dim point20R4 As New PointF(154 - TextBox201R.Text + TextBox199R.Text, 123)
                 Dim point20R5 As New PointF(170, 121)
-                Dim point20R6 As New PointF(184 + TextBox201R.Text - TextBox199R.Text, 123)
+                Dim point20R6 As New PointF(184 + TextBox201R.Text - TextBox200R.Text, 123)
                 eGraphic.DrawString("2", drawFont, Brushes.Black, 168 - 2, 121 - 1)
 
                 Dim point20R7 As New PointF(147 - TextBox201R.Text + TextBox199R.Text, 108)

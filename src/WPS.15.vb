@@ -109,6 +109,50 @@ Partial Public Class WPS
         End Try
 
     End Sub
+
+    ' Frihandsverktygen: ett drag med valt verktyg i dType blir en figur i myAL
+    Private Sub PictureBox1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseDown
+        Select Case dType
+            Case "Line", "Rect", "Ellipse", "Curve", "Erase"
+                mouseactive = True
+                startpos = e.Location
+                endpos = e.Location
+                myl = New List(Of Point)
+                myl.Add(e.Location)
+        End Select
+    End Sub
+
+    Private Sub PictureBox1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseMove
+        If mouseactive = True Then
+            endpos = e.Location
+            If dType = "Curve" Or dType = "Erase" Then myl.Add(e.Location)
+            PictureBox1.Invalidate()
+        End If
+    End Sub
+
+    Private Sub PictureBox1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseUp
+        If mouseactive = True Then
+            mouseactive = False
+            endpos = e.Location
+            Dim corner As New Point(Math.Min(startpos.X, endpos.X), Math.Min(startpos.Y, endpos.Y))
+            Select Case dType
+                Case "Line"
+                    myAL.Add(New DLine(startpos, endpos, fcolor))
+                Case "Rect"
+                    myAL.Add(New DRectangle(corner, Math.Abs(endpos.X - startpos.X), Math.Abs(endpos.Y - startpos.Y), fcolor))
+                Case "Ellipse"
+                    myAL.Add(New DEllipse(corner, Math.Abs(endpos.X - startpos.X), Math.Abs(endpos.Y - startpos.Y), fcolor))
+                Case "Curve"
+                    myl.Add(e.Location)
+                    myAL.Add(New DCurve(fcolor, myl))
+                Case "Erase"
+                    myl.Add(e.Location)
+                    myAL.Add(New DErase(rcolor, myl))
+            End Select
+            PictureBox1.Invalidate()
+        End If
+    End Sub
+
     Private Sub btnClear_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnClear.Click
         btnTabort_Click()
         ' Invalidate forces PictureBox1_Paint to run, so the cleared state shows at once.

@@ -42,10 +42,10 @@ Partial Public Class WPS
             TextBox172.BackColor = Color.GreenYellow
             TextBox173.BackColor = Color.GreenYellow
 
-            ' Only process 12 touches TextBox128. It also clears TextBox128's text, so a value
-            ' entered under another process is lost.
-            TextBox128.BackColor = Color.White
-            TextBox128.Clear()
+            ' Process 12 clears TextBox144's text, so a value entered under another process is
+            ' lost.
+            TextBox144.BackColor = Color.White
+            TextBox144.Clear()
 
         End If
 

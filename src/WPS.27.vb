@@ -275,7 +275,13 @@ Partial Public Class WPS
                TextBox43.TextChanged, TextBox44.TextChanged, TextBox45.TextChanged, TextBox47.TextChanged, TextBox48.TextChanged, TextBox49.TextChanged, _
                TextBox50.TextChanged, TextBox51.TextChanged, TextBox53.TextChanged, TextBox54.TextChanged, TextBox55.TextChanged, TextBox56.TextChanged, _
                TextBox57.TextChanged, TextBox59.TextChanged, TextBox60.TextChanged, TextBox61.TextChanged, TextBox62.TextChanged, TextBox63.TextChanged, _
-               TextBox64.TextChanged, TextBox65.TextChanged, TextBox66.TextChanged, TextBox195.TextChanged, ComboBox23.TextChanged, TextBox67.TextChanged
+               TextBox64.TextChanged, TextBox65.TextChanged, TextBox66.TextChanged, TextBox195.TextChanged, ComboBox23.TextChanged, TextBox67.TextChanged, _
+               TextBox99.TextChanged, TextBox100.TextChanged, TextBox101.TextChanged, TextBox103.TextChanged, TextBox105.TextChanged, TextBox107.TextChanged, TextBox109.TextChanged, TextBox110.TextChanged, _
+               TextBox112.TextChanged, TextBox113.TextChanged, TextBox115.TextChanged, TextBox116.TextChanged, TextBox117.TextChanged, TextBox119.TextChanged, TextBox121.TextChanged, TextBox123.TextChanged, _
+               TextBox125.TextChanged, TextBox126.TextChanged, TextBox128.TextChanged, TextBox129.TextChanged, TextBox131.TextChanged, TextBox132.TextChanged, TextBox133.TextChanged, TextBox135.TextChanged, _
+               TextBox137.TextChanged, TextBox139.TextChanged, TextBox141.TextChanged, TextBox142.TextChanged, TextBox144.TextChanged, TextBox145.TextChanged, TextBox147.TextChanged, TextBox148.TextChanged, _
+               TextBox149.TextChanged, TextBox151.TextChanged, TextBox153.TextChanged, TextBox155.TextChanged, TextBox157.TextChanged, TextBox158.TextChanged, TextBox160.TextChanged, TextBox161.TextChanged, _
+               TextBox163.TextChanged, TextBox164.TextChanged, TextBox165.TextChanged, TextBox166.TextChanged
 
         If TypeOf Sender Is TextBox Then
             Dim currentBox As TextBox = CType(Sender, TextBox)

@@ -38,7 +38,14 @@ Partial Public Class WPS
         openwps.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\WPSER_PDF\"
         openwps.RestoreDirectory = True
 
-        If (openwps.ShowDialog() = DialogResult.OK) Then
+        loadwps(If(openwps.ShowDialog() = DialogResult.OK, openwps.FileName, Nothing))
+    End Sub
+
+    ''' <summary>
+    ''' Fills both pages from the named file; Nothing, a cancelled dialog, only copies the header.
+    ''' </summary>
+    Public Sub loadwps(ByVal fileName As String)
+        If fileName IsNot Nothing Then
             ' The form is cleared and the drawing buttons reset to Silver before anything is read,
             ' so fields the file leaves unset do not keep values from an earlier specification.
             cleanUpForAAWhile()
@@ -52,7 +59,7 @@ Partial Public Class WPS
             btn_Exit.BackColor = Color.Silver
             Button19.BackColor = Color.Silver
 
-            Dim wpsfil As loadwps = New loadwps(openwps.FileName)
+            Dim wpsfil As loadwps = New loadwps(fileName)
 
 
             ' Both pictures share this Try and its empty Catch: a failure on the joint picture

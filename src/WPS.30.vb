@@ -283,9 +283,9 @@ Partial Public Class WPS
             tb_TextBox35.Text = "4043,4047"
             tb_TextBox36.Text = "5356"
             tb_TextBox37.Text = "5183"
-            tb_TextBox27.Text = "4043,5356"
             tb_TextBox38.Text = "4043,5356"
-            tb_TextBox39.Text = "5356"
+            tb_TextBox39.Text = "4043,5356"
+            tb_TextBox40.Text = "5356"
 
         
         ElseIf cmb_Combo_grundmat1.SelectedIndex = 12 Then

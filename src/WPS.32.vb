@@ -119,7 +119,7 @@ Partial Public Class WPS
             Label214.Text = "Varmvalsade spontplankor av olegerat stål: Toleranser för form och dimmensioner"
         ElseIf EN_nummer = "EN 10250 -2" Then
             Label214.Text = "EN 10250-2:2000 Öppna stålgjutgods för allmäna" & vbCrLf & " tekniska ändamål icke-legerad"
-        ElseIf EN_nummer = "EN 10250 -2" Then
+        ElseIf EN_nummer = "EN 10250 -3" Then
             Label214.Text = "Friformsmide för allmänna ändamål: olegerade kvalitetsstål och specialstål"
         ElseIf EN_nummer = "EN 10268" Then
             Label214.Text = "Kallvalsade platta produkter av höghållfasta stål för kallformning" & vbCrLf & "Tekniska leveransbestämmelser"

@@ -265,7 +265,7 @@ Partial Class WPS
             e.Graphics.DrawRectangle(myPen, 55, 656, 30, 20)
 
             Dim r3528f As New RectangleF(55, 659, 30, 20)
-            e.Graphics.DrawString(Me.TextBox52.Text, Me.TextBox50.Font, Brushes.Black, r3528f, myFormat)
+            e.Graphics.DrawString(Me.TextBox52.Text, Me.TextBox52.Font, Brushes.Black, r3528f, myFormat)
 
             'passpecifikation
             e.Graphics.DrawRectangle(myPen, 85, 656, 85, 20)

@@ -103,6 +103,21 @@ Partial Public Class WPS
     End Sub
 
     ''' <summary>
+    ''' Page 1 is reset as above, then page 2's text boxes (those the file keeps) and its notes are
+    ''' emptied.
+    ''' </summary>
+    Private Sub RensaSid1ochsid2ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RensaSid1ochsid2ToolStripMenuItem.Click
+        RensaWPSsid1ToolStripMenuItem_Click(sender, e)
+        For Each c As Control In WPS_sid2.Panel1.Controls
+            If TypeOf c Is TextBox Then c.Text = String.Empty
+        Next
+        For Each c As Control In WPS_sid2.Controls
+            If TypeOf c Is TextBox Then c.Text = String.Empty
+        Next
+        WPS_sid2.RichTextBox2.Clear()
+    End Sub
+
+    ''' <summary>
     ''' This handler has no Handles clause, so it runs only if it is attached elsewhere.
     ''' </summary>
     Private Sub ToolStripButton10_Click(sender As Object, e As EventArgs)
@@ -199,6 +214,16 @@ Partial Public Class WPS
     Private Sub VärmebehandlingToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles VärmebehandlingToolStripMenuItem.Click
         Dim frm As New Värmebehandling
         Värmebehandling.Show()
+        Me.Hide()
+    End Sub
+
+    Private Sub SchafflerdiagramToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SchafflerdiagramToolStripMenuItem.Click
+        Schaeffler.Show()
+        Me.Hide()
+    End Sub
+
+    Private Sub SökinfoomwpsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SökinfoomwpsToolStripMenuItem.Click
+        Sök_WPS.Show()
         Me.Hide()
     End Sub
 

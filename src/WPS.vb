@@ -468,7 +468,7 @@ Partial Public Class WPS
     ''' ArrayList stores Object, so every element read back needs a cast. A wrongly typed element
     ''' fails only at that cast, not when it is added.
     ''' </summary>
-    Dim myAL As ArrayList
+    Dim myAL As New ArrayList
     ' Used to store curves
     Dim myl As System.Collections.Generic.List(Of System.Drawing.Point)
     ' Colors and positions
@@ -478,7 +478,7 @@ Partial Public Class WPS
     ''' it before a colour is chosen produces nothing visible.
     ''' </summary>
     Dim fcolor As System.Drawing.Color
-    Dim rcolor As System.Drawing.Color
+    Dim rcolor As System.Drawing.Color = System.Drawing.Color.White
     ''' <summary>
     ''' Unassigned points are (0,0). A rectangle from two drag points must use the smaller X and the
     ''' smaller Y as its corner, and the absolute differences as its size. For example, start
@@ -579,11 +579,7 @@ Partial Public Class WPS
 #End Region
 
 #Region "Freedraw"
-    ''' <summary>
-    ''' This list stays Nothing until it is created with New, so Add before that throws
-    ''' NullReferenceException.
-    ''' </summary>
-    Private ptList As List(Of Double)
+    Private ptList As New List(Of Double)
 
     ''' <summary>
     ''' The stored reference keeps the TextBox alive even after it is removed from the form, until
