@@ -412,6 +412,7 @@ Partial Public Class WPS
                     Dim rect As New Rectangle(0, 0, PictureBox1.Width, PictureBox1.Height)
                     ' draw picturebox1's contents to bitmap
                     PictureBox1.DrawToBitmap(img, rect)
+                    DrawChildrenToBitmap(PictureBox1, img, 0, 0)
                     img.Save(memmypicstream, System.Drawing.Imaging.ImageFormat.Bmp)
                 End If
                 If Not PictureBox2.Image Is Nothing Then

@@ -437,6 +437,7 @@ Partial Public Class WPS
         ' DrawToBitmap captures the box together with its child labels, text boxes and symbols, so
         ' the annotations are burned into the saved image.
         pb.DrawToBitmap(bp, New Rectangle(0, 0, pb.Width, pb.Height))
+        DrawChildrenToBitmap(pb, bp, 0, 0)
         bp.Save(strTmp)
         myAL = New ArrayList
         myl = New List(Of Point)
@@ -452,6 +453,16 @@ Partial Public Class WPS
         NumericUpDown1.Enabled = True
         Button22.Enabled = True
 
+    End Sub
+    ''' <summary>
+    ''' Mono's DrawToBitmap leaves out a control's child controls, so the texts and symbols placed
+    ''' on the sketch are drawn on top here, bottom of the z-order first, offset like the box.
+    ''' </summary>
+    Private Sub DrawChildrenToBitmap(ByVal pb As Control, ByVal bmp As Bitmap, ByVal x As Integer, ByVal y As Integer)
+        For i As Integer = pb.Controls.Count - 1 To 0 Step -1
+            Dim c As Control = pb.Controls(i)
+            c.DrawToBitmap(bmp, New Rectangle(x + c.Left, y + c.Top, c.Width, c.Height))
+        Next
     End Sub
     Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton12.Click, Button29.Click
 

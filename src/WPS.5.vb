@@ -28,6 +28,7 @@ Partial Class WPS
         PictureBox1.DrawToBitmap(image, _
         New System.Drawing.Rectangle(90, 105, image.Width, _
         image.Height))
+        DrawChildrenToBitmap(PictureBox1, image, 90, 105)
 
         ' The pictures are drawn before any box or text. Every grid line and value drawn later
         ' therefore lands on top of them where they overlap.

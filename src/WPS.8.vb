@@ -252,6 +252,7 @@ Partial Public Class WPS
             ' its own resolution.
             Dim bm As New Bitmap(PictureBox1.Width, PictureBox1.Height)
             PictureBox1.DrawToBitmap(bm, New Rectangle(0, 0, PictureBox1.Width, PictureBox1.Height))
+            DrawChildrenToBitmap(PictureBox1, bm, 0, 0)
 
             Dim b As New Bitmap(PictureBox1.Width, PictureBox1.Height)
 
@@ -266,10 +267,19 @@ Partial Public Class WPS
                 ' Save the image to the selected folder.
                 PictureBox1.Image.Save(SaveFileDialog1.FileName)
                 ' This path was just written by Image.Save; saving the rendered control here
-                ' replaces it with BMP data whatever extension was picked, so the file on disk
-                ' holds the control's current view rather than the loaded image.
+                ' replaces it, in the format of the chosen filter, so the file on disk holds the
+                ' control's current view rather than the loaded image.
                 Dim s As String = SaveFileDialog1.FileName
-                bm.Save(s, Imaging.ImageFormat.Bmp)
+                Select Case SaveFileDialog1.FilterIndex
+                    Case 1
+                        bm.Save(s, Imaging.ImageFormat.Jpeg)
+                    Case 2
+                        bm.Save(s, Imaging.ImageFormat.Bmp)
+                    Case 3
+                        bm.Save(s, Imaging.ImageFormat.Gif)
+                    Case Else
+                        bm.Save(s, Imaging.ImageFormat.Png)
+                End Select
 
             End If
 
