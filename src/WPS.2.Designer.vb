@@ -1251,7 +1251,6 @@ Partial Class WPS
         Me.Label29.Size = New System.Drawing.Size(15, 20)
         Me.Label29.Name = "Label29"
         Me.Label29.TabIndex = 101
-        Me.Label29.Text = "Re"
         Me.Label29.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'ComboBox2
@@ -1270,7 +1269,6 @@ Partial Class WPS
         Me.Label30.Size = New System.Drawing.Size(17, 20)
         Me.Label30.Name = "Label30"
         Me.Label30.TabIndex = 103
-        Me.Label30.Text = "Re"
         Me.Label30.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'ComboBox3

@@ -903,6 +903,7 @@ Partial Class WPS
         Me.GroupBox2.TabIndex = 1
         Me.GroupBox2.TabStop = False
         Me.GroupBox2.Text = "X-fog/K-fog"
+        Me.GroupBox2.Visible = False
         '
         'ComboBox26R
         '
@@ -1053,6 +1054,7 @@ Partial Class WPS
         Me.GroupBox3.TabIndex = 2
         Me.GroupBox3.TabStop = False
         Me.GroupBox3.Text = "Kälfogar"
+        Me.GroupBox3.Visible = False
         '
         'ComboBox29R
         '
@@ -1286,7 +1288,7 @@ Partial Class WPS
         Me.RadioButton6.Name = "RadioButton6"
         Me.RadioButton6.TabIndex = 0
         Me.RadioButton6.TabStop = True
-        Me.RadioButton6.Text = "RadioButton6"
+        Me.RadioButton6.Text = "X/K-fog"
         Me.RadioButton6.UseVisualStyleBackColor = True
         '
         'RadioButton8
@@ -1296,7 +1298,7 @@ Partial Class WPS
         Me.RadioButton8.Name = "RadioButton8"
         Me.RadioButton8.TabIndex = 1
         Me.RadioButton8.TabStop = True
-        Me.RadioButton8.Text = "RadioButton8"
+        Me.RadioButton8.Text = "V-fog"
         Me.RadioButton8.UseVisualStyleBackColor = True
         '
         'RadioButton7
@@ -1306,7 +1308,7 @@ Partial Class WPS
         Me.RadioButton7.Name = "RadioButton7"
         Me.RadioButton7.TabIndex = 2
         Me.RadioButton7.TabStop = True
-        Me.RadioButton7.Text = "RadioButton7"
+        Me.RadioButton7.Text = "Kälfog"
         Me.RadioButton7.UseVisualStyleBackColor = True
         '
         'CheckBox2

@@ -1527,7 +1527,7 @@ Partial Class WPS
         Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripDropDownButton3, Me.ToolStripDropDownButton6, Me.ToolStripSeparator1, Me.ToolStripDropDownButton7, Me.ToolStripDropDownButton8, Me.ToolStripSeparator2, Me.ToolStripDropDownButton5, Me.ToolStripDropDownButton10, Me.ToolStripDropDownButton9, Me.ToolStripSeparator7, Me.ToolStripDropDownButton1, Me.ToolStripDropDownButton2, Me.ToolStripDropDownButton14, Me.Skriv_av_wpqr, Me.ToolStripSeparator8, Me.btb_Open_EN_grundmat, Me.ToolStripSeparator23, Me.btn_Open_Asme_grundmat, Me.ToolStripSeparator24, Me.btn_Open_tillsats, Me.ToolStripSeparator33, Me.Förslag_tillsats, Me.ToolStripSeparator9, Me.ToolStripButton12, Me.ToolStripSeparator10, Me.ToolStripButton1, Me.ToolStripSeparator11, Me.ToolStripButton2, Me.ToolStripSeparator12, Me.ToolStripButton11})
         Me.ToolStrip1.Location = New System.Drawing.Point(0, 0)
         Me.ToolStrip1.Name = "ToolStrip1"
-        Me.ToolStrip1.Size = New System.Drawing.Size(1700, 25)
+        Me.ToolStrip1.Size = New System.Drawing.Size(1760, 25)
         Me.ToolStrip1.TabIndex = 3
         Me.ToolStrip1.Text = "ToolStrip1"
         '
@@ -1627,6 +1627,7 @@ Partial Class WPS
         Me.GroupBox1.TabIndex = 5
         Me.GroupBox1.TabStop = False
         Me.GroupBox1.Text = "V-fog"
+        Me.GroupBox1.Visible = False
         '
         'ComboBox23R
         '

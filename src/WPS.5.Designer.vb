@@ -131,6 +131,7 @@ Partial Class WPS
         Me.Label131.Size = New System.Drawing.Size(120, 20)
         Me.Label131.Name = "Label131"
         Me.Label131.TabIndex = 326
+        Me.Label131.Visible = False
         '
         'Label130
         '
@@ -139,6 +140,7 @@ Partial Class WPS
         Me.Label130.Size = New System.Drawing.Size(120, 20)
         Me.Label130.Name = "Label130"
         Me.Label130.TabIndex = 327
+        Me.Label130.Visible = False
         '
         'ComboBox23
         '
@@ -423,6 +425,7 @@ Partial Class WPS
         Me.GroupBox6.TabIndex = 6
         Me.GroupBox6.TabStop = False
         Me.GroupBox6.Text = "Flytta rader"
+        Me.GroupBox6.Visible = False
         '
         'TextBox201
         '
@@ -562,6 +565,7 @@ Partial Class WPS
         Me.GroupBox10.TabIndex = 7
         Me.GroupBox10.TabStop = False
         Me.GroupBox10.Text = "Skriv av WPQR"
+        Me.GroupBox10.Visible = False
         '
         'ToolStripDropDownButton6
         '
@@ -1089,6 +1093,7 @@ Partial Class WPS
         Me.GroupBox5.TabIndex = 11
         Me.GroupBox5.TabStop = False
         Me.GroupBox5.Text = "WPQR"
+        Me.GroupBox5.Visible = False
         '
         'TextBox184
         '
@@ -1134,6 +1139,7 @@ Partial Class WPS
         Me.Grp_EN_grundmat.TabIndex = 12
         Me.Grp_EN_grundmat.TabStop = False
         Me.Grp_EN_grundmat.Text = "EN grundmaterial"
+        Me.Grp_EN_grundmat.Visible = False
         '
         'EN_grundmaterial_BindingNavigator1
         '
@@ -1251,6 +1257,7 @@ Partial Class WPS
         Me.Grp_jämförelse_grundmat.TabIndex = 13
         Me.Grp_jämförelse_grundmat.TabStop = False
         Me.Grp_jämförelse_grundmat.Text = "Jämförelse grundmaterial"
+        Me.Grp_jämförelse_grundmat.Visible = False
         '
         'Jämförelse_BindingNavigator2
         '
@@ -1368,6 +1375,7 @@ Partial Class WPS
         Me.Grp_materialstandard.TabIndex = 14
         Me.Grp_materialstandard.TabStop = False
         Me.Grp_materialstandard.Text = "Materialstandard"
+        Me.Grp_materialstandard.Visible = False
         '
         'EN_grundmaterialBindingNavigatorSaveItem
         '
@@ -1413,6 +1421,7 @@ Partial Class WPS
         Me.Grp_ASME_grundmat.TabIndex = 15
         Me.Grp_ASME_grundmat.TabStop = False
         Me.Grp_ASME_grundmat.Text = "ASME grundmaterial"
+        Me.Grp_ASME_grundmat.Visible = False
         '
         'ASME_BindingNavigator3
         '
@@ -1559,6 +1568,7 @@ Partial Class WPS
         Me.Grp_tillsats.TabIndex = 16
         Me.Grp_tillsats.TabStop = False
         Me.Grp_tillsats.Text = "Tillsatsmaterial"
+        Me.Grp_tillsats.Visible = False
         '
         'EN_grundmaterialBindingSource
         '
@@ -1594,6 +1604,7 @@ Partial Class WPS
         Me.Grp_EN_Material.TabIndex = 2
         Me.Grp_EN_Material.TabStop = False
         Me.Grp_EN_Material.Text = "EN material"
+        Me.Grp_EN_Material.Visible = False
         '
         'StandardTextBox
         '

@@ -89,6 +89,7 @@ Partial Class WPS
         Me.Grp_ASME.TabIndex = 1
         Me.Grp_ASME.TabStop = False
         Me.Grp_ASME.Text = "ASME material"
+        Me.Grp_ASME.Visible = False
         '
         'LeveranstillståndTextBox1
         '
@@ -163,6 +164,7 @@ Partial Class WPS
         Me.Grp_tillsatsmat2.TabIndex = 0
         Me.Grp_tillsatsmat2.TabStop = False
         Me.Grp_tillsatsmat2.Text = "Tillsatsmaterial"
+        Me.Grp_tillsatsmat2.Visible = False
         '
         'Tillsatsmat_BindingNavigator1
         '
@@ -709,6 +711,7 @@ Partial Class WPS
         Me.Btn3_hämta_en_grundmat.TabIndex = 9
         Me.Btn3_hämta_en_grundmat.Text = "Hämta 3"
         Me.Btn3_hämta_en_grundmat.UseVisualStyleBackColor = True
+        Me.Btn3_hämta_en_grundmat.Visible = False
         '
         'Btn2_hämta_en_grundmat
         '
@@ -718,6 +721,7 @@ Partial Class WPS
         Me.Btn2_hämta_en_grundmat.TabIndex = 10
         Me.Btn2_hämta_en_grundmat.Text = "Hämta 2"
         Me.Btn2_hämta_en_grundmat.UseVisualStyleBackColor = True
+        Me.Btn2_hämta_en_grundmat.Visible = False
         '
         'Btn1_hämta_en_grundmat
         '
@@ -727,6 +731,7 @@ Partial Class WPS
         Me.Btn1_hämta_en_grundmat.TabIndex = 11
         Me.Btn1_hämta_en_grundmat.Text = "Hämta 1"
         Me.Btn1_hämta_en_grundmat.UseVisualStyleBackColor = True
+        Me.Btn1_hämta_en_grundmat.Visible = False
         '
         'Btn1_hämta_asme_grundmat
         '
@@ -736,6 +741,7 @@ Partial Class WPS
         Me.Btn1_hämta_asme_grundmat.TabIndex = 9
         Me.Btn1_hämta_asme_grundmat.Text = "Hämta 1"
         Me.Btn1_hämta_asme_grundmat.UseVisualStyleBackColor = True
+        Me.Btn1_hämta_asme_grundmat.Visible = False
         '
         'Btn2_hämta_asme_grundmat
         '
@@ -745,6 +751,7 @@ Partial Class WPS
         Me.Btn2_hämta_asme_grundmat.TabIndex = 10
         Me.Btn2_hämta_asme_grundmat.Text = "Hämta 2"
         Me.Btn2_hämta_asme_grundmat.UseVisualStyleBackColor = True
+        Me.Btn2_hämta_asme_grundmat.Visible = False
         '
         'Btn3_hämta_asme_grundmat
         '
@@ -754,6 +761,7 @@ Partial Class WPS
         Me.Btn3_hämta_asme_grundmat.TabIndex = 11
         Me.Btn3_hämta_asme_grundmat.Text = "Hämta 3"
         Me.Btn3_hämta_asme_grundmat.UseVisualStyleBackColor = True
+        Me.Btn3_hämta_asme_grundmat.Visible = False
         '
         'EN_TextBox1
         '
@@ -770,6 +778,7 @@ Partial Class WPS
         Me.Btn3_Tillsats.TabIndex = 9
         Me.Btn3_Tillsats.Text = "Tillsats 3"
         Me.Btn3_Tillsats.UseVisualStyleBackColor = True
+        Me.Btn3_Tillsats.Visible = False
         '
         'Btn2_Tillsats
         '
@@ -779,6 +788,7 @@ Partial Class WPS
         Me.Btn2_Tillsats.TabIndex = 10
         Me.Btn2_Tillsats.Text = "Tillsats 2"
         Me.Btn2_Tillsats.UseVisualStyleBackColor = True
+        Me.Btn2_Tillsats.Visible = False
         '
         'Btn1_Tillsats
         '
@@ -788,6 +798,7 @@ Partial Class WPS
         Me.Btn1_Tillsats.TabIndex = 11
         Me.Btn1_Tillsats.Text = "Tillsats 1"
         Me.Btn1_Tillsats.UseVisualStyleBackColor = True
+        Me.Btn1_Tillsats.Visible = False
         '
         'Btn3_grundmat_clean
         '
@@ -851,6 +862,7 @@ Partial Class WPS
         Me.Button45.TabIndex = 348
         Me.Button45.Text = "Hämta text"
         Me.Button45.UseVisualStyleBackColor = True
+        Me.Button45.Visible = False
         '
         'Button36
         '
@@ -1313,6 +1325,7 @@ Partial Class WPS
         Me.Grp_Förslag_tillsats.TabIndex = 17
         Me.Grp_Förslag_tillsats.TabStop = False
         Me.Grp_Förslag_tillsats.Text = "Förslag tillsatsmaterial"
+        Me.Grp_Förslag_tillsats.Visible = False
         '
         'tb7_TextBox7
         '
@@ -1659,15 +1672,6 @@ Partial Class WPS
         Me.tb8_TextBox8.Size = New System.Drawing.Size(172, 20)
         Me.tb8_TextBox8.Name = "tb8_TextBox8"
         Me.tb8_TextBox8.TabIndex = 34
-        '
-        'Btb_Close
-        '
-        Me.Btb_Close.Location = New System.Drawing.Point(660, 0)
-        Me.Btb_Close.Size = New System.Drawing.Size(80, 20)
-        Me.Btb_Close.Name = "Btb_Close"
-        Me.Btb_Close.TabIndex = 6
-        Me.Btb_Close.Text = "Stäng"
-        Me.Btb_Close.UseVisualStyleBackColor = True
     End Sub
 
 End Class

@@ -83,6 +83,15 @@ Partial Class WPS
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart7()
         '
+        'Btb_Close
+        '
+        Me.Btb_Close.Location = New System.Drawing.Point(660, 0)
+        Me.Btb_Close.Size = New System.Drawing.Size(80, 20)
+        Me.Btb_Close.Name = "Btb_Close"
+        Me.Btb_Close.TabIndex = 6
+        Me.Btb_Close.Text = "Stäng"
+        Me.Btb_Close.UseVisualStyleBackColor = True
+        '
         'Sök_En_material1
         '
         Me.Sök_En_material1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
@@ -1668,14 +1677,6 @@ Partial Class WPS
         Me.TabPage6_Label344.Size = New System.Drawing.Size(77, 28)
         Me.TabPage6_Label344.Name = "TabPage6_Label344"
         Me.TabPage6_Label344.TabIndex = 14
-        '
-        'TabPage6_Label345
-        '
-        Me.TabPage6_Label345.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TabPage6_Label345.Location = New System.Drawing.Point(478, 34)
-        Me.TabPage6_Label345.Size = New System.Drawing.Size(77, 28)
-        Me.TabPage6_Label345.Name = "TabPage6_Label345"
-        Me.TabPage6_Label345.TabIndex = 15
     End Sub
 
 End Class

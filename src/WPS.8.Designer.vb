@@ -96,6 +96,14 @@ Partial Class WPS
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart8()
         '
+        'TabPage6_Label345
+        '
+        Me.TabPage6_Label345.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.TabPage6_Label345.Location = New System.Drawing.Point(478, 34)
+        Me.TabPage6_Label345.Size = New System.Drawing.Size(77, 28)
+        Me.TabPage6_Label345.Name = "TabPage6_Label345"
+        Me.TabPage6_Label345.TabIndex = 15
+        '
         'TabPage6_Label346
         '
         Me.TabPage6_Label346.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle

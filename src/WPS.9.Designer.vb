@@ -712,6 +712,7 @@ Partial Class WPS
         Me.TextBox194.Size = New System.Drawing.Size(120, 20)
         Me.TextBox194.Name = "TextBox194"
         Me.TextBox194.TabIndex = 350
+        Me.TextBox194.Visible = False
         '
         'TextBox182
         '
@@ -719,6 +720,7 @@ Partial Class WPS
         Me.TextBox182.Size = New System.Drawing.Size(120, 20)
         Me.TextBox182.Name = "TextBox182"
         Me.TextBox182.TabIndex = 351
+        Me.TextBox182.Visible = False
         '
         'CheckBox6
         '
@@ -808,7 +810,7 @@ Partial Class WPS
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
         Me.BackColor = System.Drawing.Color.Silver
-        Me.ClientSize = New System.Drawing.Size(1680, 1000)
+        Me.ClientSize = New System.Drawing.Size(1760, 1000)
         Me.Controls.Add(Me.GroupBox5)
         Me.Controls.Add(Me.GroupBox6)
         Me.Controls.Add(Me.GroupBox10)
