@@ -1495,7 +1495,7 @@ Partial Class WPS
         'Button21
         '
         Me.Button21.Location = New System.Drawing.Point(6, 148)
-        Me.Button21.Size = New System.Drawing.Size(94, 22)
+        Me.Button21.Size = New System.Drawing.Size(94, 23)
         Me.Button21.Name = "Button21"
         Me.Button21.TabIndex = 0
         Me.Button21.Text = "Centrera"
@@ -1504,7 +1504,7 @@ Partial Class WPS
         'Button20
         '
         Me.Button20.Location = New System.Drawing.Point(104, 122)
-        Me.Button20.Size = New System.Drawing.Size(94, 22)
+        Me.Button20.Size = New System.Drawing.Size(94, 23)
         Me.Button20.Name = "Button20"
         Me.Button20.TabIndex = 1
         Me.Button20.Text = "Zoom"
@@ -1513,7 +1513,7 @@ Partial Class WPS
         'Button22
         '
         Me.Button22.Location = New System.Drawing.Point(104, 148)
-        Me.Button22.Size = New System.Drawing.Size(94, 22)
+        Me.Button22.Size = New System.Drawing.Size(94, 23)
         Me.Button22.Name = "Button22"
         Me.Button22.TabIndex = 2
         Me.Button22.Text = "Rotera"

@@ -109,7 +109,7 @@ Partial Class WPS
         'Button19
         '
         Me.Button19.Location = New System.Drawing.Point(6, 122)
-        Me.Button19.Size = New System.Drawing.Size(94, 22)
+        Me.Button19.Size = New System.Drawing.Size(94, 23)
         Me.Button19.Name = "Button19"
         Me.Button19.TabIndex = 3
         Me.Button19.Text = "Rensa former"
@@ -279,7 +279,7 @@ Partial Class WPS
         'Button43
         '
         Me.Button43.Location = New System.Drawing.Point(458, 44)
-        Me.Button43.Size = New System.Drawing.Size(86, 22)
+        Me.Button43.Size = New System.Drawing.Size(86, 23)
         Me.Button43.Name = "Button43"
         Me.Button43.TabIndex = 0
         Me.Button43.Text = "Rad 6"
@@ -288,7 +288,7 @@ Partial Class WPS
         'Button42
         '
         Me.Button42.Location = New System.Drawing.Point(368, 44)
-        Me.Button42.Size = New System.Drawing.Size(86, 22)
+        Me.Button42.Size = New System.Drawing.Size(86, 23)
         Me.Button42.Name = "Button42"
         Me.Button42.TabIndex = 1
         Me.Button42.Text = "Rad 5"
@@ -297,7 +297,7 @@ Partial Class WPS
         'Button41
         '
         Me.Button41.Location = New System.Drawing.Point(278, 44)
-        Me.Button41.Size = New System.Drawing.Size(86, 22)
+        Me.Button41.Size = New System.Drawing.Size(86, 23)
         Me.Button41.Name = "Button41"
         Me.Button41.TabIndex = 2
         Me.Button41.Text = "Rad 4"
@@ -306,7 +306,7 @@ Partial Class WPS
         'Button40
         '
         Me.Button40.Location = New System.Drawing.Point(188, 44)
-        Me.Button40.Size = New System.Drawing.Size(86, 22)
+        Me.Button40.Size = New System.Drawing.Size(86, 23)
         Me.Button40.Name = "Button40"
         Me.Button40.TabIndex = 3
         Me.Button40.Text = "Rad 3"
@@ -315,7 +315,7 @@ Partial Class WPS
         'Button39
         '
         Me.Button39.Location = New System.Drawing.Point(98, 44)
-        Me.Button39.Size = New System.Drawing.Size(86, 22)
+        Me.Button39.Size = New System.Drawing.Size(86, 23)
         Me.Button39.Name = "Button39"
         Me.Button39.TabIndex = 4
         Me.Button39.Text = "Rad 2"
@@ -324,7 +324,7 @@ Partial Class WPS
         'Button38
         '
         Me.Button38.Location = New System.Drawing.Point(8, 44)
-        Me.Button38.Size = New System.Drawing.Size(86, 22)
+        Me.Button38.Size = New System.Drawing.Size(86, 23)
         Me.Button38.Name = "Button38"
         Me.Button38.TabIndex = 5
         Me.Button38.Text = "Rad 1"
@@ -397,7 +397,7 @@ Partial Class WPS
         'Button44
         '
         Me.Button44.Location = New System.Drawing.Point(368, 18)
-        Me.Button44.Size = New System.Drawing.Size(86, 22)
+        Me.Button44.Size = New System.Drawing.Size(86, 23)
         Me.Button44.Name = "Button44"
         Me.Button44.TabIndex = 10
         Me.Button44.Text = "Flytta"
@@ -732,7 +732,7 @@ Partial Class WPS
         'Button54
         '
         Me.Button54.Location = New System.Drawing.Point(638, 18)
-        Me.Button54.Size = New System.Drawing.Size(86, 22)
+        Me.Button54.Size = New System.Drawing.Size(86, 23)
         Me.Button54.Name = "Button54"
         Me.Button54.TabIndex = 13
         Me.Button54.Text = "Stäng"
@@ -796,7 +796,7 @@ Partial Class WPS
         'btn_Curve
         '
         Me.btn_Curve.Location = New System.Drawing.Point(104, 44)
-        Me.btn_Curve.Size = New System.Drawing.Size(94, 22)
+        Me.btn_Curve.Size = New System.Drawing.Size(94, 23)
         Me.btn_Curve.Name = "btn_Curve"
         Me.btn_Curve.TabIndex = 4
         Me.btn_Curve.Text = "Kurva"
@@ -805,7 +805,7 @@ Partial Class WPS
         'btn_Ellipse
         '
         Me.btn_Ellipse.Location = New System.Drawing.Point(6, 44)
-        Me.btn_Ellipse.Size = New System.Drawing.Size(94, 22)
+        Me.btn_Ellipse.Size = New System.Drawing.Size(94, 23)
         Me.btn_Ellipse.Name = "btn_Ellipse"
         Me.btn_Ellipse.TabIndex = 5
         Me.btn_Ellipse.Text = "Ellips"
@@ -814,7 +814,7 @@ Partial Class WPS
         'btn_Rect
         '
         Me.btn_Rect.Location = New System.Drawing.Point(104, 18)
-        Me.btn_Rect.Size = New System.Drawing.Size(94, 22)
+        Me.btn_Rect.Size = New System.Drawing.Size(94, 23)
         Me.btn_Rect.Name = "btn_Rect"
         Me.btn_Rect.TabIndex = 6
         Me.btn_Rect.Text = "Rektangel"
@@ -823,7 +823,7 @@ Partial Class WPS
         'btn_Line
         '
         Me.btn_Line.Location = New System.Drawing.Point(6, 18)
-        Me.btn_Line.Size = New System.Drawing.Size(94, 22)
+        Me.btn_Line.Size = New System.Drawing.Size(94, 23)
         Me.btn_Line.Name = "btn_Line"
         Me.btn_Line.TabIndex = 7
         Me.btn_Line.Text = "Linje"
@@ -832,7 +832,7 @@ Partial Class WPS
         'btn_Exit
         '
         Me.btn_Exit.Location = New System.Drawing.Point(6, 96)
-        Me.btn_Exit.Size = New System.Drawing.Size(94, 22)
+        Me.btn_Exit.Size = New System.Drawing.Size(94, 23)
         Me.btn_Exit.Name = "btn_Exit"
         Me.btn_Exit.TabIndex = 8
         Me.btn_Exit.Text = "Avsluta ritning"
@@ -841,7 +841,7 @@ Partial Class WPS
         'btn_Color
         '
         Me.btn_Color.Location = New System.Drawing.Point(104, 70)
-        Me.btn_Color.Size = New System.Drawing.Size(94, 22)
+        Me.btn_Color.Size = New System.Drawing.Size(94, 23)
         Me.btn_Color.Name = "btn_Color"
         Me.btn_Color.TabIndex = 9
         Me.btn_Color.Text = "Färg"
@@ -857,7 +857,7 @@ Partial Class WPS
         'btnClear
         '
         Me.btnClear.Location = New System.Drawing.Point(104, 96)
-        Me.btnClear.Size = New System.Drawing.Size(94, 22)
+        Me.btnClear.Size = New System.Drawing.Size(94, 23)
         Me.btnClear.Name = "btnClear"
         Me.btnClear.TabIndex = 10
         Me.btnClear.Text = "Rensa"
@@ -946,7 +946,7 @@ Partial Class WPS
         'Button30
         '
         Me.Button30.Location = New System.Drawing.Point(6, 174)
-        Me.Button30.Size = New System.Drawing.Size(94, 22)
+        Me.Button30.Size = New System.Drawing.Size(94, 23)
         Me.Button30.Name = "Button30"
         Me.Button30.TabIndex = 15
         Me.Button30.Text = "Sträck"
@@ -967,7 +967,7 @@ Partial Class WPS
         'Button31
         '
         Me.Button31.Location = New System.Drawing.Point(5, 32)
-        Me.Button31.Size = New System.Drawing.Size(62, 22)
+        Me.Button31.Size = New System.Drawing.Size(62, 23)
         Me.Button31.Name = "Button31"
         Me.Button31.TabIndex = 1
         Me.Button31.Text = "Hjälp"
@@ -1019,7 +1019,7 @@ Partial Class WPS
         'Button33
         '
         Me.Button33.Location = New System.Drawing.Point(268, 18)
-        Me.Button33.Size = New System.Drawing.Size(126, 22)
+        Me.Button33.Size = New System.Drawing.Size(126, 23)
         Me.Button33.Name = "Button33"
         Me.Button33.TabIndex = 2
         Me.Button33.Text = "Stäng"
@@ -1028,7 +1028,7 @@ Partial Class WPS
         'Button34
         '
         Me.Button34.Location = New System.Drawing.Point(71, 32)
-        Me.Button34.Size = New System.Drawing.Size(62, 22)
+        Me.Button34.Size = New System.Drawing.Size(62, 23)
         Me.Button34.Name = "Button34"
         Me.Button34.TabIndex = 4
         Me.Button34.Text = "Hjälp"

@@ -925,7 +925,7 @@ Partial Class WPS
         'Button47
         '
         Me.Button47.Location = New System.Drawing.Point(530, 0)
-        Me.Button47.Size = New System.Drawing.Size(86, 18)
+        Me.Button47.Size = New System.Drawing.Size(86, 23)
         Me.Button47.Name = "Button47"
         Me.Button47.TabIndex = 1
         Me.Button47.Text = "Button47"
@@ -934,7 +934,7 @@ Partial Class WPS
         'Button46
         '
         Me.Button46.Location = New System.Drawing.Point(440, 0)
-        Me.Button46.Size = New System.Drawing.Size(86, 18)
+        Me.Button46.Size = New System.Drawing.Size(86, 23)
         Me.Button46.Name = "Button46"
         Me.Button46.TabIndex = 2
         Me.Button46.Text = "Button46"

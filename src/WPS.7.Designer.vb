@@ -86,7 +86,7 @@ Partial Class WPS
         'Btb_Close
         '
         Me.Btb_Close.Location = New System.Drawing.Point(660, 0)
-        Me.Btb_Close.Size = New System.Drawing.Size(80, 20)
+        Me.Btb_Close.Size = New System.Drawing.Size(80, 23)
         Me.Btb_Close.Name = "Btb_Close"
         Me.Btb_Close.TabIndex = 6
         Me.Btb_Close.Text = "Stäng"
@@ -116,7 +116,7 @@ Partial Class WPS
         'Rensa_Sök_material_nr
         '
         Me.Rensa_Sök_material_nr.Location = New System.Drawing.Point(227, 46)
-        Me.Rensa_Sök_material_nr.Size = New System.Drawing.Size(104, 21)
+        Me.Rensa_Sök_material_nr.Size = New System.Drawing.Size(104, 23)
         Me.Rensa_Sök_material_nr.Name = "Rensa_Sök_material_nr"
         Me.Rensa_Sök_material_nr.TabIndex = 15
         Me.Rensa_Sök_material_nr.Text = "Rensa"

@@ -664,7 +664,7 @@ Partial Class WPS
         'Rensa_Materialbeteckning
         '
         Me.Rensa_Materialbeteckning.Location = New System.Drawing.Point(557, 46)
-        Me.Rensa_Materialbeteckning.Size = New System.Drawing.Size(104, 21)
+        Me.Rensa_Materialbeteckning.Size = New System.Drawing.Size(104, 23)
         Me.Rensa_Materialbeteckning.Name = "Rensa_Materialbeteckning"
         Me.Rensa_Materialbeteckning.TabIndex = 18
         Me.Rensa_Materialbeteckning.Text = "Rensa"
@@ -673,7 +673,7 @@ Partial Class WPS
         'Button57
         '
         Me.Button57.Location = New System.Drawing.Point(260, 0)
-        Me.Button57.Size = New System.Drawing.Size(86, 18)
+        Me.Button57.Size = New System.Drawing.Size(86, 23)
         Me.Button57.Name = "Button57"
         Me.Button57.TabIndex = 7
         Me.Button57.Text = "Rensa ESAB"
@@ -682,7 +682,7 @@ Partial Class WPS
         'Button58
         '
         Me.Button58.Location = New System.Drawing.Point(350, 0)
-        Me.Button58.Size = New System.Drawing.Size(86, 18)
+        Me.Button58.Size = New System.Drawing.Size(86, 23)
         Me.Button58.Name = "Button58"
         Me.Button58.TabIndex = 8
         Me.Button58.Text = "Rensa Elga"
@@ -691,7 +691,7 @@ Partial Class WPS
         'Btn_Erase
         '
         Me.Btn_Erase.Location = New System.Drawing.Point(6, 70)
-        Me.Btn_Erase.Size = New System.Drawing.Size(94, 22)
+        Me.Btn_Erase.Size = New System.Drawing.Size(94, 23)
         Me.Btn_Erase.Name = "Btn_Erase"
         Me.Btn_Erase.TabIndex = 16
         Me.Btn_Erase.Text = "Sudda"
@@ -700,7 +700,7 @@ Partial Class WPS
         'Rensa_materialgrupp
         '
         Me.Rensa_materialgrupp.Location = New System.Drawing.Point(227, 71)
-        Me.Rensa_materialgrupp.Size = New System.Drawing.Size(104, 21)
+        Me.Rensa_materialgrupp.Size = New System.Drawing.Size(104, 23)
         Me.Rensa_materialgrupp.Name = "Rensa_materialgrupp"
         Me.Rensa_materialgrupp.TabIndex = 19
         Me.Rensa_materialgrupp.Text = "Rensa"
@@ -733,8 +733,8 @@ Partial Class WPS
         '
         'Button51
         '
-        Me.Button51.Location = New System.Drawing.Point(330, 12)
-        Me.Button51.Size = New System.Drawing.Size(80, 22)
+        Me.Button51.Location = New System.Drawing.Point(330, 14)
+        Me.Button51.Size = New System.Drawing.Size(80, 23)
         Me.Button51.Name = "Button51"
         Me.Button51.TabIndex = 24
         Me.Button51.Text = "Stäng"
@@ -742,8 +742,8 @@ Partial Class WPS
         '
         'Button50
         '
-        Me.Button50.Location = New System.Drawing.Point(330, 12)
-        Me.Button50.Size = New System.Drawing.Size(80, 22)
+        Me.Button50.Location = New System.Drawing.Point(330, 14)
+        Me.Button50.Size = New System.Drawing.Size(80, 23)
         Me.Button50.Name = "Button50"
         Me.Button50.TabIndex = 23
         Me.Button50.Text = "Stäng"
@@ -751,8 +751,8 @@ Partial Class WPS
         '
         'Button48
         '
-        Me.Button48.Location = New System.Drawing.Point(330, 12)
-        Me.Button48.Size = New System.Drawing.Size(80, 22)
+        Me.Button48.Location = New System.Drawing.Point(330, 14)
+        Me.Button48.Size = New System.Drawing.Size(80, 23)
         Me.Button48.Name = "Button48"
         Me.Button48.TabIndex = 20
         Me.Button48.Text = "Stäng"
