@@ -333,7 +333,6 @@ Partial Public Class WPS
 
         oFontBrush.Dispose()
         oSelBrush.Dispose()
-        e.Graphics.Dispose()
 
     End Sub
 
