@@ -262,6 +262,7 @@ Public Class MainFormTests
     Public Sub AluminiumFillerSuggestionsFillTheThirdColumnInOrder()
         Dim w = Huvudform()
         w.Förslag_tillsats.PerformClick()
+        w.TabControl1.SelectedTab = w.TabPage1
         w.cmb_Combo_grundmat1.SelectedIndex = 11
         w.bt_Button1_mma_tig.PerformClick()
         Assert.Equal({"1070", "4043,4047", "5356", "5183", "4043,5356", "4043,5356", "5356"},
