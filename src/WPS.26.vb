@@ -184,7 +184,7 @@ Partial Public Class WPS
             WPS_sid2.TextBox39z.Text = WPS_sid2.TextBox7Q.Text
             WPS_sid2.TextBox40z.Text = WPS_sid2.TextBox8Q.Text
             WPS_sid2.TextBox41z.Text = WPS_sid2.TextBox9Q.Text
-            WPS_sid2.TextBox41z.Text = WPS_sid2.TextBox10Q.Text
+            WPS_sid2.TextBox42z.Text = WPS_sid2.TextBox10Q.Text
             WPS_sid2.TextBox43z.Text = WPS_sid2.TextBox11Q.Text
             WPS_sid2.TextBox44z.Text = WPS_sid2.TextBox12Q.Text
             WPS_sid2.TextBox45z.Text = WPS_sid2.TextBox13Q.Text
