@@ -71,6 +71,15 @@ Partial Public Class Kostnadsberäkning
         Dim volmstse As Object = cmbDensity.Text
         Dim density As Double = 785
 
+        Select Case volmstse
+            Case "Låglegerat stål"
+                density = 785
+            Case "Rostfritt 316/316L"
+                density = 795
+            Case "Aluminium EN-AW 6060"
+                density = 270
+        End Select
+
         Try
             If RadioButton4.Checked = True Then
                 ' Example: TextBox22 = 5 gives TextBox29 = 2, TextBox18 = 7, TextBox16 = 49 and
@@ -109,8 +118,7 @@ Partial Public Class Kostnadsberäkning
                 TextBox16.Text = TextBox18.Text * TextBox18.Text
                 TextBox28.Text = TextBox18.Text * 1.41
 
-                ' 7.85 / 1000 is the same factor as 785 / 1000 * 0.01 in the branch above.
-                TextBox24.Text = TextBox16.Text * 7.85 / 1000
+                TextBox24.Text = TextBox16.Text * density / 1000 * 0.01
                 TextBox20.Text = TextBox24.Text / TextBox21.Text
                 TextBox26.Text = TextBox20.Text * TextBox25.Text
 
@@ -271,7 +279,7 @@ Partial Public Class Kostnadsberäkning
                 TextBox2.Text = CSng(elweldsec) / ComboBox1.Text
                 TextBox2.Text = FormatNumber(TextBox2.Text, 0)
             End If
-            If RadioButton4.Checked = True And ComboBox1.Text <= 5.5 And ComboBox1.Text >= 0.8 Then
+            If RadioButton6.Checked = True And ComboBox1.Text <= 5.5 And ComboBox1.Text >= 0.8 Then
 
                 areaWeldedPerCm = CSng(ComboBox2.Text * ComboBox2.Text)
                 elweldsec = areaWeldedPerCm * TextBox1.Text * 0.0608

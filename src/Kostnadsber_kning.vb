@@ -153,7 +153,7 @@ Partial Public Class Kostnadsberäkning
     Private Sub Radio_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged, _
                                                                                                   RadioButton2.CheckedChanged, _
                                                                                                   RadioButton3.CheckedChanged, _
-                                                                                                  RadioButton4.CheckedChanged
+                                                                                                  RadioButton6.CheckedChanged
         ComboBox1.Enabled = True
         ComboBox2.Enabled = True
         TextBox1.Enabled = True
@@ -216,7 +216,7 @@ Partial Public Class Kostnadsberäkning
         Label79.Hide()
     End Sub
 
-    Private Sub Kostnadsberäkning_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Kostnadsberäkning_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Label77.Hide()
         Label79.Hide()
         Label88.Hide()
@@ -407,9 +407,10 @@ Partial Public Class Kostnadsberäkning
                     dDensitetVikt = 0
             End Select
 
-            ' The reinforcement weight is height × half the joint width × π, rounded, then × 100 ×
-            ' 0,00000785. For example, 3,23 × 6,775 × π = 68,75, which gives 0,05.
-            Dim dRage = Math.Round(Math.Round(dDensitetVikt * (dAvstandIncPlattjocklek / 2) * Math.PI, 2, MidpointRounding.ToEven) * 100 * 0.00000785, 2, MidpointRounding.ToEven)
+            ' The reinforcement weight is height × half the joint width × π, rounded, then × 10000 ×
+            ' the density factor, as for the filler above. For example, 3,23 × 6,775 × π = 68,75,
+            ' which gives 0,54 for low-alloy steel.
+            Dim dRage = Math.Round(Math.Round(dDensitetVikt * (dAvstandIncPlattjocklek / 2) * Math.PI, 2, MidpointRounding.ToEven) * 10000 * dDensitetTal, 2, MidpointRounding.ToEven)
 
             ' The reinforcement fields show only for heights strictly between 0 and 7. An unknown
             ' class or a very wide Klass D joint hides them.
@@ -576,19 +577,19 @@ Partial Public Class Kostnadsberäkning
     End Sub
 
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
-        Dim nyWPS As New WPS
-        WPS.Show()
+        Dim nyASME As New ASME_Grundmaterial
+        ASME_Grundmaterial.Show()
         Me.Hide()
     End Sub
     Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
-        Dim nyWPS As New WPS
-        WPS.Show()
+        Dim nyEN As New EN_Grundmaterial
+        EN_Grundmaterial.Show()
         Me.Hide()
     End Sub
 
     Private Sub ToolStripButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton6.Click
-        Dim nyWPS As New WPS
-        WPS.Show()
+        Dim nyTS As New Tillsatsmaterial
+        Tillsatsmaterial.Show()
         Me.Hide()
     End Sub
 

@@ -337,7 +337,7 @@ Partial Public Class Lista1
             e.Graphics.DrawRectangle(myPen, 1075, 175, 20, 20)
             e.Graphics.DrawString(Me.TextBox18.Text, Me.TextBox18.Font, Brushes.Black, 1078, 177)
             e.Graphics.DrawRectangle(myPen, 1075, 195, 20, 20)
-            e.Graphics.DrawString(Me.TextBox18.Text, Me.TextBox18.Font, Brushes.Black, 1078, 197)
+            e.Graphics.DrawString(Me.TextBox19.Text, Me.TextBox19.Font, Brushes.Black, 1078, 197)
             e.Graphics.DrawRectangle(myPen, 1075, 215, 20, 20)
             e.Graphics.DrawString(Me.TextBox20.Text, Me.TextBox20.Font, Brushes.Black, 1078, 217)
 

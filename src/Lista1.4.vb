@@ -31,7 +31,7 @@ Partial Public Class Lista1
 
     End Sub
 
-    Private Sub Lista1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Lista1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Skriver in logotype
         Try
             ' A failure here or in closing Hjälp shows the same logo message.

@@ -738,8 +738,8 @@ Partial Public Class Lista1
     Private Sub TextBox21_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox21.DoubleClick
         TextBox21.Clear()
     End Sub
-    Private Sub TextBox22_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        TextBox23.Clear()
+    Private Sub TextBox22_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox22.DoubleClick
+        TextBox22.Clear()
     End Sub
 
 End Class

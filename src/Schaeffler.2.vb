@@ -433,7 +433,7 @@ Partial Public Class Schaeffler
             Label15.BackColor = Color.Red
             Label15.ForeColor = Color.White
             TextBox18D.Text = 0.6
-            TextBox19D.Text = 0.4
+            TextBox19D.Text = 0.2
 
             GroupBox1.Show()
             Button3.Show()
@@ -566,7 +566,7 @@ Partial Public Class Schaeffler
             Label15.BackColor = Color.Blue
             Label15.ForeColor = Color.White
             TextBox18D.Text = 0.5
-            TextBox19D.Text = 0.5
+            TextBox19D.Text = 0.25
 
             GroupBox1.Show()
             Button3.Show()

@@ -302,18 +302,14 @@ Partial Public Class Schaeffler
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Try
             ' Each D value is a weighted sum: TextBox18D weights column C and TextBox19D weights
-            ' column B. With 18D = 0,6, 19D = 0,4, 4C = 23,4 and 4B = 18,45, TextBox11D becomes
-            ' 0,6*23,4 + 0,4*18,45 = 14,04 + 7,38 = 21,42.
-            TextBox11D.Text = CStr(CDbl(TextBox18D.Text) * CDbl(TextBox4C.Text) + CDbl(TextBox19D.Text) * CDbl(TextBox4B.Text))
-            TextBox12D.Text = CStr(CDbl(TextBox18D.Text) * CDbl(TextBox7C.Text) + CDbl(TextBox19D.Text) * CDbl(TextBox7B.Text))
-            ' Rows 1, 2, 3 and 11 add a third term for column A, also weighted by TextBox19D, so
-            ' the A, B and C values of those rows all count.
+            ' columns B and A. With 18D = 0,6, 19D = 0,2, 4C = 23,4, 4B = 18,45 and 4A = 0,
+            ' TextBox11D becomes 0,6*23,4 + 0,2*18,45 + 0,2*0 = 14,04 + 3,69 = 17,73.
+            TextBox11D.Text = CStr(CDbl(TextBox18D.Text) * CDbl(TextBox4C.Text) + CDbl(TextBox19D.Text) * CDbl(TextBox4B.Text) + CDbl(TextBox19D.Text) * CDbl(TextBox4A.Text))
+            TextBox12D.Text = CStr(CDbl(TextBox18D.Text) * CDbl(TextBox7C.Text) + CDbl(TextBox19D.Text) * CDbl(TextBox7B.Text) + CDbl(TextBox19D.Text) * CDbl(TextBox7A.Text))
             TextBox13D.Text = CStr(CDbl(TextBox18D.Text) * CDbl(TextBox1C.Text) + CDbl(TextBox19D.Text) * CDbl(TextBox1B.Text) + CDbl(TextBox19D.Text) * CDbl(TextBox1A.Text))
-            TextBox14D.Text = CStr(CDbl(TextBox18D.Text) * CDbl(TextBox5C.Text) + CDbl(TextBox19D.Text) * CDbl(TextBox5B.Text))
+            TextBox14D.Text = CStr(CDbl(TextBox18D.Text) * CDbl(TextBox5C.Text) + CDbl(TextBox19D.Text) * CDbl(TextBox5B.Text) + CDbl(TextBox19D.Text) * CDbl(TextBox5A.Text))
             TextBox15D.Text = CStr(CDbl(TextBox18D.Text) * CDbl(TextBox2C.Text) + CDbl(TextBox19D.Text) * CDbl(TextBox2B.Text) + CDbl(TextBox19D.Text) * CDbl(TextBox2A.Text))
-            ' In this row TextBox18D weights column A and TextBox19D weights both B and C, the
-            ' reverse of the other three-term rows.
-            TextBox16D.Text = CStr(CDbl(TextBox18D.Text) * CDbl(TextBox3A.Text) + CDbl(TextBox19D.Text) * CDbl(TextBox3B.Text) + CDbl(TextBox19D.Text) * CDbl(TextBox3C.Text))
+            TextBox16D.Text = CStr(CDbl(TextBox18D.Text) * CDbl(TextBox3C.Text) + CDbl(TextBox19D.Text) * CDbl(TextBox3B.Text) + CDbl(TextBox19D.Text) * CDbl(TextBox3A.Text))
             TextBox17D.Text = CStr(CDbl(TextBox18D.Text) * CDbl(TextBox11C.Text) + CDbl(TextBox19D.Text) * CDbl(TextBox11B.Text) + CDbl(TextBox19D.Text) * CDbl(TextBox11A.Text))
             ' The total reads the D texts just written by CStr, which are still unrounded, so it
             ' can differ in the last digit from adding the two-decimal figures shown afterwards.

@@ -260,7 +260,7 @@ Partial Public Class Schaeffler
         e.Graphics.TranslateTransform(25, 550)
         e.Graphics.RotateTransform(-90)
 
-        e.Graphics.DrawString("Nickelekvivalent= %Ni+30 x %C + 0,5 x %Mo", fontInfo, New SolidBrush(Color.Black), 0, 0)
+        e.Graphics.DrawString("Nickelekvivalent= %Ni+30 x %C + 0,5 x %Mn", fontInfo, New SolidBrush(Color.Black), 0, 0)
 
 
         'ARBETAR MED PUNKTVÄRDENA FÖR GREEN DOT
@@ -459,7 +459,7 @@ Partial Public Class Schaeffler
             Label15.BackColor = Color.Red
             Label15.ForeColor = Color.White
             TextBox18D.Text = 0.88
-            TextBox19D.Text = 0.6
+            TextBox19D.Text = 0.06
             GroupBox1.Show()
             Button3.Show()
             ' Khaki marks the plot now on screen, and the other plot buttons go back to
