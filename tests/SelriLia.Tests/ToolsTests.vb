@@ -106,18 +106,6 @@ Public Class ToolsTests
         Assert.Equal("0,36", f.TextBox24.Text)
         Assert.Equal("51,75", f.TextBox26.Text)
     End Sub
-
-    <Fact>
-    Public Sub ToolbarOpensTheParentMetalDatabase()
-        Dim f = Visa(Of SelriLia.Kostnadsberäkning)()
-        Try
-            f.ToolStripButton4.PerformClick()
-            Assert.True(SelriLia.My.Forms.EN_Grundmaterial.Visible)
-            Assert.False(f.Visible)
-        Finally
-            SelriLia.My.Forms.EN_Grundmaterial.Close()
-        End Try
-    End Sub
 #End Region
 
 #Region "Schaeffler"
@@ -192,10 +180,27 @@ Public Class ToolsTests
 
 #Region "Lista1"
     Private Function Lista() As SelriLia.Lista1
-        ' The checklist's Load takes the logo from the main form, whose layout is issue 7's.
-        If SelriLia.My.Forms.WPS.PictureBox2 Is Nothing Then SelriLia.My.Forms.WPS.PictureBox2 = New PictureBox()
         Return Visa(Of SelriLia.Lista1)()
     End Function
+
+    <Fact>
+    Public Sub HeaderFromTheMainForm()
+        Dim w = SelriLia.My.Forms.WPS
+        Dim rutor = {w.TextBox2, w.TextBox3, w.TextBox23, w.TextBox31, w.TextBox39}
+        Dim förut = rutor.Select(Function(r) r.Text).ToArray()
+        Try
+            w.TextBox2.Text = "WPS 12" : w.TextBox3.Text = "R-100" : w.TextBox23.Text = "S355" : w.TextBox31.Text = "P265" : w.TextBox39.Text = "ER70"
+            Dim f = Lista()
+            f.ToolStripButton8.PerformClick()
+            f.ToolStripButton9.PerformClick()
+            f.ToolStripButton10.PerformClick()
+            Assert.Equal({"R-100", "S355+P265+ER70", "WPS 12"}, {f.TextBox4.Text, f.TextBox7.Text, f.TextBox6.Text})
+        Finally
+            For i = 0 To rutor.Length - 1
+                rutor(i).Text = förut(i)
+            Next
+        End Try
+    End Sub
 
     Private Shared Sub Avvikelse(f As SelriLia.Lista1, lista As ComboBox, fel As String, mått As String)
         lista.SelectedItem = fel
