@@ -375,6 +375,7 @@ Partial Public Class Värmebehandling
             End If
             If ComboBox3.Text = 115 Then
                 gfx.DrawLine(Pens.White, 5, 145, 605, 145)
+                PictureBox1.Image = bmp
             End If
             If ComboBox3.Text = 120 Then
                 gfx.DrawLine(Pens.White, 5, 136, 605, 136)

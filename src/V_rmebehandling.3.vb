@@ -5,8 +5,10 @@ Partial Public Class Värmebehandling
     Inherits System.Windows.Forms.Form
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        ' This clears the diagram, so a later save reports that the diagram is missing.
+        ' This clears the diagram, so a later save reports that the diagram is missing. The lines
+        ' drawn into bmp are wiped too, so they do not come back with the next mark.
         PictureBox1.Image = Nothing
+        gfx.Clear(Color.Transparent)
         ComboBox1.Text = "0"
         ComboBox2.Text = "0"
         ComboBox3.Text = "0"
@@ -75,6 +77,28 @@ Partial Public Class Värmebehandling
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Takes the carbon equivalent that Button4 worked out to the CE list of the chosen hydrogen
+    ''' scale: the first value in the list that is not below it, since the lists run upward.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Try
+            Dim ce As Double = CDbl(TextBox13.Text)
+            For Each värde As String In ComboBox1.Items
+                If CDbl(värde) >= ce Then
+                    ComboBox1.Text = värde
+                    Exit Sub
+                End If
+            Next
+            If ComboBox1.Items.Count = 0 Then
+                MsgBox("Välj väteskala först")
+            Else
+                MsgBox("Beräknat CE är högre än listans värden")
+            End If
+        Catch ex As Exception
+            MsgBox("Beräkna CE först")
+        End Try
+    End Sub
 
     Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
         ' CheckedChanged also fires on the radio button being unchecked. This guard stops that
@@ -335,13 +359,25 @@ Partial Public Class Värmebehandling
             SaveFileDialog1.Title = "Save an Image"
 
             If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
-                ' If no diagram image is loaded, Image is Nothing and this throws, which the catch
-                ' reports as a missing diagram.
-                PictureBox1.Image.Save(SaveFileDialog1.FileName)
+                ' If no diagram image is loaded there is nothing to save, which the catch reports
+                ' as a missing diagram.
+                If PictureBox1.Image Is Nothing Then Throw New InvalidOperationException("Diagram saknas")
                 Dim filename As String = SaveFileDialog1.FileName
-                ' This second save writes to the same file name, so the file finally holds
-                ' BMP-encoded data whatever filter was chosen.
-                bm.Save(filename, Imaging.ImageFormat.Bmp)
+                ' The snapshot is saved once, in the format the file name's extension asks for, or
+                ' else the one of the chosen filter.
+                Dim formats() As Imaging.ImageFormat = {Imaging.ImageFormat.Jpeg, Imaging.ImageFormat.Bmp, Imaging.ImageFormat.Gif, Imaging.ImageFormat.Png}
+                Dim format As Imaging.ImageFormat = formats(SaveFileDialog1.FilterIndex - 1)
+                Select Case IO.Path.GetExtension(filename).ToLower()
+                    Case ".jpg", ".jpeg"
+                        format = Imaging.ImageFormat.Jpeg
+                    Case ".bmp"
+                        format = Imaging.ImageFormat.Bmp
+                    Case ".gif"
+                        format = Imaging.ImageFormat.Gif
+                    Case ".png"
+                        format = Imaging.ImageFormat.Png
+                End Select
+                bm.Save(filename, format)
             End If
 
         Catch ex As Exception
