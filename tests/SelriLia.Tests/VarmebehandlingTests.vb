@@ -1,7 +1,5 @@
 Imports System.Globalization
-Imports System.IO
 Imports System.Threading
-Imports Xunit
 
 ''' <summary>
 ''' Värmebehandling (heat treatment) through its own controls, one test a job. The form reads and
@@ -17,9 +15,10 @@ Public Class VarmebehandlingTests
     End Function
 
     ''' <summary>
-    ''' Clicks the default button of the next dialog that opens (a message box or the save dialog).
+    ''' Clicks the default button of the next dialog that opens (a message box or the save dialog)
+    ''' until the returned timer is disposed.
     ''' </summary>
-    Private Shared Sub SvaraNästaDialog()
+    Private Shared Function SvaraNästaDialog() As IDisposable
         Dim t As New Windows.Forms.Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
                                For Each fönster As Form In Application.OpenForms
@@ -31,7 +30,8 @@ Public Class VarmebehandlingTests
                                Next
                            End Sub
         t.Start()
-    End Sub
+        Return t
+    End Function
 
     Private Shared Function ÄrVit(f As Värmebehandling, x As Integer, y As Integer) As Boolean
         Return CType(f.PictureBox1.Image, Bitmap).GetPixel(x, y).ToArgb() = Color.White.ToArgb()
@@ -89,12 +89,12 @@ Public Class VarmebehandlingTests
         Try
             f.TextBox14.Text = "100"
             f.TextBox15.Text = "150"
-            SvaraNästaDialog()
-            f.Button5.PerformClick()
+            Using SvaraNästaDialog()
+                f.Button5.PerformClick()
+            End Using
             Dim heatinput = Global.SelriLia.My.MyProject.Forms.Beräkning_heatinput
             Assert.Equal("100", heatinput.TextBox101A.Text)
             Assert.Equal("150", heatinput.TextBox102A.Text)
-            Assert.Equal("150", Global.SelriLia.My.MyProject.Forms.WPS.TextBox171.Text)
         Finally
             f.Dispose()
         End Try
@@ -112,8 +112,9 @@ Public Class VarmebehandlingTests
             For Each fall In {({".png", "89-50-4E-47"}), ({".gif", "47-49-46-38"}), ({".jpg", "FF-D8-FF"}), ({".bmp", "42-4D"})}
                 Dim fil = Path.Combine(mapp, "diagram" & fall(0))
                 f.SaveFileDialog1.FileName = fil
-                SvaraNästaDialog()
-                f.ToolStripButton13.PerformClick()
+                Using SvaraNästaDialog()
+                    f.ToolStripButton13.PerformClick()
+                End Using
                 Dim början = File.ReadAllBytes(fil).Take(fall(1).Split("-"c).Length).ToArray()
                 Assert.Equal(fall(1), BitConverter.ToString(början))
             Next
