@@ -6,9 +6,19 @@ Imports System.Threading
 ''' writes numbers with the Swedish decimal comma, so each test runs in sv-SE.
 ''' </summary>
 Public Class VarmebehandlingTests
+    Implements IDisposable
+
+    Private ReadOnly kultur As CultureInfo = Thread.CurrentThread.CurrentCulture
+
+    Public Sub New()
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("sv-SE")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Thread.CurrentThread.CurrentCulture = kultur
+    End Sub
 
     Private Shared Function NyttFönster() As Värmebehandling
-        Thread.CurrentThread.CurrentCulture = New CultureInfo("sv-SE")
         Dim f As New Värmebehandling()
         f.Show()
         Return f
