@@ -94,7 +94,7 @@ Public Class VarmebehandlingTests
     End Sub
 
     <Fact>
-    Public Sub SkickaFyllerHeatInputsFörvärmning()
+    Public Sub SkickaFyllerFörvärmningIHeatInputOchWps()
         Dim f = NyttFönster()
         Try
             f.TextBox14.Text = "100"
@@ -105,6 +105,9 @@ Public Class VarmebehandlingTests
             Dim heatinput = Global.SelriLia.My.MyProject.Forms.Beräkning_heatinput
             Assert.Equal("100", heatinput.TextBox101A.Text)
             Assert.Equal("150", heatinput.TextBox102A.Text)
+            Dim wps = Global.SelriLia.My.MyProject.Forms.WPS
+            Assert.Equal("100", wps.TextBox170.Text)
+            Assert.Equal("150", wps.TextBox171.Text)
         Finally
             f.Dispose()
         End Try
