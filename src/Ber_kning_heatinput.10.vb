@@ -323,8 +323,6 @@ Partial Public Class Beräkning_heatinput
             WPS_sid2.TextBox197z.Text = Svetsdata286
             WPS_sid2.TextBox198z.Text = Svetsdata287
 
-            'Rad 19 data Bestämmer om bottenlagsläget är kallt 0-2 eller varmt 3-12. Är data i denna rad 0 är det inte fyllt i redan
-            WPS_sid2.TextBox100z.Text = Svetsdata290
             ' MsgBox is modal, so WPS_sid2 is shown and this form hidden only after the message is
             ' dismissed.
             MsgBox("Skickat till WPS sid 2 rad 13-18")
@@ -345,6 +343,20 @@ Partial Public Class Beräkning_heatinput
         ' Hidden rather than closed, so the entered values are still here when this form is shown
         ' again.
         Me.Hide()
+    End Sub
+
+    Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
+        'öppnar Schaeffler diagrammet
+        Schaeffler.Show()
+        Me.Hide()
+    End Sub
+
+    Private Sub ÖppnaTwinArc1ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÖppnaTwinArc1ToolStripMenuItem.Click
+        RadioButton14.Checked = True
+    End Sub
+
+    Private Sub ÖppnaTandemArcToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÖppnaTandemArcToolStripMenuItem.Click
+        RadioButton12.Checked = True
     End Sub
 
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click

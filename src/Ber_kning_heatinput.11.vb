@@ -386,8 +386,6 @@ Partial Class Beräkning_heatinput
                 End If
                 'Över 30 mm
                 If CType(TextBox2.Text, Double) >= 30 Then
-                    Label1.ResetText()
-                    Label2.ResetText()
                     Label19.Text = "Alla a-mått"
                     Label17.Text = 5
                     Label18.Text = "Och uppåt"

@@ -128,9 +128,6 @@ Partial Public Class Beräkning_heatinput
                 End If
 
                 If TextBox4.Text >= 30 Then
-                    Label1.ResetText()
-                    Label2.ResetText()
-
                     Label25.Text = "Alla a-mått"
                     Label21.Text = 5
                     Label22.Text = "Och uppåt"
@@ -191,6 +188,46 @@ Partial Public Class Beräkning_heatinput
 
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' The clear button of the butt-weld panel: empties its thicknesses and the ranges worked out
+    ''' from them, and leaves the chosen weld type as it is.
+    ''' </summary>
+    Private Sub Button36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button36.Click
+        TextBox1.Clear()
+        TextBox3.Clear()
+
+        Label1.ResetText()
+        Label2.ResetText()
+        Label3.ResetText()
+        Label4.ResetText()
+        Label5.ResetText()
+        Label6.ResetText()
+        Label7.ResetText()
+        Label8.ResetText()
+    End Sub
+
+    ''' <summary>
+    ''' The same for the fillet-weld panel.
+    ''' </summary>
+    Private Sub Button35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button35.Click
+        TextBox2.Clear()
+        TextBox4.Clear()
+        TextBox5.Clear()
+        TextBox6.Clear()
+        TextBox7.Clear()
+
+        Label17.ResetText()
+        Label18.ResetText()
+        Label19.ResetText()
+        Label20.ResetText()
+        Label21.ResetText()
+        Label22.ResetText()
+        Label23.ResetText()
+        Label24.ResetText()
+        Label25.ResetText()
+        Label26.ResetText()
     End Sub
 
     ''' <summary>
@@ -417,6 +454,17 @@ Partial Public Class Beräkning_heatinput
         Label43.Hide()
 
 
+    End Sub
+
+    ''' <summary>
+    ''' The code moves between modes and between the two arcs of a row with RadioButtonN.Select(),
+    ''' which on .NET also checks the button it focuses. Mono's RadioButton only takes the focus
+    ''' then, so the check is made here when the focus comes from code rather than from a click.
+    ''' </summary>
+    Private Sub RadioButton_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.Enter, RadioButton5.Enter, RadioButton10.Enter, RadioButton11.Enter, RadioButton12.Enter, RadioButton13.Enter, RadioButton14.Enter, RadioButton15.Enter
+        If Control.MouseButtons = MouseButtons.None Then
+            CType(sender, RadioButton).Checked = True
+        End If
     End Sub
 
     Private Sub RadioButton12_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton12.CheckedChanged

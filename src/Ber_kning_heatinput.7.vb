@@ -372,6 +372,107 @@ Partial Public Class Beräkning_heatinput
 
     End Sub
 
+    Private Sub TextBox1B_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1B.Click
+        If TextBox1B.CanSelect Then
+            TextBox1B.Clear()
+        End If
+    End Sub
+
+    Private Sub TextBox2B_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox2B.Click
+        If TextBox2B.CanSelect Then
+            TextBox2B.Clear()
+        End If
+    End Sub
+
+    Private Sub TextBox3B_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox3B.Click
+        If TextBox3B.CanSelect Then
+            TextBox3B.Clear()
+        End If
+    End Sub
+
+    Private Sub TextBox4B_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox4B.Click
+        If TextBox4B.CanSelect Then
+            TextBox4B.Clear()
+        End If
+    End Sub
+
+    Private Sub TextBox11B_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox11B.Click
+        If TextBox11B.CanSelect Then
+            TextBox11B.Clear()
+        End If
+    End Sub
+
+    Private Sub TextBox12B_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox12B.Click
+        If TextBox12B.CanSelect Then
+            TextBox12B.Clear()
+        End If
+    End Sub
+
+
+#End Region
+
+#Region "Svetsmetod"
+
+    ''' <summary>
+    ''' The thermal efficiency n of a process, as the main form gives it (WPS.6.vb): 1 for submerged
+    ''' arc (12, 121), 0.6 for TIG and plasma (14x, 15) and 0.8 for the others (111, 114, 13x).
+    ''' </summary>
+    Private Function Verkningsgrad(ByVal metod As String) As Double
+        Select Case metod
+            Case "12", "121"
+                Return 1
+            Case "15", "141", "142", "143", "145", "146", "147"
+                Return 0.6
+            Case Else
+                Return 0.8
+        End Select
+    End Function
+
+    ''' <summary>
+    ''' A chosen process fills the row's n and shows the row's calculate button again, so the
+    ''' second arc of a twin or tandem row can be worked out.
+    ''' </summary>
+    Private Sub ComboBox1A_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1A.SelectedIndexChanged
+        If ComboBox1A.Text <> "" Then
+            TextBox5A.Text = Verkningsgrad(ComboBox1A.Text)
+            Button1.Show()
+        End If
+    End Sub
+
+    Private Sub ComboBox2A_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox2A.SelectedIndexChanged
+        If ComboBox2A.Text <> "" Then
+            TextBox20A.Text = Verkningsgrad(ComboBox2A.Text)
+            Button2.Show()
+        End If
+    End Sub
+
+    Private Sub ComboBox3A_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox3A.SelectedIndexChanged
+        If ComboBox3A.Text <> "" Then
+            TextBox35A.Text = Verkningsgrad(ComboBox3A.Text)
+            Button3.Show()
+        End If
+    End Sub
+
+    Private Sub ComboBox4A_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4A.SelectedIndexChanged
+        If ComboBox4A.Text <> "" Then
+            TextBox50A.Text = Verkningsgrad(ComboBox4A.Text)
+            Button4.Show()
+        End If
+    End Sub
+
+    Private Sub ComboBox5A_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox5A.SelectedIndexChanged
+        If ComboBox5A.Text <> "" Then
+            TextBox65A.Text = Verkningsgrad(ComboBox5A.Text)
+            Button5.Show()
+        End If
+    End Sub
+
+    Private Sub ComboBox6A_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox6A.SelectedIndexChanged
+        If ComboBox6A.Text <> "" Then
+            TextBox80A.Text = Verkningsgrad(ComboBox6A.Text)
+            Button6.Show()
+        End If
+    End Sub
 
 #End Region
 
