@@ -5,23 +5,23 @@ Public Class Sid2Tests
 
     ' Runs a job that opens modal dialogs and answers them as a user would: a file dialog gets the
     ' path typed in and is accepted, any other dialog (a message) is closed. Returns the captions
-    ' and texts of the messages it closed.
+    ' and texts of the program's messages it closed (not those a file dialog shows itself).
     Private Shared Function Svara(fil As String, jobb As Action) As List(Of String)
         Dim meddelanden As New List(Of String)
         Dim t As New Timer With {.Interval = 200}
         AddHandler t.Tick,
             Sub()
-                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                    If Not f.Modal Then Continue For
-                    Dim namn = f.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
-                    If namn IsNot Nothing AndAlso f.AcceptButton IsNot Nothing Then
-                        namn.Text = fil
-                        f.AcceptButton.PerformClick()
-                    Else
-                        meddelanden.Add(f.Text & ": " & String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
-                        f.Close()
-                    End If
-                Next
+                Dim modala = Application.OpenForms.Cast(Of Form)().Where(Function(m) m.Modal).ToList()
+                If modala.Count = 0 Then Return
+                Dim f = modala.Last()
+                Dim namn = f.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                If namn IsNot Nothing AndAlso f.AcceptButton IsNot Nothing Then
+                    namn.Text = fil
+                    f.BeginInvoke(New Action(AddressOf f.AcceptButton.PerformClick))
+                Else
+                    If modala.Count = 1 Then meddelanden.Add(f.Text & ": " & String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
+                    f.Close()
+                End If
             End Sub
         t.Start()
         Try
@@ -78,6 +78,8 @@ Public Class Sid2Tests
         Dim wps = HuvudForm()
         Dim sid2 = SelriLia.My.Forms.WPS_sid2
         Dim fil = Path.Combine(Path.GetTempPath(), "sid2-" & Guid.NewGuid().ToString("N") & ".xml")
+        wps.ToolStripButton12.PerformClick()
+        Assert.True(sid2.Visible)
         Ruta(1).Text = "rad 7"
         Ruta(198).Text = "rad 18" & vbCrLf & "\slut"
         sid2.TextBox102z.Text = "sidfot"
