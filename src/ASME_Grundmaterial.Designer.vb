@@ -508,7 +508,7 @@ Partial Class ASME_Grundmaterial
         '
         'Uns_numberTextBox
         '
-        Me.Uns_numberTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ASME_grundmaterialBindingSource, "Uns_number", True))
+        Me.Uns_numberTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ASME_grundmaterialBindingSource, "Uns_number", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Uns_numberTextBox.Location = New System.Drawing.Point(359, 457)
         Me.Uns_numberTextBox.Name = "Uns_numberTextBox"
         Me.Uns_numberTextBox.Size = New System.Drawing.Size(100, 20)
@@ -516,7 +516,7 @@ Partial Class ASME_Grundmaterial
         '
         'Typ_or_gradeTextBox
         '
-        Me.Typ_or_gradeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ASME_grundmaterialBindingSource, "Typ_or_grade", True))
+        Me.Typ_or_gradeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ASME_grundmaterialBindingSource, "Typ_or_grade", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Typ_or_gradeTextBox.Location = New System.Drawing.Point(465, 457)
         Me.Typ_or_gradeTextBox.Name = "Typ_or_gradeTextBox"
         Me.Typ_or_gradeTextBox.Size = New System.Drawing.Size(96, 20)
@@ -524,7 +524,7 @@ Partial Class ASME_Grundmaterial
         '
         'Nominal_compositionTextBox
         '
-        Me.Nominal_compositionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ASME_grundmaterialBindingSource, "Nominal_composition", True))
+        Me.Nominal_compositionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ASME_grundmaterialBindingSource, "Nominal_composition", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Nominal_compositionTextBox.Location = New System.Drawing.Point(567, 457)
         Me.Nominal_compositionTextBox.Name = "Nominal_compositionTextBox"
         Me.Nominal_compositionTextBox.Size = New System.Drawing.Size(173, 20)
@@ -532,7 +532,7 @@ Partial Class ASME_Grundmaterial
         '
         'Grupp_ENTextBox
         '
-        Me.Grupp_ENTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ASME_grundmaterialBindingSource, "Grupp_EN", True))
+        Me.Grupp_ENTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ASME_grundmaterialBindingSource, "Grupp_EN", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Grupp_ENTextBox.Location = New System.Drawing.Point(746, 457)
         Me.Grupp_ENTextBox.Name = "Grupp_ENTextBox"
         Me.Grupp_ENTextBox.Size = New System.Drawing.Size(47, 20)
@@ -540,7 +540,7 @@ Partial Class ASME_Grundmaterial
         '
         'LeveranstillståndTextBox
         '
-        Me.LeveranstillståndTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ASME_grundmaterialBindingSource, "Leveranstillstånd", True))
+        Me.LeveranstillståndTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ASME_grundmaterialBindingSource, "Leveranstillstånd", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.LeveranstillståndTextBox.Location = New System.Drawing.Point(799, 457)
         Me.LeveranstillståndTextBox.Name = "LeveranstillståndTextBox"
         Me.LeveranstillståndTextBox.Size = New System.Drawing.Size(111, 20)

@@ -87,7 +87,6 @@ Public Class ASME_Grundmaterial
             ASTgrund1 = TextBox5C.Text
             TextBox5C.Text = ASTgrund1
             Visible = True
-            EN_Grundmaterial.TextBox5B.Text = ASTgrund1
             ASTgrund1 = TextBox5C.Text
             ASTgrund2 = TextBox6C.Text
             ASTgrund3 = TextBox7C.Text

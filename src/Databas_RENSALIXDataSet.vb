@@ -5,7 +5,7 @@ Imports Mono.Data.Sqlite
 ''' Every column but the auto-numbered ID is text, since the forms filter them with LIKE.
 ''' </summary>
 Partial Public Class _Databas_RENSALIXDataSet
-    Inherits DataSet
+    Inherits BindbarDataSet
 
     Public ReadOnly Property ASME_grundmaterial As DataTable
     Public ReadOnly Property _EN_grundmaterial As DataTable
@@ -71,6 +71,136 @@ Partial Public Class _Databas_RENSALIXDataSet
         Next
         Return t
     End Function
+End Class
+
+''' <summary>
+''' Base of the typed DataSets. The forms bind to a table through the DataSet (DataSource = the
+''' DataSet, DataMember = the table's name), and each such binding gets its own TabellVy of the table.
+''' </summary>
+Public MustInherit Class BindbarDataSet
+    Inherits DataSet
+    Implements System.ComponentModel.IListSource
+
+    Private ReadOnly Property ContainsListCollection As Boolean Implements System.ComponentModel.IListSource.ContainsListCollection
+        Get
+            Return True
+        End Get
+    End Property
+
+    Private Function GetList() As IList Implements System.ComponentModel.IListSource.GetList
+        Return New Tabeller(Me)
+    End Function
+
+    ''' <summary>The DataSet as a list of one item whose properties are its tables.</summary>
+    Private Class Tabeller
+        Inherits List(Of Object)
+        Implements System.ComponentModel.ITypedList
+
+        Private ReadOnly ds As DataSet
+
+        Public Sub New(ByVal ds As DataSet)
+            Me.ds = ds
+            Add(Me)
+        End Sub
+
+        Public Function GetItemProperties(ByVal listAccessors() As System.ComponentModel.PropertyDescriptor) As System.ComponentModel.PropertyDescriptorCollection Implements System.ComponentModel.ITypedList.GetItemProperties
+            If listAccessors IsNot Nothing AndAlso listAccessors.Length > 0 Then
+                Return CType(listAccessors(0).GetValue(Me), System.ComponentModel.ITypedList).GetItemProperties(Nothing)
+            End If
+            Return New System.ComponentModel.PropertyDescriptorCollection((From t As DataTable In ds.Tables Select CType(New TabellEgenskap(t), System.ComponentModel.PropertyDescriptor)).ToArray())
+        End Function
+
+        Public Function GetListName(ByVal listAccessors() As System.ComponentModel.PropertyDescriptor) As String Implements System.ComponentModel.ITypedList.GetListName
+            Return ""
+        End Function
+    End Class
+
+    ''' <summary>A table as a property of the DataSet: its value is a new view of the table.</summary>
+    Private Class TabellEgenskap
+        Inherits System.ComponentModel.PropertyDescriptor
+
+        Private ReadOnly tabell As DataTable
+
+        Public Sub New(ByVal tabell As DataTable)
+            MyBase.New(tabell.TableName, Nothing)
+            Me.tabell = tabell
+        End Sub
+
+        Public Overrides ReadOnly Property ComponentType As Type = GetType(Tabeller)
+        Public Overrides ReadOnly Property IsReadOnly As Boolean = True
+        Public Overrides ReadOnly Property PropertyType As Type = GetType(System.ComponentModel.IBindingList)
+
+        Public Overrides Function GetValue(ByVal component As Object) As Object
+            Return New TabellVy(tabell)
+        End Function
+
+        Public Overrides Function CanResetValue(ByVal component As Object) As Boolean
+            Return False
+        End Function
+
+        Public Overrides Sub ResetValue(ByVal component As Object)
+        End Sub
+
+        Public Overrides Sub SetValue(ByVal component As Object, ByVal value As Object)
+        End Sub
+
+        Public Overrides Function ShouldSerializeValue(ByVal component As Object) As Boolean
+            Return False
+        End Function
+    End Class
+
+    ''' <summary>
+    ''' A view of a table for a form's binding. Mono's CurrencyManager moves to a list's new position
+    ''' before its DataGridView has the new rows, and keeps a position past the end when the list gets
+    ''' shorter: when an empty list gets rows (a Fill, a search after one that found nothing, the first
+    ''' row added) the grid takes its new-row line for row 0, opens a blank new row and shows none of
+    ''' the rows, and after a search that finds fewer rows the grid and the bound boxes stay on the old
+    ''' rows; a deleted last row leaves the position one past the end; and the grid shows a new row
+    ''' twice once it is saved, as the view tells it was added when it is begun and again when it is
+    ''' ended. So this view says, before a reset, that its rows are gone when it becomes empty (the
+    ''' position becomes -1) and that its rows moved when it gets rows after being empty (the grid
+    ''' reloads them before the position becomes 0); a new filter passes through no rows; the last row
+    ''' deleted is told as the row before it (the grid's rows only count the list's); and a new row
+    ''' that is ended is told as changed.
+    ''' </summary>
+    Private Class TabellVy
+        Inherits DataView
+
+        Private antal As Integer
+
+        Public Sub New(ByVal tabell As DataTable)
+            MyBase.New(tabell)
+            antal = Count
+        End Sub
+
+        Public Overrides Property RowFilter As String
+            Get
+                Return MyBase.RowFilter
+            End Get
+            Set(ByVal value As String)
+                If value <> MyBase.RowFilter Then
+                    MyBase.RowFilter = "false"
+                    MyBase.RowFilter = value
+                End If
+            End Set
+        End Property
+
+        Protected Overrides Sub OnListChanged(ByVal e As System.ComponentModel.ListChangedEventArgs)
+            Dim typ As System.ComponentModel.ListChangedType = e.ListChangedType
+            If typ = System.ComponentModel.ListChangedType.Reset AndAlso Count = 0 AndAlso antal > 0 Then
+                MyBase.OnListChanged(New System.ComponentModel.ListChangedEventArgs(System.ComponentModel.ListChangedType.ItemDeleted, 0))
+            ElseIf (typ = System.ComponentModel.ListChangedType.Reset OrElse typ = System.ComponentModel.ListChangedType.ItemAdded) AndAlso Count > 0 AndAlso antal = 0 Then
+                MyBase.OnListChanged(New System.ComponentModel.ListChangedEventArgs(System.ComponentModel.ListChangedType.ItemMoved, 0, 0))
+                e = New System.ComponentModel.ListChangedEventArgs(System.ComponentModel.ListChangedType.Reset, -1)
+            ElseIf typ = System.ComponentModel.ListChangedType.ItemAdded AndAlso Count = antal Then
+                e = New System.ComponentModel.ListChangedEventArgs(System.ComponentModel.ListChangedType.ItemChanged, e.NewIndex)
+            ElseIf typ = System.ComponentModel.ListChangedType.ItemDeleted AndAlso Count > 0 AndAlso e.NewIndex >= Count Then
+                e = New System.ComponentModel.ListChangedEventArgs(typ, Count - 1)
+            End If
+            antal = Count
+            MyBase.OnListChanged(e)
+        End Sub
+    End Class
 End Class
 
 ''' <summary>

@@ -2,7 +2,7 @@
 ''' The typed DataSet of Databas-WPS, the register of WPS documents, with its one table Kund.
 ''' </summary>
 Partial Public Class Databas_WPSDataSet
-    Inherits DataSet
+    Inherits BindbarDataSet
 
     Public ReadOnly Property Kund As DataTable
 

@@ -793,7 +793,7 @@ Partial Class EN_Grundmaterial
         '
         'Material_NrTextBox
         '
-        Me.Material_NrTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EN_grundmaterialBindingSource, "Material_Nr", True))
+        Me.Material_NrTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EN_grundmaterialBindingSource, "Material_Nr", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Material_NrTextBox.Location = New System.Drawing.Point(337, 430)
         Me.Material_NrTextBox.Name = "Material_NrTextBox"
         Me.Material_NrTextBox.Size = New System.Drawing.Size(100, 20)
@@ -801,7 +801,7 @@ Partial Class EN_Grundmaterial
         '
         'StandardTextBox
         '
-        Me.StandardTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EN_grundmaterialBindingSource, "Standard", True))
+        Me.StandardTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EN_grundmaterialBindingSource, "Standard", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.StandardTextBox.Location = New System.Drawing.Point(443, 430)
         Me.StandardTextBox.Name = "StandardTextBox"
         Me.StandardTextBox.Size = New System.Drawing.Size(96, 20)
@@ -809,7 +809,7 @@ Partial Class EN_Grundmaterial
         '
         'BeteckningTextBox
         '
-        Me.BeteckningTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EN_grundmaterialBindingSource, "Beteckning", True))
+        Me.BeteckningTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EN_grundmaterialBindingSource, "Beteckning", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.BeteckningTextBox.Location = New System.Drawing.Point(545, 430)
         Me.BeteckningTextBox.Name = "BeteckningTextBox"
         Me.BeteckningTextBox.Size = New System.Drawing.Size(173, 20)
@@ -817,7 +817,7 @@ Partial Class EN_Grundmaterial
         '
         'GruppTextBox
         '
-        Me.GruppTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EN_grundmaterialBindingSource, "Grupp", True))
+        Me.GruppTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EN_grundmaterialBindingSource, "Grupp", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.GruppTextBox.Location = New System.Drawing.Point(724, 430)
         Me.GruppTextBox.Name = "GruppTextBox"
         Me.GruppTextBox.Size = New System.Drawing.Size(47, 20)
@@ -825,7 +825,7 @@ Partial Class EN_Grundmaterial
         '
         'LeveranstillståndTextBox
         '
-        Me.LeveranstillståndTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EN_grundmaterialBindingSource, "Leveranstillstånd", True))
+        Me.LeveranstillståndTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EN_grundmaterialBindingSource, "Leveranstillstånd", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.LeveranstillståndTextBox.Location = New System.Drawing.Point(777, 430)
         Me.LeveranstillståndTextBox.Name = "LeveranstillståndTextBox"
         Me.LeveranstillståndTextBox.Size = New System.Drawing.Size(111, 20)

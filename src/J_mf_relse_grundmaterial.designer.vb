@@ -456,7 +456,7 @@ Partial Class Jämförelse_grundmaterial
         '
         Me.UNSTextBox.BackColor = System.Drawing.Color.Silver
         Me.UNSTextBox.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.UNSTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.JämförelseBindingSource, "UNS", True))
+        Me.UNSTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.JämförelseBindingSource, "UNS", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.UNSTextBox.ForeColor = System.Drawing.Color.Silver
         Me.UNSTextBox.Location = New System.Drawing.Point(197, 242)
         Me.UNSTextBox.Name = "UNSTextBox"
@@ -467,7 +467,7 @@ Partial Class Jämförelse_grundmaterial
         '
         Me.ALSITextBox.BackColor = System.Drawing.Color.Silver
         Me.ALSITextBox.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.ALSITextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.JämförelseBindingSource, "ALSI", True))
+        Me.ALSITextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.JämförelseBindingSource, "ALSI", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ALSITextBox.ForeColor = System.Drawing.Color.Silver
         Me.ALSITextBox.Location = New System.Drawing.Point(197, 268)
         Me.ALSITextBox.Name = "ALSITextBox"
@@ -476,7 +476,7 @@ Partial Class Jämförelse_grundmaterial
         '
         'ENTextBox
         '
-        Me.ENTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.JämförelseBindingSource, "EN", True))
+        Me.ENTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.JämförelseBindingSource, "EN", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ENTextBox.Location = New System.Drawing.Point(630, 476)
         Me.ENTextBox.Name = "ENTextBox"
         Me.ENTextBox.Size = New System.Drawing.Size(121, 20)
@@ -486,7 +486,7 @@ Partial Class Jämförelse_grundmaterial
         '
         Me.Grupp_ENTextBox.BackColor = System.Drawing.Color.Silver
         Me.Grupp_ENTextBox.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.Grupp_ENTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.JämförelseBindingSource, "Grupp_EN", True))
+        Me.Grupp_ENTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.JämförelseBindingSource, "Grupp_EN", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Grupp_ENTextBox.ForeColor = System.Drawing.Color.Silver
         Me.Grupp_ENTextBox.Location = New System.Drawing.Point(197, 320)
         Me.Grupp_ENTextBox.Name = "Grupp_ENTextBox"

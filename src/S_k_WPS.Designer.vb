@@ -274,7 +274,7 @@ Partial Class Sök_WPS
         '
         'TextBox2
         '
-        Me.TextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundBindingSource, "Företag", True))
+        Me.TextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundBindingSource, "Företag", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox2.Location = New System.Drawing.Point(115, 131)
         Me.TextBox2.Name = "TextBox2"
         Me.TextBox2.Size = New System.Drawing.Size(180, 20)
@@ -291,7 +291,7 @@ Partial Class Sök_WPS
         '
         'TextBox3
         '
-        Me.TextBox3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundBindingSource, "pWPS", True))
+        Me.TextBox3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundBindingSource, "pWPS", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox3.Location = New System.Drawing.Point(115, 157)
         Me.TextBox3.Name = "TextBox3"
         Me.TextBox3.Size = New System.Drawing.Size(135, 20)
@@ -308,7 +308,7 @@ Partial Class Sök_WPS
         '
         'TextBox4
         '
-        Me.TextBox4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundBindingSource, "WPS", True))
+        Me.TextBox4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundBindingSource, "WPS", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox4.Location = New System.Drawing.Point(115, 183)
         Me.TextBox4.Name = "TextBox4"
         Me.TextBox4.Size = New System.Drawing.Size(135, 20)
@@ -325,7 +325,7 @@ Partial Class Sök_WPS
         '
         'TextBox5
         '
-        Me.TextBox5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundBindingSource, "WPQR1", True))
+        Me.TextBox5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundBindingSource, "WPQR1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox5.Location = New System.Drawing.Point(115, 209)
         Me.TextBox5.Name = "TextBox5"
         Me.TextBox5.Size = New System.Drawing.Size(135, 20)
@@ -342,7 +342,7 @@ Partial Class Sök_WPS
         '
         'TextBox6
         '
-        Me.TextBox6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundBindingSource, "WPQR2", True))
+        Me.TextBox6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundBindingSource, "WPQR2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox6.Location = New System.Drawing.Point(115, 235)
         Me.TextBox6.Name = "TextBox6"
         Me.TextBox6.Size = New System.Drawing.Size(135, 20)
@@ -359,7 +359,7 @@ Partial Class Sök_WPS
         '
         'TextBox7
         '
-        Me.TextBox7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundBindingSource, "Tjocklek1", True))
+        Me.TextBox7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundBindingSource, "Tjocklek1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox7.Location = New System.Drawing.Point(411, 108)
         Me.TextBox7.Name = "TextBox7"
         Me.TextBox7.Size = New System.Drawing.Size(135, 20)
@@ -376,7 +376,7 @@ Partial Class Sök_WPS
         '
         'TextBox8
         '
-        Me.TextBox8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundBindingSource, "Tjocklek2", True))
+        Me.TextBox8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundBindingSource, "Tjocklek2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox8.Location = New System.Drawing.Point(411, 134)
         Me.TextBox8.Name = "TextBox8"
         Me.TextBox8.Size = New System.Drawing.Size(135, 20)
@@ -393,7 +393,7 @@ Partial Class Sök_WPS
         '
         'TextBox9
         '
-        Me.TextBox9.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundBindingSource, "Diameter", True))
+        Me.TextBox9.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundBindingSource, "Diameter", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox9.Location = New System.Drawing.Point(411, 160)
         Me.TextBox9.Name = "TextBox9"
         Me.TextBox9.Size = New System.Drawing.Size(135, 20)
@@ -410,7 +410,7 @@ Partial Class Sök_WPS
         '
         'TextBox10
         '
-        Me.TextBox10.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundBindingSource, "Mat_grupp", True))
+        Me.TextBox10.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundBindingSource, "Mat_grupp", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox10.Location = New System.Drawing.Point(411, 186)
         Me.TextBox10.Name = "TextBox10"
         Me.TextBox10.Size = New System.Drawing.Size(61, 20)
@@ -427,7 +427,7 @@ Partial Class Sök_WPS
         '
         'TextBox11
         '
-        Me.TextBox11.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundBindingSource, "Standard", True))
+        Me.TextBox11.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundBindingSource, "Standard", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox11.Location = New System.Drawing.Point(411, 212)
         Me.TextBox11.Name = "TextBox11"
         Me.TextBox11.Size = New System.Drawing.Size(152, 20)
@@ -659,7 +659,7 @@ Partial Class Sök_WPS
         '
         'TextBox12
         '
-        Me.TextBox12.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundBindingSource, "Noteringar", True))
+        Me.TextBox12.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundBindingSource, "Noteringar", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox12.Location = New System.Drawing.Point(411, 238)
         Me.TextBox12.Name = "TextBox12"
         Me.TextBox12.Size = New System.Drawing.Size(200, 20)

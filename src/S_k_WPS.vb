@@ -54,6 +54,8 @@ Public Class Sök_WPS
     Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
 
         Me.KundBindingSource.AddNew()
+        ' Mono's BindingSource stays on the row it was on; the new row is the last one.
+        Me.KundBindingSource.MoveLast()
 
     End Sub
 

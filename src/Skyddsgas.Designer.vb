@@ -329,7 +329,7 @@ Partial Class Skyddsgas
         '
         'TillverkareTextBox
         '
-        Me.TillverkareTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SkyddsgasBindingSource, "Tillverkare", True))
+        Me.TillverkareTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SkyddsgasBindingSource, "Tillverkare", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TillverkareTextBox.Location = New System.Drawing.Point(459, 390)
         Me.TillverkareTextBox.Name = "TillverkareTextBox"
         Me.TillverkareTextBox.Size = New System.Drawing.Size(150, 20)
@@ -337,7 +337,7 @@ Partial Class Skyddsgas
         '
         'SkyddsgasTextBox
         '
-        Me.SkyddsgasTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SkyddsgasBindingSource, "Skyddsgas", True))
+        Me.SkyddsgasTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SkyddsgasBindingSource, "Skyddsgas", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SkyddsgasTextBox.Location = New System.Drawing.Point(615, 390)
         Me.SkyddsgasTextBox.Name = "SkyddsgasTextBox"
         Me.SkyddsgasTextBox.Size = New System.Drawing.Size(209, 20)

@@ -520,7 +520,7 @@ Partial Class Tillsatsmaterial
         '
         'TillverkareTextBox
         '
-        Me.TillverkareTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TillsatsmaterialBindingSource, "Tillverkare", True))
+        Me.TillverkareTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TillsatsmaterialBindingSource, "Tillverkare", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TillverkareTextBox.Location = New System.Drawing.Point(287, 521)
         Me.TillverkareTextBox.Name = "TillverkareTextBox"
         Me.TillverkareTextBox.Size = New System.Drawing.Size(88, 20)
@@ -528,7 +528,7 @@ Partial Class Tillsatsmaterial
         '
         'BeteckningTextBox
         '
-        Me.BeteckningTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TillsatsmaterialBindingSource, "Beteckning", True))
+        Me.BeteckningTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TillsatsmaterialBindingSource, "Beteckning", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.BeteckningTextBox.Location = New System.Drawing.Point(381, 521)
         Me.BeteckningTextBox.Name = "BeteckningTextBox"
         Me.BeteckningTextBox.Size = New System.Drawing.Size(130, 20)
@@ -536,7 +536,7 @@ Partial Class Tillsatsmaterial
         '
         'Standard_klassifickationTextBox
         '
-        Me.Standard_klassifickationTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TillsatsmaterialBindingSource, "Standard_klassifickation", True))
+        Me.Standard_klassifickationTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TillsatsmaterialBindingSource, "Standard_klassifickation", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Standard_klassifickationTextBox.Location = New System.Drawing.Point(519, 521)
         Me.Standard_klassifickationTextBox.Name = "Standard_klassifickationTextBox"
         Me.Standard_klassifickationTextBox.Size = New System.Drawing.Size(200, 20)
@@ -544,7 +544,7 @@ Partial Class Tillsatsmaterial
         '
         'Grupp_typTextBox
         '
-        Me.Grupp_typTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TillsatsmaterialBindingSource, "Grupp_typ", True))
+        Me.Grupp_typTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TillsatsmaterialBindingSource, "Grupp_typ", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Grupp_typTextBox.Location = New System.Drawing.Point(724, 521)
         Me.Grupp_typTextBox.Name = "Grupp_typTextBox"
         Me.Grupp_typTextBox.Size = New System.Drawing.Size(96, 20)
@@ -552,7 +552,7 @@ Partial Class Tillsatsmaterial
         '
         'Tillsatsmaterial_behandlingTextBox
         '
-        Me.Tillsatsmaterial_behandlingTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TillsatsmaterialBindingSource, "Tillsatsmaterial_behandling", True))
+        Me.Tillsatsmaterial_behandlingTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TillsatsmaterialBindingSource, "Tillsatsmaterial_behandling", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Tillsatsmaterial_behandlingTextBox.Location = New System.Drawing.Point(825, 521)
         Me.Tillsatsmaterial_behandlingTextBox.Name = "Tillsatsmaterial_behandlingTextBox"
         Me.Tillsatsmaterial_behandlingTextBox.Size = New System.Drawing.Size(155, 20)
