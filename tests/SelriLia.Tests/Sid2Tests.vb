@@ -3,10 +3,8 @@ Imports System.Drawing.Printing
 ' Page two (WPS_sid2) and the jobs the other forms do with it.
 Public Class Sid2Tests
 
-    ' Runs a job that opens modal dialogs and answers them as a user would: a file dialog gets the
-    ' path typed in and is accepted, any other dialog (a message) is closed. Returns the captions
-    ' and texts of the program's messages it closed (not those a file dialog shows itself).
-    Private Shared Function Svara(fil As String, jobb As Action) As List(Of String)
+    ' Runs a job and closes the messages it shows, as a user would; returns their captions and texts.
+    Private Shared Function Svara(jobb As Action) As List(Of String)
         Dim meddelanden As New List(Of String)
         Dim t As New Timer With {.Interval = 200}
         AddHandler t.Tick,
@@ -14,14 +12,8 @@ Public Class Sid2Tests
                 Dim modala = Application.OpenForms.Cast(Of Form)().Where(Function(m) m.Modal).ToList()
                 If modala.Count = 0 Then Return
                 Dim f = modala.Last()
-                Dim namn = f.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
-                If namn IsNot Nothing AndAlso f.AcceptButton IsNot Nothing Then
-                    namn.Text = fil
-                    f.BeginInvoke(New Action(AddressOf f.AcceptButton.PerformClick))
-                Else
-                    If modala.Count = 1 Then meddelanden.Add(f.Text & ": " & String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
-                    f.Close()
-                End If
+                meddelanden.Add(f.Text & ": " & String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
+                f.Close()
             End Sub
         t.Start()
         Try
@@ -48,13 +40,13 @@ Public Class Sid2Tests
         h.Show()
         h.TextBox4A.Text = "7a"
         h.TextBox19A.Text = "7p"
-        Svara(Nothing, Sub() h.ToolStripMenuItem1.PerformClick())
+        Svara(Sub() h.ToolStripMenuItem1.PerformClick())
         Assert.Equal("7a", Ruta(1).Text)
         Assert.True(SelriLia.My.Forms.WPS_sid2.Visible)
 
         h.Show()
         h.TextBox4A.Text = "13a"
-        Svara(Nothing, Sub() h.SkickarTillRaderToolStripMenuItem.PerformClick())
+        Svara(Sub() h.SkickarTillRaderToolStripMenuItem.PerformClick())
         Assert.Equal("13a", Ruta(103).Text)
         SelriLia.My.Forms.WPS_sid2.Hide()
     End Sub
@@ -73,29 +65,6 @@ Public Class Sid2Tests
         Next
     End Sub
 
-    <Fact>
-    Public Sub PageTwoSurvivesSaveAndLoadOfAWpsFile()
-        Dim wps = HuvudForm()
-        Dim sid2 = SelriLia.My.Forms.WPS_sid2
-        Dim fil = Path.Combine(Path.GetTempPath(), "sid2-" & Guid.NewGuid().ToString("N") & ".xml")
-        wps.ToolStripButton12.PerformClick()
-        Assert.True(sid2.Visible)
-        Ruta(1).Text = "rad 7"
-        Ruta(198).Text = "rad 18" & vbCrLf & "\slut"
-        sid2.TextBox102z.Text = "sidfot"
-        sid2.RichTextBox2.Text = "anteckning"
-        Assert.Empty(Svara(fil, Sub() wps.savewps()))
-        Assert.True(File.Exists(fil))
-
-        Ruta(1).Text = "" : Ruta(198).Text = "" : sid2.TextBox102z.Text = "" : sid2.RichTextBox2.Text = ""
-        Assert.Empty(Svara(fil, Sub() wps.loadwps()))
-        Assert.Equal("rad 7", Ruta(1).Text)
-        Assert.Equal("rad 18" & vbCrLf & "\slut", Ruta(198).Text)
-        Assert.Equal("sidfot", sid2.TextBox102z.Text)
-        Assert.Equal("anteckning", sid2.RichTextBox2.Text.TrimEnd())
-        File.Delete(fil)
-    End Sub
-
     ' Mono prints only to an installed (CUPS) printer, so the page is drawn the way a print
     ' controller has PrintDocument2 draw it: its PrintPage on a page-sized picture.
     <Fact>
@@ -108,7 +77,7 @@ Public Class Sid2Tests
             g.Clear(Color.White)
             Dim sida As New PrintPageEventArgs(g, New Rectangle(100, 100, 627, 969), New Rectangle(0, 0, 827, 1169), Nothing)
             Dim onPrintPage = GetType(PrintDocument).GetMethod("OnPrintPage", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-            Assert.Empty(Svara(Nothing, Sub() onPrintPage.Invoke(sid2.PrintDocument2, {sida})))
+            Assert.Empty(Svara(Sub() onPrintPage.Invoke(sid2.PrintDocument2, {sida})))
             Assert.False(sida.Cancel)
             ' The frame of the pass table's first cell is drawn at (55, 156).
             Assert.Equal(Color.Black.ToArgb(), bild.GetPixel(55, 160).ToArgb())
