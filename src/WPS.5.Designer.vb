@@ -282,7 +282,7 @@ Partial Class WPS
         Me.Button43.Size = New System.Drawing.Size(86, 23)
         Me.Button43.Name = "Button43"
         Me.Button43.TabIndex = 0
-        Me.Button43.Text = "Rad 6"
+        Me.Button43.Text = "Button43"
         Me.Button43.UseVisualStyleBackColor = True
         '
         'Button42
@@ -291,7 +291,7 @@ Partial Class WPS
         Me.Button42.Size = New System.Drawing.Size(86, 23)
         Me.Button42.Name = "Button42"
         Me.Button42.TabIndex = 1
-        Me.Button42.Text = "Rad 5"
+        Me.Button42.Text = "Button42"
         Me.Button42.UseVisualStyleBackColor = True
         '
         'Button41
@@ -300,7 +300,7 @@ Partial Class WPS
         Me.Button41.Size = New System.Drawing.Size(86, 23)
         Me.Button41.Name = "Button41"
         Me.Button41.TabIndex = 2
-        Me.Button41.Text = "Rad 4"
+        Me.Button41.Text = "Button41"
         Me.Button41.UseVisualStyleBackColor = True
         '
         'Button40
@@ -309,7 +309,7 @@ Partial Class WPS
         Me.Button40.Size = New System.Drawing.Size(86, 23)
         Me.Button40.Name = "Button40"
         Me.Button40.TabIndex = 3
-        Me.Button40.Text = "Rad 3"
+        Me.Button40.Text = "Button40"
         Me.Button40.UseVisualStyleBackColor = True
         '
         'Button39
@@ -318,7 +318,7 @@ Partial Class WPS
         Me.Button39.Size = New System.Drawing.Size(86, 23)
         Me.Button39.Name = "Button39"
         Me.Button39.TabIndex = 4
-        Me.Button39.Text = "Rad 2"
+        Me.Button39.Text = "Button39"
         Me.Button39.UseVisualStyleBackColor = True
         '
         'Button38
@@ -327,7 +327,7 @@ Partial Class WPS
         Me.Button38.Size = New System.Drawing.Size(86, 23)
         Me.Button38.Name = "Button38"
         Me.Button38.TabIndex = 5
-        Me.Button38.Text = "Rad 1"
+        Me.Button38.Text = "Button38"
         Me.Button38.UseVisualStyleBackColor = True
         '
         'Label95
