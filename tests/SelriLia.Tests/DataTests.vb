@@ -48,6 +48,22 @@ Public Class DataTests
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(knapp, {EventArgs.Empty})
     End Sub
 
+    ' Runs a job and closes each message box it shows, as a user clicking OK would.
+    Private Shared Sub SvaraMeddelanden(ByVal jobb As Action)
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each m As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.Modal).ToList()
+                                   m.Close()
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            jobb()
+        Finally
+            t.Stop()
+        End Try
+    End Sub
+
     ' The values a grid shows in the column bound to the given field, row by row.
     Private Shared Function Kolumn(ByVal grid As DataGridView, ByVal fält As String) As String()
         Dim k As DataGridViewColumn = grid.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = fält)
@@ -145,6 +161,25 @@ Public Class DataTests
         Assert.True(en.Visible)
         Assert.Equal({"S32205", "SA-240 S32205", "22Cr-5Ni-3Mo-N", "10.1"}, {en.TextBox8B.Text, en.TextBox9B.Text, en.TextBox10B.Text, en.TextBox11B.Text})
         Assert.Equal("1.4301", en.TextBox18B.Text)
+    End Sub
+
+    <Fact>
+    Public Sub SkickaTillWpsFillsTheMainFormsBoxes()
+        Dim l As New SelriLia.licens() : l.valid = True : l.exitnow = False
+        SelriLia.My.Forms.WPS.licens = l
+        Dim en = SelriLia.My.Forms.EN_Grundmaterial
+        en.TextBox5B.Text = "EN:s rad 1"
+        Dim asme = SelriLia.My.Forms.ASME_Grundmaterial
+        asme.Show()
+        asme.SeekToolStripTextBox1.Text = "S31603"
+        asme.Button6.PerformClick()
+        SvaraMeddelanden(Sub() asme.Button1.PerformClick())
+        Dim wps = SelriLia.My.Forms.WPS
+        Assert.True(wps.Visible)
+        Assert.Equal({"S31603", "SA-240 Type 316L", "16Cr-12Ni-2Mo", "8.1", "Upplösningsbehandlat"}, {wps.TextBox21.Text, wps.TextBox22.Text, wps.TextBox23.Text, wps.TextBox24.Text, wps.TextBox25.Text})
+        ' Sending to the main form leaves the EN form's slots as they were.
+        Assert.Equal("EN:s rad 1", en.TextBox5B.Text)
+        wps.Hide()
     End Sub
 
     <Fact>
