@@ -183,26 +183,26 @@ Public Class DataTests
     End Sub
 
     <Fact>
-    Public Sub WpsRegisteredInSökWpsIsSavedFoundAndDeleted()
-        Dim s = VisaSökWps()
-        Dim antal As Integer = s.KundBindingSource.Count
-        Klicka(s.Button12)
-        s.TextBox2.Text = "Testverkstaden AB"
-        s.TextBox4.Text = "WPS 900"
-        s.TextBox10.Text = "8.1"
-        ' Button13 saves with EndEdit and Update, then reports in a message box.
-        s.KundBindingSource.EndEdit()
-        s.KundTableAdapter.Update(s.Databas_WPSDataSet.Kund)
-        Assert.Equal("8.1", KunderFrånFilen().Select("WPS = 'WPS 900'").Single()("Mat_grupp"))
+    Public Sub WpsRegisteredFromTheMainFormIsSavedFoundAndDeleted()
+        Dim l As New SelriLia.licens() : l.valid = True : l.exitnow = False
+        Dim wps = SelriLia.My.Forms.WPS
+        wps.licens = l
+        SvaraMeddelanden(Sub() wps.Show())
+        Dim antal As Integer = KunderFrånFilen().Rows.Count
+        wps.TextBox11.Text = "Testverkstaden AB"
+        wps.TextBox2.Text = "WPS 900"
+        wps.TextBox24.Text = "8.1"
+        SvaraMeddelanden(Sub() wps.SparainfowpsToolStripMenuItem.PerformClick())
+        Dim s = SelriLia.My.Forms.Sök_WPS
+        SvaraMeddelanden(Sub() s.Button13.PerformClick())
+        Dim rad As DataRow = KunderFrånFilen().Select("WPS = 'WPS 900'").Single()
+        Assert.Equal({"Testverkstaden AB", "8.1", "----------"}, {rad("Företag"), rad("Mat_grupp"), rad("WPQR1")})
 
         s.ToolStripTextBox1.Text = "Testverk"
         Assert.Equal(1, s.KundBindingSource.Count)
-        ' Button14 deletes the same way, and reports a failure in a message box.
-        s.KundBindingSource.RemoveCurrent()
-        s.KundBindingSource.EndEdit()
-        s.KundTableAdapter.Update(s.Databas_WPSDataSet.Kund)
+        s.Button14.PerformClick()
         Assert.Equal(antal, KunderFrånFilen().Rows.Count)
-        Assert.Empty(KunderFrånFilen().Select("WPS = 'WPS 900'"))
+        wps.Hide()
     End Sub
 
     <Fact>
