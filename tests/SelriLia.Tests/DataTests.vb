@@ -48,22 +48,6 @@ Public Class DataTests
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(knapp, {EventArgs.Empty})
     End Sub
 
-    ' Runs a job and closes each message box it shows, as a user clicking OK would.
-    Private Shared Sub SvaraMeddelanden(ByVal jobb As Action)
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each m As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.Modal).ToList()
-                                   m.Close()
-                               Next
-                           End Sub
-        t.Start()
-        Try
-            jobb()
-        Finally
-            t.Stop()
-        End Try
-    End Sub
-
     ' The values a grid shows in the column bound to the given field, row by row.
     Private Shared Function Kolumn(ByVal grid As DataGridView, ByVal fält As String) As String()
         Dim k As DataGridViewColumn = grid.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = fält)
@@ -165,15 +149,14 @@ Public Class DataTests
 
     <Fact>
     Public Sub SkickaTillWpsFillsTheMainFormsBoxes()
-        Dim l As New SelriLia.licens() : l.valid = True : l.exitnow = False
-        SelriLia.My.Forms.WPS.licens = l
+        Huvudform().Hide()
         Dim en = SelriLia.My.Forms.EN_Grundmaterial
         en.TextBox5B.Text = "EN:s rad 1"
         Dim asme = SelriLia.My.Forms.ASME_Grundmaterial
         asme.Show()
         asme.SeekToolStripTextBox1.Text = "S31603"
         asme.Button6.PerformClick()
-        SvaraMeddelanden(Sub() asme.Button1.PerformClick())
+        Svara(Sub() asme.Button1.PerformClick())
         Dim wps = SelriLia.My.Forms.WPS
         Assert.True(wps.Visible)
         Assert.Equal({"S31603", "SA-240 Type 316L", "16Cr-12Ni-2Mo", "8.1", "Upplösningsbehandlat"}, {wps.TextBox21.Text, wps.TextBox22.Text, wps.TextBox23.Text, wps.TextBox24.Text, wps.TextBox25.Text})
@@ -184,17 +167,14 @@ Public Class DataTests
 
     <Fact>
     Public Sub WpsRegisteredFromTheMainFormIsSavedFoundAndDeleted()
-        Dim l As New SelriLia.licens() : l.valid = True : l.exitnow = False
-        Dim wps = SelriLia.My.Forms.WPS
-        wps.licens = l
-        SvaraMeddelanden(Sub() wps.Show())
+        Dim wps = Huvudform()
         Dim antal As Integer = KunderFrånFilen().Rows.Count
         wps.TextBox11.Text = "Testverkstaden AB"
         wps.TextBox2.Text = "WPS 900"
         wps.TextBox24.Text = "8.1"
-        SvaraMeddelanden(Sub() wps.SparainfowpsToolStripMenuItem.PerformClick())
+        Svara(Sub() wps.SparainfowpsToolStripMenuItem.PerformClick())
         Dim s = SelriLia.My.Forms.Sök_WPS
-        SvaraMeddelanden(Sub() s.Button13.PerformClick())
+        Svara(Sub() s.Button13.PerformClick())
         Dim rad As DataRow = KunderFrånFilen().Select("WPS = 'WPS 900'").Single()
         Assert.Equal({"Testverkstaden AB", "8.1", "----------"}, {rad("Företag"), rad("Mat_grupp"), rad("WPQR1")})
 

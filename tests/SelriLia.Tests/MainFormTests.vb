@@ -3,19 +3,6 @@ Imports System.Reflection
 ' The main form WPS and the jobs it offers, run through the real form behind the licence check.
 Public Class MainFormTests
 
-    Private Shared Function Huvudform() As SelriLia.WPS
-        ' WPS_Load copies the database to a personal folder, and says so in a message box, when no
-        ' copy is there yet; the copy is put there first so that no box opens.
-        Dim egen As String = FileIO.SpecialDirectories.CurrentUserApplicationData & "\Databas-RENSALIX.mdb"
-        Dim lev As String = Path.Combine(Path.GetDirectoryName(GetType(SelriLia.WPS).Assembly.Location), "Databas-RENSALIX.mdb")
-        If File.Exists(lev) AndAlso Not File.Exists(egen) Then File.Copy(lev, egen)
-        Dim l As New SelriLia.licens() : l.valid = True : l.exitnow = False
-        SelriLia.My.Forms.WPS.licens = l
-        SelriLia.My.Forms.WPS.Show()
-        Application.DoEvents()
-        Return SelriLia.My.Forms.WPS
-    End Function
-
     ' Raises a control's event as Windows Forms does, through its protected On-method.
     Private Shared Sub Skicka(c As Object, metod As String, e As EventArgs)
         c.GetType().GetMethod(metod, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})

@@ -3,35 +3,8 @@ Imports System.Drawing.Printing
 ' Page two (WPS_sid2) and the jobs the other forms do with it.
 Public Class Sid2Tests
 
-    ' Runs a job and closes the messages it shows, as a user would; returns their captions and texts.
-    Private Shared Function Svara(jobb As Action) As List(Of String)
-        Dim meddelanden As New List(Of String)
-        Dim t As New Timer With {.Interval = 200}
-        AddHandler t.Tick,
-            Sub()
-                Dim modala = Application.OpenForms.Cast(Of Form)().Where(Function(m) m.Modal).ToList()
-                If modala.Count = 0 Then Return
-                Dim f = modala.Last()
-                meddelanden.Add(f.Text & ": " & String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
-                f.Close()
-            End Sub
-        t.Start()
-        Try
-            jobb()
-        Finally
-            t.Stop()
-        End Try
-        Return meddelanden
-    End Function
-
     Private Shared Function Ruta(nummer As Integer) As TextBox
         Return CType(SelriLia.My.Forms.WPS_sid2.Panel1.Controls("TextBox" & nummer & "z"), TextBox)
-    End Function
-
-    Private Shared Function HuvudForm() As SelriLia.WPS
-        Dim l As New SelriLia.licens() : l.valid = True : l.exitnow = False
-        SelriLia.My.Forms.WPS.licens = l
-        Return SelriLia.My.Forms.WPS
     End Function
 
     <Fact>
@@ -53,7 +26,7 @@ Public Class Sid2Tests
 
     <Fact>
     Public Sub MovesARowFromRow8ToRow9()
-        Dim wps = HuvudForm()
+        Dim wps = Huvudform()
         For k = 0 To 15
             Ruta(17 + k).Text = "r8k" & k
             Ruta(33 + k).Text = ""

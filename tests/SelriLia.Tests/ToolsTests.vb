@@ -268,20 +268,6 @@ Public Class ToolsTests
         Assert.Equal({"", "", "5"}, {f.TextBox1.Text, f.TextBox5c.Text, f.TextBox204.Text})
     End Sub
 
-    ' Answers the next file dialog with a file name, as the user would.
-    Private Shared Sub Svara(fil As String)
-        Dim t As New Windows.Forms.Timer With {.Interval = 100}
-        AddHandler t.Tick,
-            Sub()
-                Dim d = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(o) o.Modal)
-                If d Is Nothing Then Return
-                t.Stop()
-                d.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = fil
-                d.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
-            End Sub
-        t.Start()
-    End Sub
-
     <Fact>
     Public Sub ChecklistSavedAndLoadedBack()
         Dim mapp = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
@@ -289,11 +275,9 @@ Public Class ToolsTests
         Try
             Dim f = Lista()
             f.TextBox1.Text = "Kund AB" : f.TextBox9.Text = "X" : f.TextBox180c.Text = "Ok" : f.TextBox35.Text = "Notering"
-            Svara(Path.Combine(mapp, "lista"))
-            f.ToolStripButton4.PerformClick()
+            Svara(Sub() f.ToolStripButton4.PerformClick(), Path.Combine(mapp, "lista"))
             Dim g = Lista()
-            Svara(Directory.GetFiles(mapp).Single())
-            g.ToolStripButton5.PerformClick()
+            Svara(Sub() g.ToolStripButton5.PerformClick(), Directory.GetFiles(mapp).Single())
             Assert.Equal({"Kund AB", "X", "Ok", "Notering"}, {g.TextBox1.Text, g.TextBox9.Text, g.TextBox180c.Text, g.TextBox35.Text})
         Finally
             Directory.Delete(mapp, True)

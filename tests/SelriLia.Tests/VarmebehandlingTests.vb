@@ -24,25 +24,6 @@ Public Class VarmebehandlingTests
         Return f
     End Function
 
-    ''' <summary>
-    ''' Clicks the default button of the next dialog that opens (a message box or the save dialog)
-    ''' until the returned timer is disposed.
-    ''' </summary>
-    Private Shared Function SvaraNästaDialog() As IDisposable
-        Dim t As New Windows.Forms.Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each fönster As Form In Application.OpenForms
-                                   If fönster.GetType().Assembly IsNot GetType(Värmebehandling).Assembly AndAlso fönster.AcceptButton IsNot Nothing Then
-                                       t.Dispose()
-                                       fönster.AcceptButton.PerformClick()
-                                       Exit For
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-        Return t
-    End Function
-
     Private Shared Function ÄrVit(f As Värmebehandling, x As Integer, y As Integer) As Boolean
         Return CType(f.PictureBox1.Image, Bitmap).GetPixel(x, y).ToArgb() = Color.White.ToArgb()
     End Function
@@ -99,9 +80,7 @@ Public Class VarmebehandlingTests
         Try
             f.TextBox14.Text = "100"
             f.TextBox15.Text = "150"
-            Using SvaraNästaDialog()
-                f.Button5.PerformClick()
-            End Using
+            Svara(Sub() f.Button5.PerformClick())
             Dim heatinput = Global.SelriLia.My.MyProject.Forms.Beräkning_heatinput
             Assert.Equal("100", heatinput.TextBox101A.Text)
             Assert.Equal("150", heatinput.TextBox102A.Text)
@@ -124,10 +103,7 @@ Public Class VarmebehandlingTests
             f.Button2.PerformClick()
             For Each fall In {({".png", "89-50-4E-47"}), ({".gif", "47-49-46-38"}), ({".jpg", "FF-D8-FF"}), ({".bmp", "42-4D"})}
                 Dim fil = Path.Combine(mapp, "diagram" & fall(0))
-                f.SaveFileDialog1.FileName = fil
-                Using SvaraNästaDialog()
-                    f.ToolStripButton13.PerformClick()
-                End Using
+                Svara(Sub() f.ToolStripButton13.PerformClick(), fil)
                 Dim början = File.ReadAllBytes(fil).Take(fall(1).Split("-"c).Length).ToArray()
                 Assert.Equal(fall(1), BitConverter.ToString(början))
             Next
