@@ -1,0 +1,27 @@
+Namespace My
+
+    ' The following events are available for MyApplication:
+    '
+    ' Startup: Raised when the application starts, before the startup form is created.
+    ' Shutdown: Raised after all application forms are closed.  This event is not raised if the application terminates abnormally.
+    ' UnhandledException: Raised if the application encounters an unhandled exception.
+    ' StartupNextInstance: Raised when launching a single-instance application and the application is already active.
+    ' NetworkAvailabilityChanged: Raised when the network connection is connected or disconnected.
+    Partial Friend Class MyApplication
+
+        ' The licence is checked before the main form loads: with a licence file it is checked,
+        ' without one a serial number is asked for. WPS_Load ends the program when licens.exitnow
+        ' is set.
+        Private Sub MyApplication_Startup(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.StartupEventArgs) Handles Me.Startup
+            Dim l As New licens
+            If l.licenseValidator Is Nothing Then
+                l.enterlicens()
+            Else
+                l.checkit()
+            End If
+            My.Forms.WPS.licens = l
+        End Sub
+
+    End Class
+
+End Namespace
