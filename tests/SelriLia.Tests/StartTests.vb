@@ -28,6 +28,27 @@ Public Class StartTests
         End Try
     End Sub
 
+    ' Behind the licence check the main form loads: WPS_Load fills the lookup tables its lists
+    ' show. (The test host runs a shadow copy of the program, so WPS_Load finds no installed
+    ' database to copy as a personal one and shows no message about it.)
+    <Fact>
+    Public Sub WpsLoadsAndFillsTheLookupTables()
+        Dim l As New SelriLia.licens() : l.valid = True : l.exitnow = False
+        Dim w = SelriLia.My.Forms.WPS
+        w.licens = l
+        w.Show()
+        Try
+            Assert.True(w.Visible)
+            Dim ds = w._Databas_RENSALIXDataSet
+            For Each tabell As DataTable In {ds.Tillsatsmaterial, ds.ASME_grundmaterial, ds.Jämförelse, ds._EN_grundmaterial, ds.Svetsläge, ds.Wolfram, ds.Fogtyp}
+                Assert.NotEqual(0, tabell.Rows.Count)
+            Next
+            Assert.Equal(ds.Fogtyp.Rows.Count, w.ComboBox8.Items.Count)
+        Finally
+            w.Close()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub AboutShowsVersionAndLicenceMode()
         Using om As New SelriLia.about()
