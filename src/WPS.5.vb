@@ -28,6 +28,7 @@ Partial Class WPS
         PictureBox1.DrawToBitmap(image, _
         New System.Drawing.Rectangle(90, 105, image.Width, _
         image.Height))
+        DrawChildrenToBitmap(PictureBox1, image, 90, 105)
 
         ' The pictures are drawn before any box or text. Every grid line and value drawn later
         ' therefore lands on top of them where they overlap.
@@ -265,7 +266,7 @@ Partial Class WPS
             e.Graphics.DrawRectangle(myPen, 55, 656, 30, 20)
 
             Dim r3528f As New RectangleF(55, 659, 30, 20)
-            e.Graphics.DrawString(Me.TextBox52.Text, Me.TextBox50.Font, Brushes.Black, r3528f, myFormat)
+            e.Graphics.DrawString(Me.TextBox52.Text, Me.TextBox52.Font, Brushes.Black, r3528f, myFormat)
 
             'passpecifikation
             e.Graphics.DrawRectangle(myPen, 85, 656, 85, 20)
