@@ -1,0 +1,77 @@
+' The start: the licence service, the about form and the licence file (issue 6).
+Public Class StartTests
+    Private ReadOnly licensfil As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) + "\B9WT77Z2SD.xml"
+
+    ' The start asks the licence service for a licence for the serial number typed in. The
+    ' stand-in (started here, unless one runs already) refuses it with an empty answer, which
+    ' licens.enterlicens takes as a wrong serial number; Nothing would make its Trim throw.
+    <Fact>
+    Public Sub LicenceServiceRefusesASerialAndTellsTheUtcTime()
+        Dim start As New Diagnostics.ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "LicenseServer.exe") & """")
+        start.UseShellExecute = False
+        start.RedirectStandardOutput = True
+        Dim server As Diagnostics.Process = Diagnostics.Process.Start(start)
+        Try
+            Dim utc As Date = Date.MinValue
+            For i As Integer = 1 To 50
+                Try
+                    utc = New SelriLia.RENSALIXWeldLicenseServer.LicenseManagerSoapClient().GetUtcDate()
+                    Exit For
+                Catch ex As ServiceModel.CommunicationException
+                    Threading.Thread.Sleep(200)
+                End Try
+            Next
+            Assert.InRange(utc, Date.UtcNow.AddMinutes(-1), Date.UtcNow.AddMinutes(1))
+            Assert.Equal("", New SelriLia.RENSALIXWeldLicenseServer.LicenseManagerSoapClient().GetLicense("secret", "ABC-123"))
+        Finally
+            If Not server.HasExited Then server.Kill()
+        End Try
+    End Sub
+
+    ' Behind the licence check the main form loads: WPS_Load fills the lookup tables its lists
+    ' show. (The test host runs a shadow copy of the program, so WPS_Load finds no installed
+    ' database to copy as a personal one and shows no message about it.)
+    <Fact>
+    Public Sub WpsLoadsAndFillsTheLookupTables()
+        Dim l As New SelriLia.licens() : l.valid = True : l.exitnow = False
+        Dim w = SelriLia.My.Forms.WPS
+        w.licens = l
+        w.Show()
+        Try
+            Assert.True(w.Visible)
+            Dim ds = w._Databas_RENSALIXDataSet
+            For Each tabell As DataTable In {ds.Tillsatsmaterial, ds.ASME_grundmaterial, ds.Jämförelse, ds._EN_grundmaterial, ds.Svetsläge, ds.Wolfram, ds.Fogtyp}
+                Assert.NotEqual(0, tabell.Rows.Count)
+            Next
+            Assert.Equal(ds.Fogtyp.Rows.Count, w.ComboBox8.Items.Count)
+        Finally
+            w.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AboutShowsVersionAndLicenceMode()
+        Using om As New SelriLia.about()
+            om.Show()
+            Assert.Equal(GetType(SelriLia.about).Assembly.GetName().Version.ToString(), om.lblver.Text)
+            Assert.Equal("Användarlicensläge", om.lblsystem.Text)
+            Assert.False(om.lbleval.Visible)
+        End Using
+    End Sub
+
+    ' "Radera licens" in the about form: after it the start finds no licence file and asks for
+    ' a serial number again.
+    <Fact>
+    Public Sub RaderaLicensDeletesTheLicenceFile()
+        File.WriteAllText(licensfil, "<license />")
+        Try
+            Assert.NotNull(New SelriLia.licens().licenseValidator)
+            Dim l As New SelriLia.licens()
+            l.deletelicense()
+            Assert.False(File.Exists(licensfil))
+            Assert.Null(New SelriLia.licens().licenseValidator)
+        Finally
+            File.Delete(licensfil)
+        End Try
+    End Sub
+End Class
