@@ -32,11 +32,8 @@ Public Class StartTests
     ' show. (The test host runs a shadow copy of the program, so WPS_Load finds no installed
     ' database to copy as a personal one and shows no message about it.)
     <Fact>
-    Public Sub WpsLoadsAndFillsTheLookupTables()
-        Dim l As New SelriLia.licens() : l.valid = True : l.exitnow = False
-        Dim w = SelriLia.My.Forms.WPS
-        w.licens = l
-        w.Show()
+    Public Sub WpsLoadsFillsTheLookupsAndOpensAGroup()
+        Dim w = Huvudform()
         Try
             Assert.True(w.Visible)
             Dim ds = w._Databas_RENSALIXDataSet
@@ -44,9 +41,23 @@ Public Class StartTests
                 Assert.NotEqual(0, tabell.Rows.Count)
             Next
             Assert.Equal(ds.Fogtyp.Rows.Count, w.ComboBox8.Items.Count)
+            w.Grp_EN_grundmat.Hide()
+            w.btb_Open_EN_grundmat.PerformClick()
+            Assert.True(w.Grp_EN_grundmat.Visible)
         Finally
             w.Close()
         End Try
+    End Sub
+
+    ' A save of one setting (the logo) keeps the others, so the next start finds its databases.
+    <Fact>
+    Public Sub SavingOneSettingKeepsTheConnectionStrings()
+        Dim s = SelriLia.My.Settings
+        Dim wps As String = s.Databas_WPSConnectionString
+        s.Logo = s.Logo
+        s.Save()
+        s.Reload()
+        Assert.Equal(wps, s.Databas_WPSConnectionString)
     End Sub
 
     <Fact>
