@@ -44,10 +44,6 @@ Public Class DataTests
         Next
     End Sub
 
-    Private Shared Sub Klicka(ByVal knapp As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(knapp, {EventArgs.Empty})
-    End Sub
-
     ' The values a grid shows in the column bound to the given field, row by row.
     Private Shared Function Kolumn(ByVal grid As DataGridView, ByVal fält As String) As String()
         Dim k As DataGridViewColumn = grid.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = fält)
@@ -190,7 +186,7 @@ Public Class DataTests
         Dim s = VisaSökWps()
         File.Delete(SelriLia.ExcelApplication.CsvFil)
         Dim kultur = Threading.Thread.CurrentThread.CurrentCulture, uiKultur = Threading.Thread.CurrentThread.CurrentUICulture
-        Klicka(s.Button1)
+        Skicka(s.Button1, "OnClick", EventArgs.Empty)
         Threading.Thread.CurrentThread.CurrentCulture = kultur
         Threading.Thread.CurrentThread.CurrentUICulture = uiKultur
         Dim rader() As String = File.ReadAllLines(SelriLia.ExcelApplication.CsvFil)

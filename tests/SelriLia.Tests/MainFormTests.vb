@@ -3,11 +3,6 @@ Imports System.Reflection
 ' The main form WPS and the jobs it offers, run through the real form behind the licence check.
 Public Class MainFormTests
 
-    ' Raises a control's event as Windows Forms does, through its protected On-method.
-    Private Shared Sub Skicka(c As Object, metod As String, e As EventArgs)
-        c.GetType().GetMethod(metod, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
-    End Sub
-
     Private Shared Sub Dra(w As SelriLia.WPS, x1 As Integer, y1 As Integer, x2 As Integer, y2 As Integer)
         Skicka(w.PictureBox1, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, x1, y1, 0))
         Skicka(w.PictureBox1, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, x2, y1, 0))

@@ -49,8 +49,7 @@ Public Class Sid2Tests
         Using bild As New Bitmap(827, 1169), g = Graphics.FromImage(bild)
             g.Clear(Color.White)
             Dim sida As New PrintPageEventArgs(g, New Rectangle(100, 100, 627, 969), New Rectangle(0, 0, 827, 1169), Nothing)
-            Dim onPrintPage = GetType(PrintDocument).GetMethod("OnPrintPage", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-            Assert.Empty(Svara(Sub() onPrintPage.Invoke(sid2.PrintDocument2, {sida})))
+            Assert.Empty(Svara(Sub() Skicka(sid2.PrintDocument2, "OnPrintPage", sida)))
             Assert.False(sida.Cancel)
             ' The frame of the pass table's first cell is drawn at (55, 156).
             Assert.Equal(Color.Black.ToArgb(), bild.GetPixel(55, 160).ToArgb())

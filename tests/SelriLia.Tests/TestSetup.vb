@@ -2,6 +2,11 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Friend Module Dialoger
+    ''' <summary>Raises a control's or component's event as Windows Forms does, through its protected On-method.</summary>
+    Sub Skicka(c As Object, metod As String, e As EventArgs)
+        c.GetType().GetMethod(metod, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
+    End Sub
+
     ''' <summary>
     ''' The main form, shown behind the licence check: the test hands it a licens object that it
     ''' has set valid itself. The message of a first start (the personal database copy) is closed.

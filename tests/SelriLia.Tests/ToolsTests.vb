@@ -28,11 +28,6 @@ Public Class ToolsTests
         Return f
     End Function
 
-    ' A click or double-click on a text box, as the mouse gives it.
-    Private Shared Sub Händelse(c As Control, namn As String)
-        GetType(Control).GetMethod(namn, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
-    End Sub
-
 #Region "Kostnadsberäkning"
     <Fact>
     Public Sub ElectrodeCostAddsSurchargesAndSharesThePricePerElectrode()
@@ -252,10 +247,10 @@ Public Class ToolsTests
     <Fact>
     Public Sub ManualMarksAndDoubleClickClearOnlyTheirOwnBox()
         Dim f = Lista()
-        Händelse(f.TextBox9, "OnClick")
+        Skicka(f.TextBox9, "OnClick", EventArgs.Empty)
         Assert.Equal("X", f.TextBox9.Text)
         f.TextBox22.Text = "Krav" : f.TextBox23.Text = "2024-05-02"
-        Händelse(f.TextBox22, "OnDoubleClick")
+        Skicka(f.TextBox22, "OnDoubleClick", EventArgs.Empty)
         Assert.Equal("", f.TextBox22.Text)
         Assert.Equal("2024-05-02", f.TextBox23.Text)
     End Sub
@@ -291,8 +286,7 @@ Public Class ToolsTests
         Using sida As New Bitmap(1150, 800), g = Graphics.FromImage(sida)
             g.Clear(Color.White)
             Dim r As New Rectangle(0, 0, 1150, 800)
-            GetType(Printing.PrintDocument).GetMethod("OnPrintPage", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(
-                f.PrintDocument1, {New Printing.PrintPageEventArgs(g, r, r, Nothing)})
+            Skicka(f.PrintDocument1, "OnPrintPage", New Printing.PrintPageEventArgs(g, r, r, Nothing))
             ' The "Protokoll, mätintervall" box holds TextBox19's mark; TextBox18's row stays empty.
             Dim mörk = Function(y0 As Integer) Enumerable.Range(1077, 16).Sum(Function(x) Enumerable.Range(y0 + 2, 16).Count(Function(y) sida.GetPixel(x, y).R < 128))
             Assert.True(mörk(195) > 0)
