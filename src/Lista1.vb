@@ -208,7 +208,7 @@ Partial Public Class Lista1
     ''' reassigned. StreamReader is IDisposable, and the file stays open until it is closed or
     ''' disposed.
     ''' </summary>
-    Dim _StreamReader As IO.StreamReader
+    Dim StreamReader As IO.StreamReader
     ''' <summary>
     ''' Despite its name, this field is declared As String. It holds text only, so no StreamWriter
     ''' members are available through it and nothing opened through it needs disposing.

@@ -359,25 +359,22 @@ Partial Public Class Värmebehandling
             SaveFileDialog1.Title = "Save an Image"
 
             If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
-                ' If no diagram image is loaded there is nothing to save, which the catch reports
-                ' as a missing diagram.
-                If PictureBox1.Image Is Nothing Then Throw New InvalidOperationException("Diagram saknas")
+                ' If no diagram image is loaded, Image is Nothing and this throws, which the catch
+                ' reports as a missing diagram.
+                PictureBox1.Image.Save(SaveFileDialog1.FileName)
                 Dim filename As String = SaveFileDialog1.FileName
-                ' The snapshot is saved once, in the format the file name's extension asks for, or
-                ' else the one of the chosen filter.
-                Dim formats() As Imaging.ImageFormat = {Imaging.ImageFormat.Jpeg, Imaging.ImageFormat.Bmp, Imaging.ImageFormat.Gif, Imaging.ImageFormat.Png}
-                Dim format As Imaging.ImageFormat = formats(SaveFileDialog1.FilterIndex - 1)
-                Select Case IO.Path.GetExtension(filename).ToLower()
-                    Case ".jpg", ".jpeg"
-                        format = Imaging.ImageFormat.Jpeg
-                    Case ".bmp"
-                        format = Imaging.ImageFormat.Bmp
-                    Case ".gif"
-                        format = Imaging.ImageFormat.Gif
-                    Case ".png"
-                        format = Imaging.ImageFormat.Png
+                ' This second save writes to the same file name, in the format of the chosen
+                ' filter.
+                Select Case SaveFileDialog1.FilterIndex
+                    Case 1
+                        bm.Save(filename, Imaging.ImageFormat.Jpeg)
+                    Case 2
+                        bm.Save(filename, Imaging.ImageFormat.Bmp)
+                    Case 3
+                        bm.Save(filename, Imaging.ImageFormat.Gif)
+                    Case Else
+                        bm.Save(filename, Imaging.ImageFormat.Png)
                 End Select
-                bm.Save(filename, format)
             End If
 
         Catch ex As Exception

@@ -9,6 +9,7 @@ Partial Public Class WPS
     ''' dialog.
     ''' </summary>
     Public Sub savewps()
+        Dim filenames As String
         '!!!!Detta behöver du inte ta mer hänsyn till som programmerare.
 
         Dim sfd As New SaveFileDialog
@@ -21,17 +22,9 @@ Partial Public Class WPS
         ' later relative paths are not affected by where the user browsed.
         sfd.RestoreDirectory = True
 
-        savewps(If(sfd.ShowDialog() = System.Windows.Forms.DialogResult.OK, sfd.FileName, Nothing))
-    End Sub
-
-    ''' <summary>
-    ''' Saves both pages to the named file; Nothing, a cancelled dialog, writes nothing.
-    ''' </summary>
-    Public Sub savewps(ByVal fileName As String)
-        Dim filenames As String
         ' The name stays empty when the dialog is cancelled.
         filenames = ""
-        If fileName IsNot Nothing Then
+        If sfd.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             ' Page one is collected in memory first and is written to disk only by savefile.
             Dim m As New MemoryStream
             Dim w As New StreamWriter(m)
@@ -40,7 +33,7 @@ Partial Public Class WPS
 
                 ' The chosen path is taken before any value is gathered, and it is only used
                 ' inside this OK branch.
-                filenames = fileName
+                filenames = sfd.FileName
                 ' Each WriteLine below is one line of the file, and a value is known only by its
                 ' position. Inserting, removing or reordering a line shifts every later value, so
                 ' any code that reads this layout must change with it. The numbering has gaps; the

@@ -155,7 +155,7 @@ Partial Public Class WPS
         Dim N As New Lista1
         Lista1.Show()
         ' Hide keeps this form and its entered data alive while the checklist is open. Show is
-        ' called on the default instance, so the same Checklista window is reused while it stays
+        ' called on the default instance, so the same Lista1 window is reused while it stays
         ' open.
         Me.Hide()
     End Sub

@@ -7,27 +7,6 @@ Partial Public Class WPS
     ''' Asks for a saved file and fills both form pages from it; if the dialog is cancelled, only
     ''' the page-two header copy at the end runs.
     ''' </summary>
-    ''' <summary>
-    ''' Blanks page one's fields, TextBox2–198 and ComboBox1–23, wherever they sit on the form. The
-    ''' caption labels keep their text, since the callers read them right after.
-    ''' </summary>
-    Private Sub cleanUpForAAWhile()
-        For i As Integer = 2 To 198
-            For Each c As Control In Controls.Find("TextBox" & i, True)
-                c.Text = String.Empty
-            Next
-        Next
-        For i As Integer = 1 To 23
-            For Each c As Control In Controls.Find("ComboBox" & i, True)
-                c.Text = String.Empty
-            Next
-        Next
-    End Sub
-
-    Private Sub cleanUpForBWhile()
-        cleanUpForAAWhile()
-    End Sub
-
     Public Sub loadwps()
         Dim openwps As New OpenFileDialog
         openwps.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
@@ -38,14 +17,7 @@ Partial Public Class WPS
         openwps.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\WPSER_PDF\"
         openwps.RestoreDirectory = True
 
-        loadwps(If(openwps.ShowDialog() = DialogResult.OK, openwps.FileName, Nothing))
-    End Sub
-
-    ''' <summary>
-    ''' Fills both pages from the named file; Nothing, a cancelled dialog, only copies the header.
-    ''' </summary>
-    Public Sub loadwps(ByVal fileName As String)
-        If fileName IsNot Nothing Then
+        If (openwps.ShowDialog() = DialogResult.OK) Then
             ' The form is cleared and the drawing buttons reset to Silver before anything is read,
             ' so fields the file leaves unset do not keep values from an earlier specification.
             cleanUpForAAWhile()
@@ -59,7 +31,7 @@ Partial Public Class WPS
             btn_Exit.BackColor = Color.Silver
             Button19.BackColor = Color.Silver
 
-            Dim wpsfil As loadwps = New loadwps(fileName)
+            Dim wpsfil As loadwps = New loadwps(openwps.FileName)
 
 
             ' Both pictures share this Try and its empty Catch: a failure on the joint picture
@@ -461,6 +433,27 @@ Partial Public Class WPS
         WPS_sid2.Label11.Text = TextBox4.Text
         WPS_sid2.Label12.Text = TextBox8.Text
 
+    End Sub
+
+    ''' <summary>
+    ''' Blanks page one's fields, TextBox2–198 and ComboBox1–23, wherever they sit on the form. The
+    ''' caption labels keep their text, since the callers read them right after.
+    ''' </summary>
+    Private Sub cleanUpForAAWhile()
+        For i As Integer = 2 To 198
+            For Each c As Control In Controls.Find("TextBox" & i, True)
+                c.Text = String.Empty
+            Next
+        Next
+        For i As Integer = 1 To 23
+            For Each c As Control In Controls.Find("ComboBox" & i, True)
+                c.Text = String.Empty
+            Next
+        Next
+    End Sub
+
+    Private Sub cleanUpForBWhile()
+        cleanUpForAAWhile()
     End Sub
 
 

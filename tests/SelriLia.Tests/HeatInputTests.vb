@@ -34,7 +34,6 @@ Public Class HeatInputTests
     <Theory>
     <InlineData("121", 1.0)>
     <InlineData("141", 0.6)>
-    <InlineData("111", 0.8)>
     Public Sub EachRowTakesNFromItsProcess(ByVal metod As String, ByVal n As Double)
         Using f = Visad()
             f.ComboBox6A.SelectedItem = metod

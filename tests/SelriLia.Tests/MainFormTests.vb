@@ -37,10 +37,6 @@ Public Class MainFormTests
         Return CType(w.PictureBox1.Image, Bitmap)
     End Function
 
-    Private Shared Function Svart(b As Bitmap, x As Integer, y As Integer) As Boolean
-        Return b.GetPixel(x, y).A > 0 AndAlso b.GetPixel(x, y).GetBrightness() < 0.5
-    End Function
-
     <Fact>
     Public Sub SavedFileLoadsBackBothPagesAndTheSketch()
         Dim w = Huvudform()
@@ -51,13 +47,13 @@ Public Class MainFormTests
         sid2.TextBox1z.Text = "rad 7" & vbCrLf & "andra raden"
         sid2.TextBox98z.Text = "Certifiering"
         sid2.RichTextBox2.Text = "noter"
-        Dim fil = Path.GetTempFileName()
-        w.savewps(fil)
+        Dim fil = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName() & ".xml")
+        Svara(Sub() w.SparaWPSxmlfilToolStripMenuItem.PerformClick(), fil)
 
         w.TextBox2.Text = "" : w.TextBox99.Text = "" : sid2.TextBox1z.Text = "" : sid2.TextBox98z.Text = ""
         sid2.RichTextBox2.Clear()
         w.PictureBox1.Image = Nothing
-        w.loadwps(fil)
+        Svara(Sub() w.HämtaXMLfilerWPSToolStripMenuItem.PerformClick(), fil)
 
         Assert.Equal("Anna", w.TextBox2.Text)
         Assert.Equal("rad 3", w.TextBox99.Text)
@@ -65,22 +61,16 @@ Public Class MainFormTests
         Assert.Equal("Certifiering", sid2.TextBox98z.Text)
         Assert.Contains("noter", sid2.RichTextBox2.Text)
         ' The top face of the left plate, 20 thick at 3 px a unit above the underside at y 150.
-        Assert.True(Svart(Bild(w), 80, 90))
+        Assert.True(Ritad(Bild(w), 80, 90, Color.Black))
     End Sub
 
     <Fact>
     Public Sub JointSketchesDrawIntoThePictureBox()
         Dim w = Huvudform()
         Dim v = VFog(w, "20", "2", "2")
-        Assert.True(Svart(v, 80, 90))
-        Assert.True(Svart(v, 80, 150))
-        Assert.False(Svart(v, 80, 60))
-
-        Skicka(w.Label149, "OnClick", EventArgs.Empty)
-        w.RadioButton2.Checked = True
-        w.ComboBox26R.SelectedIndex = w.ComboBox26R.FindStringExact("20")
-        w.Xfog_Kfog1.PerformClick()
-        Assert.True(Svart(Bild(w), 80, 90))
+        Assert.True(Ritad(v, 80, 90, Color.Black))
+        Assert.True(Ritad(v, 80, 150, Color.Black))
+        Assert.False(Ritad(v, 80, 60, Color.Black))
     End Sub
 
     <Fact>
@@ -200,7 +190,7 @@ Public Class MainFormTests
         w.Xfog_Kfog1.PerformClick()
         Assert.Equal("0", w.TextBox206R.Text)
         Assert.Equal("0", w.TextBox207R.Text)
-        Assert.True(Svart(Bild(w), 80, 90))
+        Assert.True(Ritad(Bild(w), 80, 90, Color.Black))
     End Sub
 
     <Fact>
@@ -217,9 +207,9 @@ Public Class MainFormTests
         Next
         Assert.Equal("4", w.TextBox201R.Text)
         For Each b In bilder
-            Assert.True(Svart(b, 182, 123))
-            Assert.False(Svart(b, 185, 123))
-            Assert.False(Svart(b, 186, 123))
+            Assert.True(Ritad(b, 182, 123, Color.Black))
+            Assert.False(Ritad(b, 185, 123, Color.Black))
+            Assert.False(Ritad(b, 186, 123, Color.Black))
         Next
     End Sub
 

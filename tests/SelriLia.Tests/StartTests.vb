@@ -1,28 +1,25 @@
-' The start: the licence service, the about form and the licence file (issue 6).
+' The start: the licence check with its serial prompt, the main form behind it, the settings,
+' the about form and the licence file.
 Public Class StartTests
     Private ReadOnly licensfil As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) + "\B9WT77Z2SD.xml"
 
     ' The start asks the licence service for a licence for the serial number typed in. The
-    ' stand-in (started here, unless one runs already) refuses it with an empty answer, which
-    ' licens.enterlicens takes as a wrong serial number; Nothing would make its Trim throw.
+    ' stand-in (started here) refuses it, so enterlicens says so, writes no licence file and asks
+    ' again; the next prompt left empty ends the program.
     <Fact>
-    Public Sub LicenceServiceRefusesASerialAndTellsTheUtcTime()
+    Public Sub TypedSerialIsRefusedAndNoLicenceIsWritten()
         Dim start As New Diagnostics.ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "LicenseServer.exe") & """")
         start.UseShellExecute = False
         start.RedirectStandardOutput = True
         Dim server As Diagnostics.Process = Diagnostics.Process.Start(start)
         Try
-            Dim utc As Date = Date.MinValue
-            For i As Integer = 1 To 50
-                Try
-                    utc = New SelriLia.RENSALIXWeldLicenseServer.LicenseManagerSoapClient().GetUtcDate()
-                    Exit For
-                Catch ex As ServiceModel.CommunicationException
-                    Threading.Thread.Sleep(200)
-                End Try
-            Next
-            Assert.InRange(utc, Date.UtcNow.AddMinutes(-1), Date.UtcNow.AddMinutes(1))
-            Assert.Equal("", New SelriLia.RENSALIXWeldLicenseServer.LicenseManagerSoapClient().GetLicense("secret", "ABC-123"))
+            server.StandardOutput.ReadLine() ' "Licence server stand-in on …" once it listens
+            Dim l As New SelriLia.licens()
+            Dim meddelanden = Svara(Sub() l.enterlicens(), "ABC-123")
+            ' Mono draws a message's text itself; the prompt is the one that asks again.
+            Assert.Contains(meddelanden, Function(m) m.Contains("Skriv in serienummer"))
+            Assert.True(l.exitnow)
+            Assert.False(File.Exists(licensfil))
         Finally
             If Not server.HasExited Then server.Kill()
         End Try
@@ -70,15 +67,17 @@ Public Class StartTests
         End Using
     End Sub
 
-    ' "Radera licens" in the about form: after it the start finds no licence file and asks for
-    ' a serial number again.
+    ' "Radera licens" in the about form, answered Yes: after it the start finds no licence file
+    ' and asks for a serial number again.
     <Fact>
     Public Sub RaderaLicensDeletesTheLicenceFile()
         File.WriteAllText(licensfil, "<license />")
         Try
             Assert.NotNull(New SelriLia.licens().licenseValidator)
-            Dim l As New SelriLia.licens()
-            l.deletelicense()
+            Using om As New SelriLia.about()
+                Svara(Sub() om.Show()) ' "Licensfilen är korrupt" for this file
+                Svara(Sub() om.Button2.PerformClick(), "Yes")
+            End Using
             Assert.False(File.Exists(licensfil))
             Assert.Null(New SelriLia.licens().licenseValidator)
         Finally

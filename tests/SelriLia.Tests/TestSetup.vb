@@ -7,6 +7,11 @@ Friend Module Dialoger
         c.GetType().GetMethod(metod, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
     End Sub
 
+    ''' <summary>Whether a pixel of a picture is drawn in the given colour.</summary>
+    Function Ritad(b As Bitmap, x As Integer, y As Integer, färg As Color) As Boolean
+        Return b.GetPixel(x, y).ToArgb() = färg.ToArgb()
+    End Function
+
     ''' <summary>
     ''' The main form, shown behind the licence check: the test hands it a licens object that it
     ''' has set valid itself. The message of a first start (the personal database copy) is closed.
@@ -22,21 +27,29 @@ Friend Module Dialoger
     End Function
 
     ''' <summary>
-    ''' Runs a job and answers the modal dialogs it opens as a user would: a file dialog gets the
-    ''' file name typed in and is accepted, any other dialog (a message) is closed. Returns the texts
-    ''' of the messages it closed.
+    ''' Runs a job and answers the modal dialogs it opens as a user would: the first dialog with a
+    ''' box to type in (a file dialog's name, an InputBox) gets svar typed in and is accepted, a
+    ''' message with a button captioned svar gets that button clicked, any other dialog is closed.
+    ''' Returns the texts of the messages it closed.
     ''' </summary>
-    Function Svara(jobb As Action, Optional fil As String = Nothing) As List(Of String)
+    Function Svara(jobb As Action, Optional svar As String = Nothing) As List(Of String)
         Dim meddelanden As New List(Of String)
+        Dim besvarad As Form = Nothing
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick,
             Sub()
                 Dim d = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(o) o.Modal AndAlso o.Visible)
-                If d Is Nothing Then Return
-                Dim namn = d.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
-                If namn IsNot Nothing AndAlso d.AcceptButton IsNot Nothing Then
-                    namn.Text = fil
+                If d Is Nothing OrElse d Is besvarad Then Return
+                besvarad = d
+                Dim ruta As Control = d.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
+                If ruta Is Nothing Then ruta = d.Controls.OfType(Of TextBox)().FirstOrDefault()
+                Dim knapp = d.Controls.OfType(Of Button)().FirstOrDefault(Function(b) svar IsNot Nothing AndAlso b.Text.Replace("&", "") = svar)
+                If ruta IsNot Nothing AndAlso d.AcceptButton IsNot Nothing AndAlso svar IsNot Nothing Then
+                    ruta.Text = svar
+                    svar = Nothing
                     d.BeginInvoke(New Action(AddressOf d.AcceptButton.PerformClick))
+                ElseIf knapp IsNot Nothing Then
+                    d.BeginInvoke(New Action(AddressOf knapp.PerformClick))
                 Else
                     meddelanden.Add(String.Join(" ", d.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
                     d.Close()
@@ -51,3 +64,21 @@ Friend Module Dialoger
         Return meddelanden
     End Function
 End Module
+
+''' <summary>
+''' Runs each test of a class that inherits it in Swedish: the forms read and write numbers with
+''' the decimal comma, as on their users' machines.
+''' </summary>
+Public MustInherit Class SvenskaTester
+    Implements IDisposable
+
+    Private ReadOnly kultur As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+
+    Public Sub New()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("sv-SE")
+    End Sub
+
+    Public Overridable Sub Dispose() Implements IDisposable.Dispose
+        Threading.Thread.CurrentThread.CurrentCulture = kultur
+    End Sub
+End Class

@@ -1,24 +1,16 @@
-Imports System.Globalization
 Imports System.Reflection
-Imports System.Threading
 
-' The cost, Schaeffler and checklist forms, driven through their own controls. The forms read
-' and write numbers with the decimal comma, so the tests run in Swedish.
+' The cost, Schaeffler and checklist forms, driven through their own controls, in Swedish.
 Public Class ToolsTests
-    Implements IDisposable
+    Inherits SvenskaTester
 
-    Private ReadOnly kultur As CultureInfo = Thread.CurrentThread.CurrentCulture
     Private ReadOnly former As New List(Of Form)
 
-    Public Sub New()
-        Thread.CurrentThread.CurrentCulture = New CultureInfo("sv-SE")
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
+    Public Overrides Sub Dispose()
         For Each f In former
             f.Dispose()
         Next
-        Thread.CurrentThread.CurrentCulture = kultur
+        MyBase.Dispose()
     End Sub
 
     Private Function Visa(Of T As {Form, New})() As T

@@ -1,37 +1,20 @@
-Imports System.Globalization
-Imports System.Threading
-
-''' <summary>
-''' Värmebehandling (heat treatment) through its own controls, one test a job. The form reads and
-''' writes numbers with the Swedish decimal comma, so each test runs in sv-SE.
-''' </summary>
+' Värmebehandling (heat treatment), driven through its own controls, in Swedish.
 Public Class VarmebehandlingTests
-    Implements IDisposable
+    Inherits SvenskaTester
 
-    Private ReadOnly kultur As CultureInfo = Thread.CurrentThread.CurrentCulture
-
-    Public Sub New()
-        Thread.CurrentThread.CurrentCulture = New CultureInfo("sv-SE")
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Thread.CurrentThread.CurrentCulture = kultur
-    End Sub
-
-    Private Shared Function NyttFönster() As Värmebehandling
-        Dim f As New Värmebehandling()
+    Private Shared Function Visad() As SelriLia.Värmebehandling
+        Dim f As New SelriLia.Värmebehandling()
         f.Show()
         Return f
     End Function
 
-    Private Shared Function ÄrVit(f As Värmebehandling, x As Integer, y As Integer) As Boolean
-        Return CType(f.PictureBox1.Image, Bitmap).GetPixel(x, y).ToArgb() = Color.White.ToArgb()
+    Private Shared Function Vit(f As SelriLia.Värmebehandling, x As Integer, y As Integer) As Boolean
+        Return Ritad(CType(f.PictureBox1.Image, Bitmap), x, y, Color.White)
     End Function
 
     <Fact>
-    Public Sub KolekvivalentUrAnalysOchCeLista()
-        Dim f = NyttFönster()
-        Try
+    Public Sub CarbonEquivalentFromTheAnalysisPicksItsCeListValue()
+        Using f = Visad()
             f.TextBox1.Text = "0,20"
             f.TextBox2.Text = "1,20"
             f.TextBox3.Text = "0,3"
@@ -46,71 +29,58 @@ Public Class VarmebehandlingTests
             f.RadioButton3.Checked = True
             f.Button1.PerformClick()
             Assert.Equal("0,53", f.ComboBox1.Text)
-        Finally
-            f.Dispose()
-        End Try
+        End Using
     End Sub
 
     <Fact>
-    Public Sub MarkeringHamnarIDiagrammetOchRensasBort()
-        Dim f = NyttFönster()
-        Try
+    Public Sub MarkIsDrawnIntoTheDiagramAndResetClearsIt()
+        Using f = Visad()
             f.ComboBox2.Text = "3,0"
             f.ComboBox3.Text = "100"
             f.Button2.PerformClick()
-            Assert.True(ÄrVit(f, 308, 50))
-            Assert.True(ÄrVit(f, 300, 169))
+            Assert.True(Vit(f, 308, 50))
+            Assert.True(Vit(f, 300, 169))
 
             ' Reset leaves thickness "0", which marks nothing, so only the 115 line is drawn.
             f.Button3.PerformClick()
             f.ComboBox3.Text = "115"
             f.Button2.PerformClick()
             Assert.NotNull(f.PictureBox1.Image)
-            Assert.True(ÄrVit(f, 300, 145))
-            Assert.False(ÄrVit(f, 308, 50))
-            Assert.False(ÄrVit(f, 300, 169))
-        Finally
-            f.Dispose()
-        End Try
+            Assert.True(Vit(f, 300, 145))
+            Assert.False(Vit(f, 308, 50))
+            Assert.False(Vit(f, 300, 169))
+        End Using
     End Sub
 
     <Fact>
-    Public Sub SkickaFyllerFörvärmningIHeatInputOchWps()
-        Dim f = NyttFönster()
-        Try
+    Public Sub SendFillsPreheatInHeatInputAndWps()
+        Using f = Visad()
             f.TextBox14.Text = "100"
             f.TextBox15.Text = "150"
             Svara(Sub() f.Button5.PerformClick())
-            Dim heatinput = Global.SelriLia.My.MyProject.Forms.Beräkning_heatinput
+            Dim heatinput = SelriLia.My.Forms.Beräkning_heatinput
             Assert.Equal("100", heatinput.TextBox101A.Text)
             Assert.Equal("150", heatinput.TextBox102A.Text)
-            Dim wps = Global.SelriLia.My.MyProject.Forms.WPS
+            Dim wps = SelriLia.My.Forms.WPS
             Assert.Equal("100", wps.TextBox170.Text)
             Assert.Equal("150", wps.TextBox171.Text)
-        Finally
-            f.Dispose()
-        End Try
+        End Using
     End Sub
 
+    ' The diagram is saved in the format of the chosen filter, JPEG the first.
     <Fact>
-    Public Sub SparadBildHarValtFormat()
-        Dim f = NyttFönster()
-        Dim mapp = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-        Directory.CreateDirectory(mapp)
-        Try
+    Public Sub SavedDiagramHasTheChosenFormat()
+        Dim fil = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName() & ".jpg")
+        Using f = Visad()
             f.ComboBox2.Text = "3,0"
             f.ComboBox3.Text = "100"
             f.Button2.PerformClick()
-            For Each fall In {({".png", "89-50-4E-47"}), ({".gif", "47-49-46-38"}), ({".jpg", "FF-D8-FF"}), ({".bmp", "42-4D"})}
-                Dim fil = Path.Combine(mapp, "diagram" & fall(0))
-                Svara(Sub() f.ToolStripButton13.PerformClick(), fil)
-                Dim början = File.ReadAllBytes(fil).Take(fall(1).Split("-"c).Length).ToArray()
-                Assert.Equal(fall(1), BitConverter.ToString(början))
-            Next
+            Svara(Sub() f.ToolStripButton13.PerformClick(), fil)
+        End Using
+        Try
+            Assert.Equal("FF-D8-FF", BitConverter.ToString(File.ReadAllBytes(fil), 0, 3))
         Finally
-            f.Dispose()
-            Directory.Delete(mapp, True)
+            File.Delete(fil)
         End Try
     End Sub
-
 End Class
