@@ -398,6 +398,7 @@ Partial Class ASME_Grundmaterial
         '
         Me.SeekToolStripTextBox3.Name = "SeekToolStripTextBox3"
         Me.SeekToolStripTextBox3.Size = New System.Drawing.Size(100, 25)
+        KeepDesignedWidth(Me.SeekToolStripTextBox1, Me.SeekToolStripTextBox2, Me.SeekToolStripTextBox3)
         '
         'ToolStripSeparator4
         '

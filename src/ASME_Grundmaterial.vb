@@ -12,6 +12,8 @@ Public Class ASME_Grundmaterial
         ' ClearBeforeFill is set in the designer, so each load replaces the table's rows and drops
         ' any unsaved edits.
         Me.ASME_grundmaterialTableAdapter.Fill(Me._Databas_RENSALIXDataSet.ASME_grundmaterial)
+        ' Mono's BindingSource stays on its row after "+"; this runs after the navigator's AddNew.
+        AddHandler BindingNavigatorAddNewItem.Click, AddressOf ASME_grundmaterialBindingSource.MoveLast
 
     End Sub
     Private Sub ASME_grundmaterialBindingNavigatorSaveItem_Click(sender As System.Object, e As System.EventArgs) Handles ASME_grundmaterialBindingNavigatorSaveItem.Click

@@ -403,6 +403,7 @@ Partial Class EN_Grundmaterial
         '
         Me.SeekToolStripTextBox3A.Name = "SeekToolStripTextBox3A"
         Me.SeekToolStripTextBox3A.Size = New System.Drawing.Size(100, 25)
+        KeepDesignedWidth(Me.SeekToolStripTextBox1A, Me.SeekToolStripTextBox2A, Me.SeekToolStripTextBox3A)
         '
         'ToolStripSeparator4
         '

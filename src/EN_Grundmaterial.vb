@@ -10,6 +10,8 @@ Public Class EN_Grundmaterial
         ' Sorts ascending on the first column (ID), set before the table is filled.
         Me.EN_grundmaterialDataGridView.Sort(Me.EN_grundmaterialDataGridView.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
         Me.EN_grundmaterialTableAdapter.Fill(Me._Databas_RENSALIXDataSet._EN_grundmaterial)
+        ' Mono's BindingSource stays on its row after "+"; this runs after the navigator's AddNew.
+        AddHandler BindingNavigatorAddNewItem.Click, AddressOf EN_grundmaterialBindingSource.MoveLast
         ' The save and close buttons for the notes stay hidden until Button19 opens the standards
         ' file.
         Me.Button18.Hide()

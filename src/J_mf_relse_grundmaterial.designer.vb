@@ -325,6 +325,7 @@ Partial Class Jämförelse_grundmaterial
         '
         Me.ToolStripTextBox4.Name = "ToolStripTextBox4"
         Me.ToolStripTextBox4.Size = New System.Drawing.Size(100, 25)
+        KeepDesignedWidth(Me.ToolStripTextBox1, Me.ToolStripTextBox2, Me.ToolStripTextBox3, Me.ToolStripTextBox4)
         '
         'ToolStripSeparator5
         '

@@ -21,6 +21,8 @@ Public Class Jämförelse_grundmaterial
     Private Sub Jämförelse_grundmaterial_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' ClearBeforeFill is set, so a new Fill replaces the rows instead of adding to them.
         Me.JämförelseTableAdapter.Fill(Me._Databas_RENSALIXDataSet.Jämförelse)
+        ' Mono's BindingSource stays on its row after "+"; this runs after the navigator's AddNew.
+        AddHandler BindingNavigatorAddNewItem.Click, AddressOf JämförelseBindingSource.MoveLast
         'Hjälpform stänk
         Hjälp.Close()
     End Sub

@@ -37,6 +37,16 @@ Friend Module Module2
     Public Tillsats1, Tillsats2, Tillsats3, Tillsats4, Tillsats5, Tillsats6, Tillsats7, Tillsats8, Tillsats9, Tillsats10, Tillsats11, Tillsats12, Tillsats13, Tillsats14, Tillsats15 As String
     Public Skydd1, Skydd2 As String
     Public NamnMall_WPS, DOC As String
+
+    ''' <summary>
+    ''' Mono sizes a ToolStripTextBox to its text, so an empty search box is 0 px wide: the hosted
+    ''' box's MinimumSize keeps the width the designer gave it (called before the strip's layout).
+    ''' </summary>
+    Public Sub KeepDesignedWidth(ByVal ParamArray boxes() As ToolStripTextBox)
+        For Each box As ToolStripTextBox In boxes
+            box.TextBox.MinimumSize = New Size(box.Width, 0)
+        Next
+    End Sub
 #End Region
 
 #Region "Licens"

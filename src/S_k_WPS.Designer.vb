@@ -652,6 +652,7 @@ Partial Class Sök_WPS
         '
         Me.ToolStripTextBox10.Name = "ToolStripTextBox10"
         Me.ToolStripTextBox10.Size = New System.Drawing.Size(110, 25)
+        KeepDesignedWidth(Me.ToolStripTextBox1, Me.ToolStripTextBox2, Me.ToolStripTextBox3, Me.ToolStripTextBox4, Me.ToolStripTextBox5, Me.ToolStripTextBox6, Me.ToolStripTextBox7, Me.ToolStripTextBox8, Me.ToolStripTextBox9, Me.ToolStripTextBox10)
         '
         'KundTableAdapter
         '

@@ -275,6 +275,7 @@ Partial Class Skyddsgas
         '
         Me.SeekToolStripTextBox2.Name = "SeekToolStripTextBox2"
         Me.SeekToolStripTextBox2.Size = New System.Drawing.Size(100, 25)
+        KeepDesignedWidth(Me.SeekToolStripTextBox1, Me.SeekToolStripTextBox2)
         '
         'SkyddsgasDataGridView
         '

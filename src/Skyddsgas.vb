@@ -24,6 +24,8 @@ Public Class Skyddsgas
         ' ascending order of the first column (ID).
         Me.SkyddsgasDataGridView.Sort(Me.SkyddsgasDataGridView.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
         Me.SkyddsgasTableAdapter.Fill(Me._Databas_RENSALIXDataSet.Skyddsgas)
+        ' Mono's BindingSource stays on its row after "+"; this runs after the navigator's AddNew.
+        AddHandler BindingNavigatorAddNewItem.Click, AddressOf SkyddsgasBindingSource.MoveLast
         'Stäng Hjälp formen
         Hjälp.Close()
     End Sub

@@ -10,6 +10,8 @@ Public Class Tillsatsmaterial
         ' and this sort stays in place when Fill loads the table.
         TillsatsmaterialDataGridView.Sort(TillsatsmaterialDataGridView.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
         Me.TillsatsmaterialTableAdapter.Fill(Me._Databas_RENSALIXDataSet.Tillsatsmaterial)
+        ' Mono's BindingSource stays on its row after "+"; this runs after the navigator's AddNew.
+        AddHandler BindingNavigatorAddNewItem.Click, AddressOf TillsatsmaterialBindingSource.MoveLast
 
         ' This closes the default instance of the Hjälp form whenever this screen loads.
         Hjälp.Close()

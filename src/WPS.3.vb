@@ -474,6 +474,11 @@ Partial Public Class WPS
         Me.JämförelseTableAdapter.Fill(Me._Databas_RENSALIXDataSet.Jämförelse)
         EN_grundmaterialDataGridView.Sort(EN_grundmaterialDataGridView.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
         Me.EN_grundmaterialTableAdapter.Fill(Me._Databas_RENSALIXDataSet._EN_grundmaterial)
+        ' Mono's BindingSource stays on its row after "+"; this runs after the navigators' AddNew.
+        AddHandler BindingNavigatorAddNewItem.Click, AddressOf EN_grundmaterialBindingSource.MoveLast
+        AddHandler BindingNavigatorAddNewItem1.Click, AddressOf JämförelseBindingSource.MoveLast
+        AddHandler BindingNavigatorAddNewItem2.Click, AddressOf ASME_grundmaterialBindingSource.MoveLast
+        AddHandler BindingNavigatorAddNewItem3.Click, AddressOf TillsatsmaterialBindingSource.MoveLast
 
         Dim g As Graphics = Me.CreateGraphics()
         ' 96 DPI corresponds to 100% display scaling; anything higher triggers the warning.

@@ -95,6 +95,31 @@ Public Class DataTests
         Assert.Empty(fil.Select("Material_Nr = '" & borttagen & "'"))
     End Sub
 
+    ' "+" moves to the row it adds, so what is typed next goes into the new row and the row the
+    ' form stood on keeps its values.
+    <Fact>
+    Public Sub PlusMovesToTheNewRowAndLeavesTheRowBefore()
+        Dim f = SelriLia.My.Forms.EN_Grundmaterial
+        f.Show()
+        Dim antal As Integer = f.EN_grundmaterialBindingSource.Count
+        Dim före As String = f.Material_NrTextBox.Text
+        f.BindingNavigatorAddNewItem.PerformClick()
+        f.Material_NrTextBox.Text = "1.4547"
+        Spara(f)
+        Dim fil As DataTable = ENFrånFilen()
+        Assert.Equal(antal + 1, fil.Rows.Count)
+        Assert.Single(fil.Select("Material_Nr = '" & före & "'"))
+        Assert.Single(fil.Select("Material_Nr = '1.4547'"))
+    End Sub
+
+    ' An empty search box shows at the width it was designed with, so it can be seen and clicked.
+    <Fact>
+    Public Sub EmptySearchBoxShowsAtItsDesignedWidth()
+        Dim s = SelriLia.My.Forms.Sök_WPS
+        Svara(Sub() s.Show())
+        Assert.Equal(150, s.ToolStripTextBox1.Width)
+    End Sub
+
     ' Each search shows its matches in the grid and the bound boxes, also when it starts from the
     ' last row and after a search that found nothing.
     <Fact>
