@@ -14,6 +14,8 @@ Partial Public Class Lista1
 
 
         Try
+            ' Mono's print dialog leaves its own PrintController, which the preview would print with.
+            PrintDocument1.PrintController = New Printing.StandardPrintController
             PrintPreviewDialog1.Document = PrintDocument1
             ' The preview lays pages out when it is shown, so orientation must be set before
             ' ShowDialog or the preview comes out in portrait.
@@ -36,6 +38,8 @@ Partial Public Class Lista1
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
         Try
             Dim PrintDialog1 As New PrintDialog()
+            ' Mono's preview leaves its own PrintController, which a print would go to.
+            PrintDocument1.PrintController = New Printing.StandardPrintController
             PrintDialog1.Document = PrintDocument1
             ' Set before the dialog opens so the printer settings it shows start out in landscape.
             PrintDocument1.DefaultPageSettings.Landscape = True ' landscape mode

@@ -170,6 +170,8 @@ Partial Public Class WPS
         GroupBox10.Hide()
         GroupBox5.Location = New System.Drawing.Point(10, 740)
         GroupBox6.Show()
+        ' Mono leaves a group box shown after the start behind the page it lies on.
+        GroupBox6.BringToFront()
         ' GroupBox6 goes 80 pixels below GroupBox5, in the space left by hiding GroupBox10.
         GroupBox6.Location = New System.Drawing.Point(10, 820)
         Label135.Focus()

@@ -486,6 +486,8 @@ Partial Public Class WPS
 
         GroupBox5.Location = New Point(10, 740)
         GroupBox10.Show()
+        ' Mono leaves a group box shown after the start behind the page it lies on.
+        GroupBox10.BringToFront()
         GroupBox10.Location = New Point(10, 820)
         GroupBox6.Hide()
     End Sub

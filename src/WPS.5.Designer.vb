@@ -354,6 +354,7 @@ Partial Class WPS
         Me.Label137.Size = New System.Drawing.Size(120, 20)
         Me.Label137.Name = "Label137"
         Me.Label137.TabIndex = 344
+        Me.Label137.Text = "2"
         '
         'Label138
         '
@@ -906,6 +907,7 @@ Partial Class WPS
         Me.PictureBox1.Name = "PictureBox1"
         Me.PictureBox1.TabIndex = 346
         Me.PictureBox1.TabStop = False
+        Me.PictureBox1.WaitOnLoad = True
         '
         'Button24
         '

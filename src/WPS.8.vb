@@ -216,6 +216,9 @@ Partial Public Class WPS
         If Me.licens.valid Then
             Try
                 Dim todialog As New PrintDialog
+                ' Mono's print and preview dialogs leave their own PrintController on a document,
+                ' so each job starts from the default one.
+                PrintDocument1.PrintController = New Printing.StandardPrintController
                 todialog.Document = PrintDocument1
                 Dim result As DialogResult = todialog.ShowDialog()
                 If result = DialogResult.OK Then
@@ -228,6 +231,7 @@ Partial Public Class WPS
                         todialog2.Document = WPS_sid2.PrintDocument2
                         If result = DialogResult.OK Then
                         End If
+                        WPS_sid2.PrintDocument2.PrintController = New Printing.StandardPrintController
                         WPS_sid2.PrintDocument2.Print()
                     End If
                 End If

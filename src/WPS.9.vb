@@ -233,6 +233,8 @@ Partial Public Class WPS
     ''' </summary>
     Private Sub FörhandsgranskaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FörhandsgranskaToolStripMenuItem.Click
         Try
+            ' Mono's print dialog leaves its own PrintController, which the preview would print with.
+            PrintDocument1.PrintController = New Printing.StandardPrintController
             PrintPreviewDialog1.Document = PrintDocument1
             ' The preview window is forced to 1000x900 before it is shown, so both pages open at
             ' the same size.

@@ -263,4 +263,39 @@ Public Class MainFormTests
             w.Btb_Close.PerformClick()
         End Try
     End Sub
+
+    ' "Spara skiss" saves the sketch and opens page two each time it is clicked: the sketch's
+    ' ImageLocation, set twice on each save, is loaded at once and not by a background load.
+    <Fact>
+    Public Sub SparaSkissOpensPageTwoEachTime()
+        Dim w = Huvudform()
+        Dim sid2 = SelriLia.My.Forms.WPS_sid2
+        For i As Integer = 1 To 2
+            w.ToolStripButton12.PerformClick()
+            Assert.True(sid2.Visible)
+            sid2.TillWPSSid1ToolStripButton.PerformClick()
+        Next
+    End Sub
+
+    ' The groups that "Flytta rader svetsparametrar" and "Skriv av WPQR" open are seen on the
+    ' screen in front of the page they lie on.
+    <Fact>
+    Public Sub OpenedGroupsShowInFrontOfThePage()
+        Dim w = Huvudform()
+        w.Location = Point.Empty ' the whole page on the screen
+        For Each par In {Tuple.Create(Of ToolStripItem, GroupBox)(w.FlyttaRaderSvetsparametrarToolStripMenuItem, w.GroupBox6),
+                         Tuple.Create(Of ToolStripItem, GroupBox)(w.Skriv_av_wpqr, w.GroupBox10)}
+            par.Item1.PerformClick()
+            Dim punkt = par.Item2.PointToScreen(New Point(par.Item2.Width - 10, 20))
+            Using skärm As New Bitmap(1, 1), g = Graphics.FromImage(skärm)
+                Dim klocka = Diagnostics.Stopwatch.StartNew()
+                Do
+                    Application.DoEvents()
+                    g.CopyFromScreen(punkt, Point.Empty, New Size(1, 1))
+                Loop Until Ritad(skärm, 0, 0, par.Item2.BackColor) OrElse klocka.ElapsedMilliseconds > 2000
+                Assert.True(Ritad(skärm, 0, 0, par.Item2.BackColor))
+            End Using
+        Next
+        w.GroupBox10.Hide()
+    End Sub
 End Class
