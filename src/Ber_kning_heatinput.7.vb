@@ -372,39 +372,10 @@ Partial Public Class Beräkning_heatinput
 
     End Sub
 
-    Private Sub TextBox1B_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1B.Click
-        If TextBox1B.CanSelect Then
-            TextBox1B.Clear()
-        End If
-    End Sub
-
-    Private Sub TextBox2B_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox2B.Click
-        If TextBox2B.CanSelect Then
-            TextBox2B.Clear()
-        End If
-    End Sub
-
-    Private Sub TextBox3B_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox3B.Click
-        If TextBox3B.CanSelect Then
-            TextBox3B.Clear()
-        End If
-    End Sub
-
-    Private Sub TextBox4B_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox4B.Click
-        If TextBox4B.CanSelect Then
-            TextBox4B.Clear()
-        End If
-    End Sub
-
-    Private Sub TextBox11B_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox11B.Click
-        If TextBox11B.CanSelect Then
-            TextBox11B.Clear()
-        End If
-    End Sub
-
-    Private Sub TextBox12B_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox12B.Click
-        If TextBox12B.CanSelect Then
-            TextBox12B.Clear()
+    Private Sub TextBoxB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1B.Click, TextBox2B.Click, TextBox3B.Click, TextBox4B.Click, TextBox11B.Click, TextBox12B.Click
+        Dim ruta As TextBox = CType(sender, TextBox)
+        If ruta.CanSelect Then
+            ruta.Clear()
         End If
     End Sub
 

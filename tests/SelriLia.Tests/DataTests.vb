@@ -75,12 +75,16 @@ Public Class DataTests
         f.Show()
         Dim antal As Integer = f.EN_grundmaterialBindingSource.Count
         Assert.True(antal > 0)
+        Dim före As String = f.Material_NrTextBox.Text
+        ' "+" moves to the row it adds, so what is typed next goes into the new row and the row the
+        ' form stood on keeps its values.
         f.BindingNavigatorAddNewItem.PerformClick()
-        f.BindingNavigatorMoveLastItem.PerformClick()
         f.Material_NrTextBox.Text = "1.4571"
         f.StandardTextBox.Text = "EN 10028 -7"
         f.BeteckningTextBox.Text = "X6CrNiMoTi17-12-2"
         Spara(f)
+        Assert.Equal(antal + 1, ENFrånFilen().Rows.Count)
+        Assert.Single(ENFrånFilen().Select("Material_Nr = '" & före & "'"))
         ' The new row keeps the number the file gave it, so a second change reaches the same row.
         f.GruppTextBox.Text = "8.1"
         Spara(f)
@@ -93,23 +97,6 @@ Public Class DataTests
         Assert.Equal(antal, fil.Rows.Count)
         Assert.Equal("8.1", fil.Select("Material_Nr = '1.4571'").Single()("Grupp"))
         Assert.Empty(fil.Select("Material_Nr = '" & borttagen & "'"))
-    End Sub
-
-    ' "+" moves to the row it adds, so what is typed next goes into the new row and the row the
-    ' form stood on keeps its values.
-    <Fact>
-    Public Sub PlusMovesToTheNewRowAndLeavesTheRowBefore()
-        Dim f = SelriLia.My.Forms.EN_Grundmaterial
-        f.Show()
-        Dim antal As Integer = f.EN_grundmaterialBindingSource.Count
-        Dim före As String = f.Material_NrTextBox.Text
-        f.BindingNavigatorAddNewItem.PerformClick()
-        f.Material_NrTextBox.Text = "1.4547"
-        Spara(f)
-        Dim fil As DataTable = ENFrånFilen()
-        Assert.Equal(antal + 1, fil.Rows.Count)
-        Assert.Single(fil.Select("Material_Nr = '" & före & "'"))
-        Assert.Single(fil.Select("Material_Nr = '1.4547'"))
     End Sub
 
     ' An empty search box shows at the width it was designed with, so it can be seen and clicked.

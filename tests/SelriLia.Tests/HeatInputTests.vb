@@ -59,19 +59,6 @@ Public Class HeatInputTests
     End Sub
 
     <Fact>
-    Public Sub ButtWeldValidityRangeForAThickness()
-        Using f = Visad()
-            f.RadioButton9.Checked = True
-            f.TextBox1.Text = "20"
-            Klicka(f.Button16)
-
-            ' ISO 15614-1 multi-run butt weld, t = 20: 10 to 40 mm.
-            Assert.Equal(10.0, CDbl(f.Label1.Text))
-            Assert.Equal(40.0, CDbl(f.Label2.Text))
-        End Using
-    End Sub
-
-    <Fact>
     Public Sub ThickFilletWeldsLeaveTheButtWeldRange()
         Using f = Visad()
             f.RadioButton9.Checked = True
@@ -84,6 +71,7 @@ Public Class HeatInputTests
 
             Assert.Equal("5.00", f.Label17.Text.Replace(",", "."))
             Assert.Equal("Och uppåt", f.Label22.Text)
+            ' ISO 15614-1 multi-run butt weld, t = 20: 10 to 40 mm.
             Assert.Equal(10.0, CDbl(f.Label1.Text))
             Assert.Equal(40.0, CDbl(f.Label2.Text))
         End Using
