@@ -21,6 +21,8 @@ Public Class ASME_Grundmaterial
             ' Validate and EndEdit must run before Update. Without them the value still being
             ' typed, or the current row's pending edit, is not in the DataTable and is not saved.
             Me.Validate()
+            ' Mono does not implement Validate; the grid commits the cell still being typed.
+            Me.ASME_grundmaterialDataGridView.EndEdit()
             Me.ASME_grundmaterialBindingSource.EndEdit()
             Me.ASME_grundmaterialTableAdapter.Update(Me._Databas_RENSALIXDataSet.ASME_grundmaterial)
             MsgBox("Uppdatering OK")

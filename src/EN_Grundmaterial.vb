@@ -25,6 +25,8 @@ Public Class EN_Grundmaterial
             ' Validate and EndEdit commit the edit still open in the bound text boxes. Without
             ' them, Update would not send the current row's changes.
             Me.Validate()
+            ' Mono does not implement Validate; the grid commits the cell still being typed.
+            Me.EN_grundmaterialDataGridView.EndEdit()
             Me.EN_grundmaterialBindingSource.EndEdit()
             Me.EN_grundmaterialTableAdapter.Update(Me._Databas_RENSALIXDataSet._EN_grundmaterial)
             MsgBox("Uppdatering OK")

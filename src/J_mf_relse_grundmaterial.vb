@@ -6,6 +6,8 @@ Public Class Jämförelse_grundmaterial
             ' Validate pushes the focused text box's value into its binding before the edit is
             ' committed.
             Me.Validate()
+            ' Mono does not implement Validate; the grid commits the cell still being typed.
+            Me.JämförelseDataGridView.EndEdit()
             ' EndEdit writes the row still being edited into the table, so Update below also saves
             ' that last change.
             Me.JämförelseBindingSource.EndEdit()

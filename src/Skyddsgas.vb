@@ -10,6 +10,8 @@ Public Class Skyddsgas
             ' Validate and EndEdit push an edit still open in a text box or grid cell into the
             ' row, so the last change is saved too.
             Me.Validate()
+            ' Mono does not implement Validate; the grid commits the cell still being typed.
+            Me.SkyddsgasDataGridView.EndEdit()
             Me.SkyddsgasBindingSource.EndEdit()
             Me.SkyddsgasTableAdapter.Update(Me._Databas_RENSALIXDataSet.Skyddsgas)
             MsgBox("Uppdatering OK")

@@ -23,6 +23,8 @@ Public Class Tillsatsmaterial
             ' Validate and EndEdit commit the edit still open in a text box or grid cell. Without
             ' them, Update would not save the last change.
             Me.Validate()
+            ' Mono does not implement Validate; the grid commits the cell still being typed.
+            Me.TillsatsmaterialDataGridView.EndEdit()
             Me.TillsatsmaterialBindingSource.EndEdit()
             ' Update writes every added, changed and deleted row of the table. Any failure shows
             ' only the generic message below.

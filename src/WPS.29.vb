@@ -353,6 +353,8 @@ Partial Public Class WPS
             ' the current row into the table, and only then does Update see the change. Skipping
             ' either step leaves the row being edited unsaved.
             Me.Validate()
+            ' Mono does not implement Validate; the grid commits the cell still being typed.
+            Me.EN_grundmaterialDataGridView.EndEdit()
             Me.EN_grundmaterialBindingSource.EndEdit()
             ' Writes the added, changed and deleted rows of this one table only. The other tables
             ' keep their pending changes until their own save button is pressed.
@@ -367,6 +369,8 @@ Partial Public Class WPS
     Private Sub JämförelseBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles JämförelseBindingNavigatorSaveItem.Click
         Try
             Me.Validate()
+            ' Mono does not implement Validate; the grid commits the cell still being typed.
+            Me.JämförelseDataGridView.EndEdit()
             Me.JämförelseBindingSource.EndEdit()
             Me.JämförelseTableAdapter.Update(Me._Databas_RENSALIXDataSet.Jämförelse)
             MsgBox("Uppdatering OK")
@@ -379,6 +383,8 @@ Partial Public Class WPS
     Private Sub ASME_grundmaterialBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles ASME_grundmaterialBindingNavigatorSaveItem.Click
         Try
             Me.Validate()
+            ' Mono does not implement Validate; the grid commits the cell still being typed.
+            Me.ASME_grundmaterialDataGridView.EndEdit()
             Me.ASME_grundmaterialBindingSource.EndEdit()
             Me.ASME_grundmaterialTableAdapter.Update(Me._Databas_RENSALIXDataSet.ASME_grundmaterial)
             MsgBox("Uppdatering OK")
@@ -391,6 +397,8 @@ Partial Public Class WPS
     Private Sub TillsatsmaterialBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles TillsatsmaterialBindingNavigatorSaveItem.Click
         Try
             Me.Validate()
+            ' Mono does not implement Validate; the grid commits the cell still being typed.
+            Me.TillsatsmaterialDataGridView.EndEdit()
             Me.TillsatsmaterialBindingSource.EndEdit()
             Me.TillsatsmaterialTableAdapter.Update(Me._Databas_RENSALIXDataSet.Tillsatsmaterial)
             MsgBox("Uppdatering OK")

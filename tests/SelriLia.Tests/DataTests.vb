@@ -62,11 +62,9 @@ Public Class DataTests
         Return ds.Kund
     End Function
 
-    ' The save button does Validate, EndEdit and Update, then reports in a message box.
+    ' Clicks the navigator's save button; its message box is closed.
     Private Shared Sub Spara(ByVal f As SelriLia.EN_Grundmaterial)
-        f.Validate()
-        f.EN_grundmaterialBindingSource.EndEdit()
-        f.EN_grundmaterialTableAdapter.Update(f._Databas_RENSALIXDataSet._EN_grundmaterial)
+        Svara(AddressOf f.EN_grundmaterialBindingNavigatorSaveItem.PerformClick)
     End Sub
 
     <Fact>
@@ -97,6 +95,19 @@ Public Class DataTests
         Assert.Equal(antal, fil.Rows.Count)
         Assert.Equal("8.1", fil.Select("Material_Nr = '1.4571'").Single()("Grupp"))
         Assert.Empty(fil.Select("Material_Nr = '" & borttagen & "'"))
+    End Sub
+
+    ' A value still being typed in a grid cell is saved without leaving the cell.
+    <Fact>
+    Public Sub ValueTypedInAGridCellIsSavedWithoutLeavingIt()
+        Dim f = SelriLia.My.Forms.EN_Grundmaterial
+        f.Show()
+        Dim grid = f.EN_grundmaterialDataGridView
+        grid.CurrentCell = grid.Rows(0).Cells(grid.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = "Beteckning").Index)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = "P355NH"
+        Spara(f)
+        Assert.Equal("P355NH", ENFrånFilen().Select("ID = " & grid.Rows(0).Cells(0).Value).Single()("Beteckning"))
     End Sub
 
     ' An empty search box shows at the width it was designed with, so it can be seen and clicked.
