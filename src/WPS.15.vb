@@ -110,7 +110,7 @@ Partial Public Class WPS
 
     End Sub
 
-    ' Frihandsverktygen: ett drag med valt verktyg i dType blir en figur i myAL
+    ' The freehand tools: a drag with the tool chosen in dType becomes a shape in myAL.
     Private Sub PictureBox1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseDown
         Select Case dType
             Case "Line", "Rect", "Ellipse", "Curve", "Erase"
