@@ -33,25 +33,31 @@ Public Class ASME_Grundmaterial
 
     Private Sub SeekToolStripTextBox1_TextChanged(sender As System.Object, e As System.EventArgs) Handles SeekToolStripTextBox1.TextChanged
         Dim FilterString As String = CType(sender, ToolStripTextBox).Text.TrimStart()
-        If Not FilterString Is String.Empty Then
+        If FilterString <> String.Empty Then
             ' Each search box replaces the whole filter, so only the box typed in last takes
-            ' effect. Single quotes are doubled for the DataView expression, so O'B becomes
-            ' "UNS_number like'O''B%'", a prefix match.
-            ASME_grundmaterialBindingSource.Filter = "UNS_number like'" & FilterString.Replace("'", "''") & "%'"
+            ' effect. EscapeLike keeps the typed text literal, so O'B becomes
+            ' "UNS_number like'O''B%'", a prefix match. An emptied box shows every row again.
+            ASME_grundmaterialBindingSource.Filter = "UNS_number like'" & EscapeLike(FilterString) & "%'"
+        Else
+            ASME_grundmaterialBindingSource.RemoveFilter()
         End If
     End Sub
 
     Private Sub SeekToolStripTextBox2_TextChanged(sender As System.Object, e As System.EventArgs) Handles SeekToolStripTextBox2.TextChanged
         Dim FilterString As String = CType(sender, ToolStripTextBox).Text.TrimStart()
-        If Not FilterString Is String.Empty Then
-            ASME_grundmaterialBindingSource.Filter = "Nominal_Composition like'" & FilterString.Replace("'", "''") & "%'"
+        If FilterString <> String.Empty Then
+            ASME_grundmaterialBindingSource.Filter = "Nominal_Composition like'" & EscapeLike(FilterString) & "%'"
+        Else
+            ASME_grundmaterialBindingSource.RemoveFilter()
         End If
     End Sub
 
     Private Sub SeekToolStripTextBox3_TextChanged(sender As System.Object, e As System.EventArgs) Handles SeekToolStripTextBox3.TextChanged
         Dim FilterString As String = CType(sender, ToolStripTextBox).Text.TrimStart()
-        If Not FilterString Is String.Empty Then
-            ASME_grundmaterialBindingSource.Filter = "Grupp_EN like'" & FilterString.Replace("'", "''") & "%'"
+        If FilterString <> String.Empty Then
+            ASME_grundmaterialBindingSource.Filter = "Grupp_EN like'" & EscapeLike(FilterString) & "%'"
+        Else
+            ASME_grundmaterialBindingSource.RemoveFilter()
         End If
     End Sub
 

@@ -47,6 +47,25 @@ Friend Module Module2
             box.TextBox.MinimumSize = New Size(box.Width, 0)
         Next
     End Sub
+
+    ''' <summary>
+    ''' Makes typed search text literal inside a LIKE filter: quotes are doubled, and brackets and
+    ''' the wildcards * and % are each put in brackets, so S*5 gives S[*]5.
+    ''' </summary>
+    Public Function EscapeLike(ByVal text As String) As String
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In text
+            Select Case c
+                Case "["c, "]"c, "*"c, "%"c
+                    sb.Append("[").Append(c).Append("]")
+                Case "'"c
+                    sb.Append("''")
+                Case Else
+                    sb.Append(c)
+            End Select
+        Next
+        Return sb.ToString()
+    End Function
 #End Region
 
 #Region "Licens"
