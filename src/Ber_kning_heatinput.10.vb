@@ -422,12 +422,13 @@ Partial Public Class Beräkning_heatinput
             'När man vill komma åt filen via wordpat och skriva text i
             Dim psi As New ProcessStartInfo
             ' With UseShellExecute left at its default of true, the Windows shell resolves the
-            ' bare WordPad name, so no full path is needed. The empty Catch swallows any failure
-            ' to start it.
+            ' bare WordPad name, so no full path is needed. The Catch shows any failure to start
+            ' it in a message.
             psi.FileName = "Wordpad.EXE"
             psi.Arguments = NamnMall_WPS
             Process.Start(psi)
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     ''' <summary>
