@@ -179,6 +179,9 @@ Partial Public Class Beräkning_heatinput
 
         Try
             If RadioButton4.Checked = True And Button1.CanSelect = True Then
+                Dim increas1 As Single
+                increas1 = TextBox17A.Text * TextBox4B.Text * 0.01
+                Dim referens As Double = CDbl(TextBox5A.Text)
 
                 ' CDbl is needed because + on two strings would join them instead of adding them.
                 ' The minus on the next line converts to numbers by itself. TextBox10A is taken
@@ -189,8 +192,6 @@ Partial Public Class Beräkning_heatinput
                 TextBox12A.Text = CDbl(TextBox11A.Text) + CDbl(TextBox2B.Text)
                 TextBox11A.Text = TextBox11A.Text - TextBox12B.Text
                 'backing
-                Dim increas1 As Single
-                increas1 = TextBox17A.Text * TextBox4B.Text * 0.01
                 TextBox18A.Text = TextBox17A.Text + increas1
                 TextBox17A.Text = TextBox17A.Text - increas1
                 ' tigrot
@@ -199,9 +200,9 @@ Partial Public Class Beräkning_heatinput
                 Dim calcEtkf As Single
                 calcEtkf = TextBox9A.Text * TextBox11A.Text * 0.06
                 Dim calcErot As Single
-                calcErot = TextBox17A.Text / TextBox5A.Text
+                calcErot = TextBox17A.Text / referens
                 Dim calcErotf As Single
-                calcErotf = TextBox18A.Text / TextBox5A.Text
+                calcErotf = TextBox18A.Text / referens
                 TextBox14A.Text = calcEtkr / calcErotf
                 TextBox15A.Text = calcEtkf / calcErot
                 TextBox14A.Text = FormatNumber(TextBox14A.Text, 1)
@@ -229,6 +230,9 @@ Partial Public Class Beräkning_heatinput
 
         Try
             If RadioButton5.Checked = True And Button1.CanSelect = True Then
+                Dim increas1 As Single
+                increas1 = TextBox17A.Text * TextBox4B.Text * 0.01
+                Dim referens As Double = CDbl(TextBox5A.Text)
                 ' The same widening as the RadioButton4 block, without clearing TextBox3B and
                 ' Label3B afterwards.
                 TextBox10A.Text = CDbl(TextBox9A.Text) + CDbl(TextBox1B.Text)
@@ -236,8 +240,6 @@ Partial Public Class Beräkning_heatinput
                 TextBox12A.Text = CDbl(TextBox11A.Text) + CDbl(TextBox2B.Text)
                 TextBox11A.Text = TextBox11A.Text - TextBox12B.Text
                 'backing
-                Dim increas1 As Single
-                increas1 = TextBox17A.Text * TextBox4B.Text * 0.01
                 TextBox18A.Text = TextBox17A.Text + increas1
                 TextBox17A.Text = TextBox17A.Text - increas1
                 ' tigrot
@@ -246,9 +248,9 @@ Partial Public Class Beräkning_heatinput
                 Dim calcEtkf As Single
                 calcEtkf = TextBox9A.Text * TextBox11A.Text * 0.06
                 Dim calcErot As Single
-                calcErot = TextBox17A.Text / TextBox5A.Text
+                calcErot = TextBox17A.Text / referens
                 Dim calcErotf As Single
-                calcErotf = TextBox18A.Text / TextBox5A.Text
+                calcErotf = TextBox18A.Text / referens
                 TextBox14A.Text = calcEtkr / calcErotf
                 TextBox15A.Text = calcEtkf / calcErot
                 TextBox14A.Text = FormatNumber(TextBox14A.Text, 1)
