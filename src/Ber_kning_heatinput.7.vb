@@ -454,9 +454,9 @@ Partial Public Class Beräkning_heatinput
     Private Sub RadioButton4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton4.CheckedChanged
         Try
             ' Created is False while the designer code runs, so a Checked value set at startup
-            ' does not trigger this setup. The block tests only Created, not Checked, so it also
-            ' runs when RadioButton4 is unchecked.
-            If RadioButton4.Created Then
+            ' does not trigger this setup. The block also tests Checked, so it does not run when
+            ' RadioButton4 is unchecked.
+            If RadioButton4.Created AndAlso RadioButton4.Checked Then
                 RadioButton4.Text = "Gör om till WPS"
                 RadioButton4.BackColor = Color.GreenYellow
                 RadioButton4.ForeColor = Color.Black
@@ -518,9 +518,9 @@ Partial Public Class Beräkning_heatinput
 
         Try
             ' Each combo's text is converted to a number for the compare. Empty or non-numeric
-            ' text throws, and the Catch then skips every remaining check, so a bad ComboBox1A
-            ' stops highlighting in all later groups too. And does not short-circuit, so the
-            ' conversion happens even when RadioButton4 is unchecked. This block only turns fields
+            ' text throws, and the Catch then skips the remaining checks for that combo only, as
+            ' each group has its own Try. And does not short-circuit, so the conversion happens
+            ' even when RadioButton4 is unchecked. This block only turns fields
             ' green and never turns them back; the group clear buttons reset them to white.
             If RadioButton4.Checked And ComboBox1A.Text = 12 Then
                 TextBox8A.BackColor = Color.GreenYellow
@@ -554,6 +554,11 @@ Partial Public Class Beräkning_heatinput
             If RadioButton4.Checked And ComboBox1A.Text = 138 Then
                 TextBox8A.BackColor = Color.GreenYellow
             End If
+        Catch ex As Exception
+
+        End Try
+
+        Try
 
             ' The highlighted box sits at the same place in each 15-box group: TextBox8A, then 8 +
             ' 15 = 23, then 38, 53, 68 and 83. The process numbers in the list are the same for
@@ -590,6 +595,11 @@ Partial Public Class Beräkning_heatinput
             If RadioButton4.Checked And ComboBox2A.Text = 138 Then
                 TextBox23A.BackColor = Color.GreenYellow
             End If
+        Catch ex As Exception
+
+        End Try
+
+        Try
 
             If RadioButton4.Checked And ComboBox3A.Text = 12 Then
                 TextBox38A.BackColor = Color.GreenYellow
@@ -623,6 +633,11 @@ Partial Public Class Beräkning_heatinput
             If RadioButton4.Checked And ComboBox3A.Text = 138 Then
                 TextBox38A.BackColor = Color.GreenYellow
             End If
+        Catch ex As Exception
+
+        End Try
+
+        Try
 
             If RadioButton4.Checked And ComboBox4A.Text = 12 Then
                 TextBox53A.BackColor = Color.GreenYellow
@@ -656,6 +671,11 @@ Partial Public Class Beräkning_heatinput
             If RadioButton4.Checked And ComboBox4A.Text = 138 Then
                 TextBox53A.BackColor = Color.GreenYellow
             End If
+        Catch ex As Exception
+
+        End Try
+
+        Try
 
             If RadioButton4.Checked And ComboBox5A.Text = 12 Then
                 TextBox68A.BackColor = Color.GreenYellow
@@ -689,6 +709,11 @@ Partial Public Class Beräkning_heatinput
             If RadioButton4.Checked And ComboBox5A.Text = 138 Then
                 TextBox68A.BackColor = Color.GreenYellow
             End If
+        Catch ex As Exception
+
+        End Try
+
+        Try
 
 
             If RadioButton4.Checked And ComboBox6A.Text = 12 Then
