@@ -40,26 +40,33 @@ Public Class EN_Grundmaterial
     End Sub
     Private Sub SeekToolStripTextBox1A_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SeekToolStripTextBox1A.TextChanged
         Dim s As String = CType(sender, ToolStripTextBox).Text.TrimStart()
-        If s IsNot String.Empty Then
-            ' Doubling each apostrophe keeps a typed quote from ending the literal. The trailing %
-            ' makes this a prefix match, so typing 1.4 gives the filter Material_nr like'1.4%'.
-            ' Each search box replaces the filter set by the others, so searches never combine.
-            Me.EN_grundmaterialBindingSource.Filter = "Material_nr like'" & s.Replace("'", "''") & "%'"
+        If s <> String.Empty Then
+            ' EscapeLike keeps a typed quote or wildcard literal, and an emptied box shows every row
+            ' again. The trailing % makes this a prefix match, so typing 1.4 gives the filter
+            ' Material_nr like'1.4%'. Each search box replaces the filter set by the others, so
+            ' searches never combine.
+            Me.EN_grundmaterialBindingSource.Filter = "Material_nr like'" & EscapeLike(s) & "%'"
+        Else
+            Me.EN_grundmaterialBindingSource.RemoveFilter()
         End If
 
     End Sub
 
     Private Sub SeekToolStripTextBox2A_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SeekToolStripTextBox2A.TextChanged
         Dim s As String = CType(sender, ToolStripTextBox).Text.TrimStart()
-        If s IsNot String.Empty Then
-            Me.EN_grundmaterialBindingSource.Filter = "Beteckning like'" & s.Replace("'", "''") & "%'"
+        If s <> String.Empty Then
+            Me.EN_grundmaterialBindingSource.Filter = "Beteckning like'" & EscapeLike(s) & "%'"
+        Else
+            Me.EN_grundmaterialBindingSource.RemoveFilter()
         End If
     End Sub
 
     Private Sub SeekToolStripTextBox3A_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SeekToolStripTextBox3A.TextChanged
         Dim s As String = CType(sender, ToolStripTextBox).Text.TrimStart()
-        If s IsNot String.Empty Then
-            Me.EN_grundmaterialBindingSource.Filter = "Grupp like'" & s.Replace("'", "''") & "%'"
+        If s <> String.Empty Then
+            Me.EN_grundmaterialBindingSource.Filter = "Grupp like'" & EscapeLike(s) & "%'"
+        Else
+            Me.EN_grundmaterialBindingSource.RemoveFilter()
         End If
     End Sub
 
