@@ -194,6 +194,8 @@ Partial Public Class Beräkning_heatinput
         Try
             If RadioButton4.Checked = True And Button6.CanSelect = True Then
 
+                Dim pythia As Single = TextBox92A.Text * TextBox4B.Text * 0.01
+                Dim referens As Double = CDbl(TextBox80A.Text)
                 ' CDbl is needed because + on two strings joins them, so "200" + "20" gives
                 ' "20020", while - converts them to numbers. 1B and 2B raise 85A and 87A above the
                 ' entered values, and 11B and 12B lower 84A and 86A.
@@ -201,14 +203,13 @@ Partial Public Class Beräkning_heatinput
                 TextBox84A.Text = TextBox84A.Text - TextBox11B.Text
                 TextBox87A.Text = CDbl(TextBox86A.Text) + CDbl(TextBox2B.Text)
                 TextBox86A.Text = TextBox86A.Text - TextBox12B.Text
-                Dim pythia As Single = TextBox92A.Text * TextBox4B.Text * 0.01
                 TextBox93A.Text = TextBox92A.Text + pythia
                 TextBox92A.Text = TextBox92A.Text - pythia
                 ' beräkning 2 gällande
                 Dim grekland As Single = TextBox85A.Text * TextBox87A.Text * 0.06
                 Dim Swe As Single = TextBox84A.Text * TextBox86A.Text * 0.06
-                Dim pythia1 As Single = TextBox92A.Text / TextBox80A.Text
-                Dim pythia2 As Single = TextBox93A.Text / TextBox80A.Text
+                Dim pythia1 As Single = TextBox92A.Text / referens
+                Dim pythia2 As Single = TextBox93A.Text / referens
                 TextBox89A.Text = grekland / pythia2
                 TextBox90A.Text = Swe / pythia1
                 TextBox89A.Text = FormatNumber(TextBox89A.Text, 1)
@@ -236,18 +237,19 @@ Partial Public Class Beräkning_heatinput
 
         Try
             If RadioButton5.Checked = True And Button6.CanSelect = True Then
+                Dim pythia As Single = TextBox92A.Text * TextBox4B.Text * 0.01
+                Dim referens As Double = CDbl(TextBox80A.Text)
                 TextBox85A.Text = CDbl(TextBox84A.Text) + CDbl(TextBox1B.Text)
                 TextBox84A.Text = TextBox84A.Text - TextBox11B.Text
                 TextBox87A.Text = CDbl(TextBox86A.Text) + CDbl(TextBox2B.Text)
                 TextBox86A.Text = TextBox86A.Text - TextBox12B.Text
-                Dim pythia As Single = TextBox92A.Text * TextBox4B.Text * 0.01
                 TextBox93A.Text = TextBox92A.Text + pythia
                 TextBox92A.Text = TextBox92A.Text - pythia
                 ' beräkning 2 gällande
                 Dim grekland As Single = TextBox85A.Text * TextBox87A.Text * 0.06
                 Dim Swe As Single = TextBox84A.Text * TextBox86A.Text * 0.06
-                Dim pythia1 As Single = TextBox92A.Text / TextBox80A.Text
-                Dim pythia2 As Single = TextBox93A.Text / TextBox80A.Text
+                Dim pythia1 As Single = TextBox92A.Text / referens
+                Dim pythia2 As Single = TextBox93A.Text / referens
                 TextBox89A.Text = grekland / pythia2
                 TextBox90A.Text = Swe / pythia1
                 TextBox89A.Text = FormatNumber(TextBox89A.Text, 1)
