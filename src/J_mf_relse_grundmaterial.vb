@@ -35,13 +35,14 @@ Public Class Jämförelse_grundmaterial
         Dim Sök As String
         Sök = CType(sender, ToolStripTextBox).Text.TrimStart
         'trim starta tecken
-        If Sök IsNot String.Empty Then
+        If Sök <> String.Empty Then
             ' Each box sets Filter on its own, so only the box typed in last narrows the list.
-            ' Doubling single quotes keeps the typed text inside the quoted literal, and the
+            ' EscapeLike keeps the typed text inside the quoted literal, and the
             ' trailing % makes it a prefix match: typing 304 gives "UNS like'304%'". The UNS
             ' column is the one shown under the Material header.
-            JämförelseBindingSource.Filter = "UNS like'" & Sök.Replace("'", "''") & "%'"
-
+            JämförelseBindingSource.Filter = "UNS like'" & EscapeLike(Sök) & "%'"
+        Else
+            JämförelseBindingSource.RemoveFilter()
         End If
     End Sub
 
@@ -49,9 +50,10 @@ Public Class Jämförelse_grundmaterial
         Dim Sök As String
         Sök = CType(sender, ToolStripTextBox).Text.TrimStart
         'trim starta tecken
-        If Sök IsNot String.Empty Then
-            JämförelseBindingSource.Filter = "ALSI like'" & Sök.Replace("'", "''") & "%'"
-
+        If Sök <> String.Empty Then
+            JämförelseBindingSource.Filter = "ALSI like'" & EscapeLike(Sök) & "%'"
+        Else
+            JämförelseBindingSource.RemoveFilter()
         End If
     End Sub
 
@@ -60,9 +62,10 @@ Public Class Jämförelse_grundmaterial
         Dim Sök As String
         Sök = CType(sender, ToolStripTextBox).Text.TrimStart
         'trim starta tecken
-        If Sök IsNot String.Empty Then
-            JämförelseBindingSource.Filter = "EN like'" & Sök.Replace("'", "''") & "%'"
-
+        If Sök <> String.Empty Then
+            JämförelseBindingSource.Filter = "EN like'" & EscapeLike(Sök) & "%'"
+        Else
+            JämförelseBindingSource.RemoveFilter()
         End If
     End Sub
 
@@ -71,9 +74,10 @@ Public Class Jämförelse_grundmaterial
         Dim Sök As String
         Sök = CType(sender, ToolStripTextBox).Text.TrimStart
         'trim starta tecken
-        If Sök IsNot String.Empty Then
-            JämförelseBindingSource.Filter = "Grupp_EN like'" & Sök.Replace("'", "''") & "%'"
-
+        If Sök <> String.Empty Then
+            JämförelseBindingSource.Filter = "Grupp_EN like'" & EscapeLike(Sök) & "%'"
+        Else
+            JämförelseBindingSource.RemoveFilter()
         End If
     End Sub
 
