@@ -189,19 +189,23 @@ Partial Public Class Kostnadsberäkning
         End Select
 
         ' These assignments convert the text implicitly with the current culture. Non-numeric text
-        ' throws here, and this handler has no Try block.
-        Dim dNyttoTotal As Double = nyttotal
-        Dim iArea As Double = ((3.14 * diameter ^ 2) / 4)
-        Dim iTrådmatningshastighetetremin As Double = tråddmathastighet * 0.000001
+        ' throws here and ends up in the catch, which shows one general message.
+        Try
+            Dim dNyttoTotal As Double = nyttotal
+            Dim iArea As Double = ((3.14 * diameter ^ 2) / 4)
+            Dim iTrådmatningshastighetetremin As Double = tråddmathastighet * 0.000001
 
 
-        txtInsvetstalA.Text = iArea * densitet * iTrådmatningshastighetetremin * dNyttoTotal
-        txtInsvetstalB.Text = iArea * densitet * iTrådmatningshastighetetremin * dNyttoTotal * 60.0
+            txtInsvetstalA.Text = iArea * densitet * iTrådmatningshastighetetremin * dNyttoTotal
+            txtInsvetstalB.Text = iArea * densitet * iTrådmatningshastighetetremin * dNyttoTotal * 60.0
 
-        ' The raw values are written first and then replaced by a two-decimal format of the same
-        ' text.
-        txtInsvetstalA.Text = FormatNumber(txtInsvetstalA.Text, 2)
-        txtInsvetstalB.Text = FormatNumber(txtInsvetstalB.Text, 2)
+            ' The raw values are written first and then replaced by a two-decimal format of the same
+            ' text.
+            txtInsvetstalA.Text = FormatNumber(txtInsvetstalA.Text, 2)
+            txtInsvetstalB.Text = FormatNumber(txtInsvetstalB.Text, 2)
+        Catch ex As Exception
+            MsgBox("OBS uppgifter saknas")
+        End Try
 
     End Sub
     Private Sub btnClearInsvetstal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearInsvetstal.Click
