@@ -75,14 +75,13 @@ Partial Public Class Lista1
         SaveFileDialog1.Filter = "Text[*.Txt*]|*.Txt|All Files[*.*|"
         SaveFileDialog1.CheckPathExists = True
         SaveFileDialog1.Title = "Save File"
-        SaveFileDialog1.ShowDialog(Me)
+        If SaveFileDialog1.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then Exit Sub
 
         Try
             ' ".txt" is added to whatever name the dialog returns, so "weld1" becomes "weld1.txt".
-            ' AppendText creates the file if it is missing, and otherwise adds after the existing
-            ' text. Saving twice to one name stacks two 217-line records, and the loader reads
-            ' only the first one.
-            stremW = File.AppendText(SaveFileDialog1.FileName & ".txt")
+            ' CreateText creates the file if it is missing, and otherwise replaces its existing
+            ' text, so the file always holds a single 217-line record.
+            stremW = File.CreateText(SaveFileDialog1.FileName & ".txt")
             stremW.WriteLine(TextBox1.Text)
             stremW.WriteLine(TextBox2.Text)
             stremW.WriteLine(TextBox3.Text)
@@ -310,7 +309,7 @@ Partial Public Class Lista1
             stremW.Close()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
 
@@ -326,9 +325,9 @@ Partial Public Class Lista1
         ' The dialog will not accept a name that does not exist.
         OpenFileDialog1.CheckFileExists = True
         OpenFileDialog1.Title = "OpenFile"
-        OpenFileDialog1.ShowDialog(Me)
+        If OpenFileDialog1.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then Exit Sub
         Try
-            OpenFileDialog1.OpenFile()
+            OpenFileDialog1.OpenFile().Close()
             ' The file name is used as chosen, with no ".txt" added, so load picks the saved file
             ' by its full name.
             StreamReader = File.OpenText(OpenFileDialog1.FileName)
@@ -559,7 +558,7 @@ Partial Public Class Lista1
             ' read so far filled in.
             StreamReader.Close()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
