@@ -664,7 +664,7 @@ Partial Class Lista1
         Me.PrintDialog1.Document = Me.PrintDocument1
         Me.PrintDialog1.UseEXDialog = True
         Me.OpenFileDialog1.FileName = "OpenFileDialog1"
-        Me.SaveFileDialog1.CheckFileExists = True
+        Me.SaveFileDialog1.CheckFileExists = False
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
