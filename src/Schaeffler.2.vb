@@ -2,6 +2,8 @@ Partial Public Class Schaeffler
     Inherits System.Windows.Forms.Form
 
     Private Sub Button8_Click(sender As System.Object, e As System.EventArgs) Handles Button8.Click
+        Dim g As Graphics = Nothing
+        Dim myPen As Pen = Nothing, myPenBlack As Pen = Nothing, myPenBlue As Pen = Nothing, myPenGreen As Pen = Nothing
         Try
             ' The label, the factors and the button colours change before any input is parsed.
             ' When the Catch runs, it clears only the label and this button's colour.
@@ -31,20 +33,22 @@ Partial Public Class Schaeffler
 
             ' Every click replaces the image with a new blank bitmap the size of the picture box,
             ' so markers from an earlier level never remain.
+            Dim oldImage As System.Drawing.Image = PictureBox1.Image
             PictureBox1.Image = Nothing
+            If oldImage IsNot Nothing Then oldImage.Dispose()
             Dim imag_prw = PictureBox1.Image
             ' processing of the image
             Dim Bmp As New System.Drawing.Bitmap(PictureBox1.Width, PictureBox1.Height)
             PictureBox1.Image = Bmp
 
-            Dim g As Graphics = Graphics.FromImage(PictureBox1.Image)
+            g = Graphics.FromImage(PictureBox1.Image)
 
-            Dim myPen As New Pen(Color.Red, 2)
+            myPen = New Pen(Color.Red, 2)
 
 
-            Dim myPenBlack As New Pen(Color.Black, 2)
-            Dim myPenBlue As New Pen(Color.Blue, 2)
-            Dim myPenGreen As New Pen(Color.Green, 2)
+            myPenBlack = New Pen(Color.Black, 2)
+            myPenBlue = New Pen(Color.Blue, 2)
+            myPenGreen = New Pen(Color.Green, 2)
 
             'VÄRDE A : X:9,1*18,75+66,  Y: 55-10,4*17
             Dim firstX As Single = 66 + TextBox9A.Text * 18.75
@@ -164,10 +168,14 @@ Partial Public Class Schaeffler
             Label15.Text = ""
             Label15.BackColor = Color.Silver
             Button8.BackColor = Color.GreenYellow
+            DisposeAll(g, myPen, myPenBlack, myPenBlue, myPenGreen)
         End Try
     End Sub
 
     Private Sub Button9_Click(sender As System.Object, e As System.EventArgs) Handles Button9.Click
+        Dim g As Graphics = Nothing
+        Dim myPen As Pen = Nothing, myPenBlack As Pen = Nothing, myPenBlue As Pen = Nothing, myPenGreen As Pen = Nothing
+        Dim myPenYe As Pen = Nothing
         Try
             Label15.Text = "30% Uppblandning"
             Label15.BackColor = Color.Yellow
@@ -187,21 +195,23 @@ Partial Public Class Schaeffler
             Button11.BackColor = Color.GreenYellow
             Button12.BackColor = Color.GreenYellow
 
+            Dim oldImage As System.Drawing.Image = PictureBox1.Image
             PictureBox1.Image = Nothing
+            If oldImage IsNot Nothing Then oldImage.Dispose()
             Dim imag_prw = PictureBox1.Image
             ' processing of the image
             Dim Bmp As New System.Drawing.Bitmap(PictureBox1.Width, PictureBox1.Height)
             PictureBox1.Image = Bmp
 
-            Dim g As Graphics = Graphics.FromImage(PictureBox1.Image)
+            g = Graphics.FromImage(PictureBox1.Image)
 
-            Dim myPen As New Pen(Color.Red, 2)
+            myPen = New Pen(Color.Red, 2)
 
-            Dim myPenBlack As New Pen(Color.Black, 2)
-            Dim myPenBlue As New Pen(Color.Blue, 2)
-            Dim myPenGreen As New Pen(Color.Green, 2)
+            myPenBlack = New Pen(Color.Black, 2)
+            myPenBlue = New Pen(Color.Blue, 2)
+            myPenGreen = New Pen(Color.Green, 2)
 
-            Dim myPenYe As New Pen(Color.Yellow, 2)
+            myPenYe = New Pen(Color.Yellow, 2)
 
             'VÄRDE A : X:9,1*18,75+66,  Y: 55-10,4*17
             Dim firstX As Single = 66 + TextBox9A.Text * 18.75
@@ -289,10 +299,14 @@ Partial Public Class Schaeffler
             Label15.Text = ""
             Label15.BackColor = Color.Silver
             Button9.BackColor = Color.GreenYellow
+            DisposeAll(g, myPen, myPenBlack, myPenBlue, myPenGreen, myPenYe)
         End Try
     End Sub
 
     Private Sub Button10_Click(sender As System.Object, e As System.EventArgs) Handles Button10.Click
+        Dim g As Graphics = Nothing
+        Dim myPen As Pen = Nothing, myPenBlack As Pen = Nothing, myPenBlue As Pen = Nothing, myPenGreen As Pen = Nothing
+        Dim font_Verdana8 As System.Drawing.Font = Nothing
         Try
             Label15.Text = "35% Uppblandning"
             Label15.BackColor = Color.Blue
@@ -313,21 +327,23 @@ Partial Public Class Schaeffler
             Button12.BackColor = Color.GreenYellow
 
 
+            Dim oldImage As System.Drawing.Image = PictureBox1.Image
             PictureBox1.Image = Nothing
+            If oldImage IsNot Nothing Then oldImage.Dispose()
             Dim imag_prw = PictureBox1.Image
             ' processing of the image
             Dim Bmp As New System.Drawing.Bitmap(PictureBox1.Width, PictureBox1.Height)
             PictureBox1.Image = Bmp
 
-            Dim g As Graphics = Graphics.FromImage(PictureBox1.Image)
+            g = Graphics.FromImage(PictureBox1.Image)
 
-            Dim myPen As New Pen(Color.Red, 2)
+            myPen = New Pen(Color.Red, 2)
 
-            Dim myPenBlack As New Pen(Color.Black, 2)
-            Dim myPenBlue As New Pen(Color.Blue, 2)
-            Dim myPenGreen As New Pen(Color.Green, 2)
+            myPenBlack = New Pen(Color.Black, 2)
+            myPenBlue = New Pen(Color.Blue, 2)
+            myPenGreen = New Pen(Color.Green, 2)
 
-            Dim font_Verdana8 As New System.Drawing.Font("Microsoft Sans Serif", 8)
+            font_Verdana8 = New System.Drawing.Font("Microsoft Sans Serif", 8)
             'VÄRDE A : X:9,1*18,75+66,  Y: 55-10,4*17
             Dim firstX As Single = 66 + TextBox9A.Text * 18.75
             Dim firstY As Single = 55 * 10 - TextBox10A.Text * 17
@@ -418,16 +434,20 @@ Partial Public Class Schaeffler
             myPen.Dispose()
             myPenBlue.Dispose()
             myPenGreen.Dispose()
+            font_Verdana8.Dispose()
             g.Dispose()
         Catch ex As Exception
             MsgBox("Uppgifter saknas, beräkningarna är inte slutförda")
             Label15.Text = ""
             Label15.BackColor = Color.Silver
             Button10.BackColor = Color.GreenYellow
+            DisposeAll(g, myPen, myPenBlack, myPenBlue, myPenGreen, font_Verdana8)
         End Try
     End Sub
 
     Private Sub Button11_Click(sender As System.Object, e As System.EventArgs) Handles Button11.Click
+        Dim g As Graphics = Nothing
+        Dim myPen As Pen = Nothing, myPenBlack As Pen = Nothing, myPenBlue As Pen = Nothing, myPenGreen As Pen = Nothing
         Try
             Label15.Text = "40% Uppblandning"
             Label15.BackColor = Color.Red
@@ -447,19 +467,21 @@ Partial Public Class Schaeffler
             Button12.BackColor = Color.GreenYellow
 
 
+            Dim oldImage As System.Drawing.Image = PictureBox1.Image
             PictureBox1.Image = Nothing
+            If oldImage IsNot Nothing Then oldImage.Dispose()
             Dim imag_prw = PictureBox1.Image
             ' processing of the image
             Dim Bmp As New System.Drawing.Bitmap(PictureBox1.Width, PictureBox1.Height)
             PictureBox1.Image = Bmp
 
-            Dim g As Graphics = Graphics.FromImage(PictureBox1.Image)
+            g = Graphics.FromImage(PictureBox1.Image)
 
-            Dim myPen As New Pen(Color.Red, 2)
+            myPen = New Pen(Color.Red, 2)
 
-            Dim myPenBlack As New Pen(Color.Black, 2)
-            Dim myPenBlue As New Pen(Color.Blue, 2)
-            Dim myPenGreen As New Pen(Color.Green, 2)
+            myPenBlack = New Pen(Color.Black, 2)
+            myPenBlue = New Pen(Color.Blue, 2)
+            myPenGreen = New Pen(Color.Green, 2)
 
             'VÄRDE A : X:9,1*18,75+66,  Y: 55-10,4*17
             Dim firstX As Single = 66 + TextBox9A.Text * 18.75
@@ -557,10 +579,14 @@ Partial Public Class Schaeffler
             Label15.Text = ""
             Label15.BackColor = Color.Silver
             Button11.BackColor = Color.GreenYellow
+            DisposeAll(g, myPen, myPenBlack, myPenBlue, myPenGreen)
         End Try
     End Sub
 
     Private Sub Button12_Click(sender As System.Object, e As System.EventArgs) Handles Button12.Click
+        Dim g As Graphics = Nothing
+        Dim myPen As Pen = Nothing, myPenBlack As Pen = Nothing, myPenBlue As Pen = Nothing, myPenGreen As Pen = Nothing
+        Dim font_Verdana8 As System.Drawing.Font = Nothing
         Try
             Label15.Text = "50% Uppblandning"
             Label15.BackColor = Color.Blue
@@ -579,21 +605,23 @@ Partial Public Class Schaeffler
             Button10.BackColor = Color.GreenYellow
             Button11.BackColor = Color.GreenYellow
 
+            Dim oldImage As System.Drawing.Image = PictureBox1.Image
             PictureBox1.Image = Nothing
+            If oldImage IsNot Nothing Then oldImage.Dispose()
             Dim imag_prw = PictureBox1.Image
             ' processing of the image
             Dim Bmp As New System.Drawing.Bitmap(PictureBox1.Width, PictureBox1.Height)
             PictureBox1.Image = Bmp
 
-            Dim g As Graphics = Graphics.FromImage(PictureBox1.Image)
+            g = Graphics.FromImage(PictureBox1.Image)
 
-            Dim myPen As New Pen(Color.Red, 2)
+            myPen = New Pen(Color.Red, 2)
 
-            Dim myPenBlack As New Pen(Color.Black, 2)
-            Dim myPenBlue As New Pen(Color.Blue, 2)
-            Dim myPenGreen As New Pen(Color.Green, 2)
+            myPenBlack = New Pen(Color.Black, 2)
+            myPenBlue = New Pen(Color.Blue, 2)
+            myPenGreen = New Pen(Color.Green, 2)
 
-            Dim font_Verdana8 As New System.Drawing.Font("Microsoft Sans Serif", 8)
+            font_Verdana8 = New System.Drawing.Font("Microsoft Sans Serif", 8)
             'VÄRDE A : X:9,1*18,75+66,  Y: 55-10,4*17
             Dim firstX As Single = 66 + TextBox9A.Text * 18.75
             Dim firstY As Single = 55 * 10 - TextBox10A.Text * 17
@@ -681,12 +709,14 @@ Partial Public Class Schaeffler
             myPen.Dispose()
             myPenBlue.Dispose()
             myPenGreen.Dispose()
+            font_Verdana8.Dispose()
             g.Dispose()
         Catch ex As Exception
             MsgBox("Uppgifter saknas, beräkningarna är inte slutförda")
             Label15.Text = ""
             Label15.BackColor = Color.Silver
             Button12.BackColor = Color.GreenYellow
+            DisposeAll(g, myPen, myPenBlack, myPenBlue, myPenGreen, font_Verdana8)
         End Try
     End Sub
 
@@ -721,10 +751,14 @@ Partial Public Class Schaeffler
 
     Private Sub Button16_Click(sender As System.Object, e As System.EventArgs) Handles Button16.Click
         'Formel PREN talet: %Cr+3.3x(Mo+0.5xW)+16xN
-        TextBox5.Text = CDbl(TextBox1.Text) * (1) + 3.3 * (CDbl(TextBox2.Text) + 0.5 * CDbl(TextBox3.Text)) + (16 * CDbl(TextBox4.Text))
-        ' This rereads the number just written and rounds it to two decimals in the current
-        ' culture, so 34.6234 shows as "34,62" where the comma is the decimal mark.
-        TextBox5.Text = FormatNumber(TextBox5.Text, 2)
+        Try
+            TextBox5.Text = CDbl(TextBox1.Text) * (1) + 3.3 * (CDbl(TextBox2.Text) + 0.5 * CDbl(TextBox3.Text)) + (16 * CDbl(TextBox4.Text))
+            ' This rereads the number just written and rounds it to two decimals in the current
+            ' culture, so 34.6234 shows as "34,62" where the comma is the decimal mark.
+            TextBox5.Text = FormatNumber(TextBox5.Text, 2)
+        Catch ex As Exception
+            MsgBox("Uppgifter saknas, beräkningarna är inte slutförda")
+        End Try
     End Sub
 
     Private Sub Button21_Click(sender As System.Object, e As System.EventArgs) Handles Button21.Click
@@ -741,5 +775,11 @@ Partial Public Class Schaeffler
         Dim WpsCall As New WPS
         WPS.Show()
         Me.Close()
+    End Sub
+
+    Private Sub DisposeAll(ParamArray items() As IDisposable)
+        For Each item As IDisposable In items
+            If item IsNot Nothing Then item.Dispose()
+        Next
     End Sub
 End Class
