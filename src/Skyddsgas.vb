@@ -33,19 +33,23 @@ Public Class Skyddsgas
     End Sub
     Private Sub SeekToolStripTextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SeekToolStripTextBox1.TextChanged
         Dim tboxValue As String = DirectCast(sender, ToolStripTextBox).Text.TrimStart
-        If tboxValue IsNot String.Empty Then
-            ' Doubling single quotes keeps a name with an apostrophe from breaking the filter
-            ' expression. The trailing % makes this a prefix match on Tillverkare.
-            SkyddsgasBindingSource.Filter = "Tillverkare like'" & tboxValue.Replace("'", "''") & "%'"
+        If tboxValue <> String.Empty Then
+            ' EscapeLike keeps a name with an apostrophe from breaking the filter expression. The
+            ' trailing % makes this a prefix match on Tillverkare.
+            SkyddsgasBindingSource.Filter = "Tillverkare like'" & EscapeLike(tboxValue) & "%'"
+        Else
+            SkyddsgasBindingSource.RemoveFilter()
         End If
     End Sub
 
     Private Sub SeekToolStripTextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SeekToolStripTextBox2.TextChanged
         Dim tboxValue As String = DirectCast(sender, ToolStripTextBox).Text.TrimStart
-        If tboxValue IsNot String.Empty Then
+        If tboxValue <> String.Empty Then
             ' Prefix match on Skyddsgas. Setting it replaces the Tillverkare filter, so the two
             ' searches do not combine.
-            SkyddsgasBindingSource.Filter = "Skyddsgas like'" & tboxValue.Replace("'", "''") & "%'"
+            SkyddsgasBindingSource.Filter = "Skyddsgas like'" & EscapeLike(tboxValue) & "%'"
+        Else
+            SkyddsgasBindingSource.RemoveFilter()
         End If
     End Sub
 
