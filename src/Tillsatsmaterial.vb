@@ -39,12 +39,13 @@ Public Class Tillsatsmaterial
     Private Sub SeekToolStripTextBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SeekToolStripTextBox1.TextChanged
         Dim strpath As String = CType(sender, ToolStripTextBox).Text.TrimStart()
 
-        If strpath Is String.Empty Then
+        If strpath = String.Empty Then
+            Me.TillsatsmaterialBindingSource.RemoveFilter()
         Else
             ' Each search box replaces the whole filter, so only one prefix search applies at a
-            ' time. Single quotes are doubled for the filter syntax: typing O'K gives "Tillverkare
+            ' time. EscapeLike keeps the typed text literal: typing O'K gives "Tillverkare
             ' like'O''K%'".
-            Me.TillsatsmaterialBindingSource.Filter = "Tillverkare like'" & strpath.Replace("'", "''") & "%'"
+            Me.TillsatsmaterialBindingSource.Filter = "Tillverkare like'" & EscapeLike(strpath) & "%'"
 
         End If
 
@@ -53,9 +54,10 @@ Public Class Tillsatsmaterial
     Private Sub SeekToolStripTextBox2_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SeekToolStripTextBox2.TextChanged
         Dim strpath As String = CType(sender, ToolStripTextBox).Text.TrimStart()
 
-        If strpath Is String.Empty Then
+        If strpath = String.Empty Then
+            Me.TillsatsmaterialBindingSource.RemoveFilter()
         Else
-            Me.TillsatsmaterialBindingSource.Filter = "Beteckning like'" & strpath.Replace("'", "''") & "%'"
+            Me.TillsatsmaterialBindingSource.Filter = "Beteckning like'" & EscapeLike(strpath) & "%'"
 
         End If
 
@@ -64,9 +66,10 @@ Public Class Tillsatsmaterial
     Private Sub SeekToolStripTextBox3_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SeekToolStripTextBox3.TextChanged
         Dim strpath As String = CType(sender, ToolStripTextBox).Text.TrimStart()
 
-        If strpath Is String.Empty Then
+        If strpath = String.Empty Then
+            Me.TillsatsmaterialBindingSource.RemoveFilter()
         Else
-            Me.TillsatsmaterialBindingSource.Filter = "Grupp_typ like'" & strpath.Replace("'", "''") & "%'"
+            Me.TillsatsmaterialBindingSource.Filter = "Grupp_typ like'" & EscapeLike(strpath) & "%'"
 
         End If
 
