@@ -33,8 +33,8 @@ Partial Public Class WPS
         ' whatever image PictureBox1 holds at that point.
         If RadioButton4.Checked = True And Vfog2.Created = True Then
             ' Text fields are turned into numbers by implicit conversion using the current
-            ' culture. Non-numeric text throws, the Catch below drops the exception, and the
-            ' outline stays part-drawn.
+            ' culture. Non-numeric text throws, the Catch below shows the message and leaves the
+            ' handler, and the outline stays part-drawn.
             Try
                 RadioButton6.Select() 'Wire dimension 
                 RadioButton7.Select()
@@ -42,7 +42,9 @@ Partial Public Class WPS
 
                 ' The image is cleared first, so the test below is always true and each click
                 ' starts from a blank bitmap.
+                Dim oldImage As Image = PictureBox1.Image
                 PictureBox1.Image = Nothing
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 If PictureBox1.Image Is Nothing Then
                     ' The bitmap takes the PictureBox size, but the drawing uses fixed pixels: x
                     ' from 45 to about 250 and y from 90 to 176. Anything outside the box is cut
@@ -160,16 +162,20 @@ Partial Public Class WPS
                     g.DrawLine(pen1, centerX, centerY, width, height)
 
                     pen1.Dispose()
+                    g.Dispose()
 
 
                 End If
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
+                Exit Sub
             End Try
         End If
 
-        ' There is no Try here and no RadioButton4 check. Non-numeric ComboBox24R text makes CDbl
-        ' throw out of the handler. If PictureBox1 holds no image, Graphics.FromImage throws the
-        ' same way.
+        ' There is no Try here and no RadioButton4 check. Non-numeric ComboBox24R text ends the
+        ' handler before any size block. If PictureBox1 holds no image, Graphics.FromImage throws
+        ' out of the handler.
+        If Not IsNumeric(ComboBox24R.Text) Then Exit Sub
         If CheckBox7.Checked = True And CDbl(ComboBox24R.Text) = 15 Then
             Dim im As Image = PictureBox1.Image
             Dim g As Graphics = Graphics.FromImage(im)
@@ -184,6 +190,9 @@ Partial Public Class WPS
             g.DrawString("4", drawFont, Brushes.Black, 152, 104)                        'avolum2
             g.DrawString("5", drawFont, Brushes.Black, 178, 105)                        'avolum2
             g.DrawString("6", drawFont, Brushes.Black, 165, 95)        'avolum1
+            pen1.Dispose()
+            drawFont.Dispose()
+            g.Dispose()
         End If
         If CheckBox3.Checked = True And CDbl(ComboBox24R.Text) = 15 Then
             Try
@@ -193,6 +202,7 @@ Partial Public Class WPS
                 ' The "-n" marker goes beside the top layer. Its y changes per size: 90 for 15,
                 ' 104 for 12, 103 for 10, 105 for 8 and 7.
                 g.DrawString("-n", drawFont, Brushes.Black, 180, 90) 'avolumM
+                g.Dispose()
             Catch ex As Exception
             End Try
         End If
@@ -300,6 +310,7 @@ Partial Public Class WPS
                 g.DrawCurve(Pens.Black, points5, tension)
                 g.DrawCurve(Pens.Black, points6, tension)
                 pen1.Dispose()
+                g.Dispose()
             Catch ex As Exception
             End Try
         End If
@@ -382,6 +393,7 @@ Partial Public Class WPS
                 g.DrawCurve(Pens.Black, points4, tension)
                 g.DrawCurve(Pens.Black, points5, tension)
                 pen1.Dispose()
+                g.Dispose()
             Catch ex As Exception
             End Try
         End If
@@ -398,6 +410,9 @@ Partial Public Class WPS
             g.DrawString("3", drawFont, Brushes.Black, 172, 118)                        'avolum2
             g.DrawString("4", drawFont, Brushes.Black, 152, 104)
             g.DrawString("5", drawFont, Brushes.Black, 175, 104)
+            pen1.Dispose()
+            drawFont.Dispose()
+            g.Dispose()
 
         End If
         If CheckBox3.Checked = True And CDbl(ComboBox24R.Text) = 12 Then
@@ -406,6 +421,7 @@ Partial Public Class WPS
                 Dim g As Graphics = Graphics.FromImage(im)
                 Dim drawFont As New Font("Microsoft Sans Serif", 8)
                 g.DrawString("-n", drawFont, Brushes.Black, 180, 104) 'avolumM
+                g.Dispose()
             Catch ex As Exception
             End Try
         End If
@@ -477,6 +493,7 @@ Partial Public Class WPS
                 g.DrawCurve(Pens.Black, points3, tension)
                 g.DrawCurve(Pens.Black, points4, tension)
                 pen1.Dispose()
+                g.Dispose()
             Catch ex As Exception
             End Try
         End If
@@ -491,6 +508,9 @@ Partial Public Class WPS
             g.DrawString("2", drawFont, Brushes.Black, 166, 115)
             g.DrawString("3", drawFont, Brushes.Black, 155, 103)                        'avolum2
             g.DrawString("4", drawFont, Brushes.Black, 175, 103)                        'avolum2
+            pen1.Dispose()
+            drawFont.Dispose()
+            g.Dispose()
 
 
         End If
@@ -500,6 +520,7 @@ Partial Public Class WPS
                 Dim g As Graphics = Graphics.FromImage(im)
                 Dim drawFont As New Font("Microsoft Sans Serif", 8)
                 g.DrawString("-n", drawFont, Brushes.Black, 180, 103) 'avolumM
+                g.Dispose()
             Catch ex As Exception
             End Try
         End If
@@ -559,6 +580,7 @@ Partial Public Class WPS
                 g.DrawCurve(Pens.Black, points4, tension)
                 g.DrawCurve(Pens.Black, points5, tension)
                 pen1.Dispose()
+                g.Dispose()
             Catch ex As Exception
             End Try
         End If
@@ -572,6 +594,9 @@ Partial Public Class WPS
             g.DrawString("1", drawFont, Brushes.Black, 166, 130) 'avolum1
             g.DrawString("2", drawFont, Brushes.Black, 166, 117)
             g.DrawString("3", drawFont, Brushes.Black, 164, 105) 'avolum2
+            pen1.Dispose()
+            drawFont.Dispose()
+            g.Dispose()
 
 
         End If
@@ -581,6 +606,7 @@ Partial Public Class WPS
                 Dim g As Graphics = Graphics.FromImage(im)
                 Dim drawFont As New Font("Microsoft Sans Serif", 8)
                 g.DrawString("-n", drawFont, Brushes.Black, 169, 105) 'avolumM
+                g.Dispose()
             Catch ex As Exception
             End Try
         End If
@@ -639,6 +665,7 @@ Partial Public Class WPS
                 g.DrawCurve(Pens.Black, points4, tension)
                 g.DrawCurve(Pens.Black, points5, tension)
                 pen1.Dispose()
+                g.Dispose()
             Catch ex As Exception
             End Try
         End If
@@ -652,6 +679,9 @@ Partial Public Class WPS
             g.DrawString("1", drawFont, Brushes.Black, 165, 127) 'avolum1
             g.DrawString("2", drawFont, Brushes.Black, 154, 108)
             g.DrawString("3", drawFont, Brushes.Black, 173, 105) 'avolum2
+            pen1.Dispose()
+            drawFont.Dispose()
+            g.Dispose()
 
 
         End If
@@ -661,6 +691,7 @@ Partial Public Class WPS
                 Dim g As Graphics = Graphics.FromImage(im)
                 Dim drawFont As New Font("Microsoft Sans Serif", 8)
                 g.DrawString("-n", drawFont, Brushes.Black, 179, 105) 'avolumM
+                g.Dispose()
             Catch ex As Exception
             End Try
         End If
