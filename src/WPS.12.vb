@@ -4,6 +4,8 @@ Partial Public Class WPS
 
     Private Sub Vfog3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Vfog3.Click
         If RadioButton5.Checked = True And Vfog3.Created = True Then
+            Dim objGraphic As Graphics = Nothing
+            Dim objPen As Pen = Nothing
             Try
                 RadioButton6.Select()
                 RadioButton7.Select()
@@ -16,15 +18,13 @@ Partial Public Class WPS
                     ' 290 and y 120 to 150. A box narrower than about 300 or shorter than the
                     ' labels at y 164 clips it.
                     Dim bmp As New Bitmap(PictureBox1.Width, PictureBox1.Height)
-                    Dim objGraphic As Graphics
                     Dim objImageRoad As Image
-                    Dim objPen As Pen
                     PictureBox1.Image = bmp
                     objImageRoad = PictureBox1.Image
                     objGraphic = Graphics.FromImage(objImageRoad)
                     ' Text values become numbers by late binding, so non-numeric text throws and
-                    ' the empty Catch leaves the outline half drawn. Widths are scaled by 3/2 on
-                    ' each side of x 170 and depths by 3. For example, TextBox201R = 2 puts the
+                    ' the Catch reports it, leaving the outline half drawn. Widths are scaled by
+                    ' 3/2 on each side of x 170 and depths by 3. For example, TextBox201R = 2 puts the
                     ' gap faces at x 167 and 173, and TextBox199R = 4 puts the top of the left
                     ' face at y 138.
                     objPen = New Pen(Color.Black, 1)
@@ -69,13 +69,17 @@ Partial Public Class WPS
                     objPen.Dispose()
                 End If
             Catch exp As Exception
+                System.Windows.Forms.MessageBox.Show(exp.Message)
+            Finally
+                If objPen IsNot Nothing Then objPen.Dispose()
+                If objGraphic IsNot Nothing Then objGraphic.Dispose()
             End Try
         End If
 
-        ' Draws onto the bitmap made above, so it must follow the outline. The comparison turns
-        ' ComboBox25R.Text into a number, so empty or non-numeric text raises InvalidCastException
-        ' here, outside any Try.
-        If RadioButton5.Checked = True And ComboBox25R.Text = 6 Then
+        ' Draws onto the bitmap made above, so it must follow the outline. The comparison reads
+        ' ComboBox25R.Text with Val, so empty or non-numeric text counts as 0 and draws nothing
+        ' here.
+        If RadioButton5.Checked = True AndAlso Val(ComboBox25R.Text) = 6 Then
             Try
                 Dim objImageRoad As Image = PictureBox1.Image
                 Dim objGraphic As Graphics = Graphics.FromImage(objImageRoad)
@@ -109,20 +113,25 @@ Partial Public Class WPS
                 objGraphic.DrawCurve(Pens.Black, pt1, tension)
                 objGraphic.DrawCurve(Pens.Black, pt2, tension)
                 objPen.Dispose()
+                drawFont.Dispose()
+                objGraphic.Dispose()
 
             Catch exp As Exception
             End Try
         End If
         ' Pass numbers: "1" sits in the root bead and "2" in the cap.
-        If CheckBox7.Checked = True And ComboBox25R.Text = 6 Then
+        If CheckBox7.Checked = True AndAlso Val(ComboBox25R.Text) = 6 Then
             Dim objImageRoad As Image = PictureBox1.Image
             Dim objGraphic As Graphics = Graphics.FromImage(objImageRoad)
             Dim objPen As New Pen(Color.Black, 1)
             Dim drawFont As New Font("Microsoft Sans Serif", 8)
             objGraphic.DrawString("1", drawFont, Brushes.Black, 166, 136)
             objGraphic.DrawString("2", drawFont, Brushes.Black, 163, 120)
+            objPen.Dispose()
+            drawFont.Dispose()
+            objGraphic.Dispose()
         End If
-        If CheckBox3.Checked = True And ComboBox25R.Text = 6 Then
+        If CheckBox3.Checked = True AndAlso Val(ComboBox25R.Text) = 6 Then
             Try
                 Dim objImageRoad As Image = PictureBox1.Image
                 Dim objGraphic As Graphics = Graphics.FromImage(objImageRoad)
@@ -131,6 +140,8 @@ Partial Public Class WPS
 
                 ' Placed just after the cap pass number on the same row.
                 objGraphic.DrawString("-n", drawFont, Brushes.Black, 168, 120)
+                drawFont.Dispose()
+                objGraphic.Dispose()
 
             Catch exp As Exception
             End Try
@@ -138,7 +149,7 @@ Partial Public Class WPS
 
 
         ' Only a single cap bead is drawn for this choice.
-        If RadioButton5.Checked = True And ComboBox25R.Text = 4 Then
+        If RadioButton5.Checked = True AndAlso Val(ComboBox25R.Text) = 4 Then
             Try
                 Dim objImageRoad As Image = PictureBox1.Image
                 Dim objGraphic As Graphics = Graphics.FromImage(objImageRoad)
@@ -159,23 +170,30 @@ Partial Public Class WPS
                 objGraphic.DrawCurve(Pens.Black, pt2, tension)
 
                 objPen.Dispose()
+                drawFont.Dispose()
+                objGraphic.Dispose()
             Catch exp As Exception
             End Try
         End If
-        If CheckBox7.Checked = True And ComboBox25R.Text = 4 Then
+        If CheckBox7.Checked = True AndAlso Val(ComboBox25R.Text) = 4 Then
             Dim objImageRoad As Image = PictureBox1.Image
             Dim objGraphic As Graphics = Graphics.FromImage(objImageRoad)
             Dim objPen As New Pen(Color.Black, 1)
             Dim drawFont As New Font("Microsoft Sans Serif", 8)
             objGraphic.DrawString("1", drawFont, Brushes.Black, 162, 122)
+            objPen.Dispose()
+            drawFont.Dispose()
+            objGraphic.Dispose()
         End If
 
-        If CheckBox3.Checked = True And ComboBox25R.Text = 4 Then
+        If CheckBox3.Checked = True AndAlso Val(ComboBox25R.Text) = 4 Then
             Try
                 Dim objImageRoad As Image = PictureBox1.Image
                 Dim objGraphic As Graphics = Graphics.FromImage(objImageRoad)
                 Dim drawFont As New Font("Microsoft Sans Serif", 8)
                 objGraphic.DrawString("-n", drawFont, Brushes.Black, 167, 122)
+                drawFont.Dispose()
+                objGraphic.Dispose()
             Catch exp As Exception
             End Try
         End If
@@ -183,7 +201,7 @@ Partial Public Class WPS
 
         ' Cap bead plus two side curves running from the top corners at x 156 and 184 down to the
         ' root at y 150.
-        If RadioButton5.Checked = True And ComboBox25R.Text = 3 Then
+        If RadioButton5.Checked = True AndAlso Val(ComboBox25R.Text) = 3 Then
             Try
                 Dim objImageRoad As Image = PictureBox1.Image
                 Dim objGraphic As Graphics = Graphics.FromImage(objImageRoad)
@@ -205,16 +223,21 @@ Partial Public Class WPS
                 objGraphic.DrawCurve(Pens.Black, pt4, tension)
 
                 objPen.Dispose()
+                drawFont.Dispose()
+                objGraphic.Dispose()
             Catch exp As Exception
             End Try
         End If
         ' Only one pass number is drawn for this choice.
-        If CheckBox7.Checked = True And ComboBox25R.Text = 3 Then
+        If CheckBox7.Checked = True AndAlso Val(ComboBox25R.Text) = 3 Then
             Dim objImageRoad As Image = PictureBox1.Image
             Dim objGraphic As Graphics = Graphics.FromImage(objImageRoad)
             Dim objPen As New Pen(Color.Black, 1)
             Dim drawFont As New Font("Microsoft Sans Serif", 8)
             objGraphic.DrawString("1", drawFont, Brushes.Black, 166, 122)
+            objPen.Dispose()
+            drawFont.Dispose()
+            objGraphic.Dispose()
         End If
 
 
