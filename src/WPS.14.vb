@@ -10,7 +10,9 @@ Partial Public Class WPS
             Try
                 ' Clearing the image first makes the next check always pass, so every click starts
                 ' from a blank bitmap instead of drawing over the previous section.
+                Dim oldImage As Image = PictureBox1.Image
                 PictureBox1.Image = Nothing
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 If PictureBox1.Image Is Nothing Then
                     Dim Bitmap1 As New Bitmap(PictureBox1.Width, PictureBox1.Height)
                     ' The bitmap is assigned before anything is drawn on it. The picture box
@@ -44,8 +46,8 @@ Partial Public Class WPS
                     Dim x1 As Single = 55
                     ' Text fields go straight into arithmetic through implicit conversion, which
                     ' follows the current culture. Empty or non-numeric text throws, and the Catch
-                    ' then stops with only the lines already drawn. A thickness above 50 mm puts
-                    ' the plate top above y = 0, outside the bitmap.
+                    ' then stops with only the lines already drawn and shows the error message. A
+                    ' thickness above 50 mm puts the plate top above y = 0, outside the bitmap.
                     Dim y1 As Single = 150 - (ComboBox23R.Text * 3)
                     ' This is the left end of the bevel at the plate top: the gap edge, minus the
                     ' run scaled by 2.8, plus the raw TextBox199R value. Example: gap 2, run 11.54
@@ -148,8 +150,10 @@ Partial Public Class WPS
                     ' Only myPen is created here. The thickness blocks draw with the shared
                     ' Pens.Black, which is not theirs to dispose.
                     myPen.Dispose()
+                    eGraphic.Dispose()
                 End If
             Catch ex As Exception
+                System.Windows.Forms.MessageBox.Show(ex.Message)
             End Try
         End If
 
@@ -222,6 +226,8 @@ Partial Public Class WPS
                 eGraphic.DrawCurve(Pens.Black, Curve7Points18R, tension)
 
                 myPen.Dispose()
+                drawFont.Dispose()
+                eGraphic.Dispose()
             Catch ex As Exception
             End Try
         End If
@@ -286,6 +292,8 @@ Partial Public Class WPS
                 eGraphic.DrawCurve(Pens.Black, Curve8Points20R, tension)
 
                 myPen.Dispose()
+                drawFont.Dispose()
+                eGraphic.Dispose()
             Catch ex As Exception
             End Try
         End If
@@ -362,6 +370,8 @@ Partial Public Class WPS
                 eGraphic.DrawCurve(Pens.Black, Curve9Points25R, tension)
 
                 myPen.Dispose()
+                drawFont.Dispose()
+                eGraphic.Dispose()
             Catch ex As Exception
             End Try
         End If
@@ -450,6 +460,8 @@ Partial Public Class WPS
                 eGraphic.DrawCurve(Pens.Black, Curve8Points30Re, tension)
 
                 myPen.Dispose()
+                drawFont.Dispose()
+                eGraphic.Dispose()
             Catch ex As Exception
             End Try
         End If
@@ -475,7 +487,7 @@ Partial Public Class WPS
                 Dim point35R6 As New PointF(190 + TextBox201R.Text - TextBox200R.Text, 115)
                 eGraphic.DrawString("2", drawFont, Brushes.Black, 168 - 2, 114 - 0)
 
-                Dim point35R7 As New Point(139 - TextBox201R.Text + TextBox199R.Text, 95)
+                Dim point35R7 As New PointF(139 - TextBox201R.Text + TextBox199R.Text, 95)
                 Dim point35R8 As New PointF(160, 100)
                 Dim point35R9 As New PointF(178, 110)
 
@@ -553,6 +565,8 @@ Partial Public Class WPS
                 eGraphic.DrawCurve(Pens.Black, Curve7Points35R_11, tension)
 
                 myPen.Dispose()
+                drawFont.Dispose()
+                eGraphic.Dispose()
             Catch ex As Exception
             End Try
         End If
@@ -674,6 +688,8 @@ Partial Public Class WPS
                 eGraphic.DrawCurve(Pens.Black, Curve7Points40R_12, tension)
 
                 myPen.Dispose()
+                drawFont.Dispose()
+                eGraphic.Dispose()
             Catch ex As Exception
             End Try
         End If
