@@ -26,12 +26,14 @@ Partial Public Class WPS
                 Select Case objType
                     Case "DLine"
                         Dim ln As DLine = s
-                        Dim rPen As Pen = New Pen(ln.LineColor, 1)
-                        g.DrawLine(rPen, ln.Start, ln.Finish)
+                        Using rPen As Pen = New Pen(ln.LineColor, 1)
+                            g.DrawLine(rPen, ln.Start, ln.Finish)
+                        End Using
                     Case "DEllipse"
                         Dim el As DEllipse = s
-                        Dim rPen As Pen = New Pen(el.LineColor, 1)
-                        g.DrawEllipse(rPen, el.Left, el.Top, el.Width, el.Height)
+                        Using rPen As Pen = New Pen(el.LineColor, 1)
+                            g.DrawEllipse(rPen, el.Left, el.Top, el.Width, el.Height)
+                        End Using
                     Case "DCurve"
                         Dim c As DCurve = s
                         ' Convert the list to an array of Points.
@@ -41,8 +43,9 @@ Partial Public Class WPS
                             pts(i) = c.Points(i)
                             i += 1
                         Next pt
-                        Dim rPen As Pen = New Pen(c.CurveColor, 1)
-                        g.DrawCurve(rPen, pts)
+                        Using rPen As Pen = New Pen(c.CurveColor, 1)
+                            g.DrawCurve(rPen, pts)
+                        End Using
                     ' Erasing paints a 10-pixel stroke over earlier shapes. It removes nothing
                     ' from myAL, so Button19 is the only way shown here to empty the list.
                     Case "DErase"
@@ -54,12 +57,14 @@ Partial Public Class WPS
                             pts(i) = e1.Points(i)
                             i += 1
                         Next pt
-                        Dim rPen As Pen = New Pen(e1.CurveColor, 10)
-                        g.DrawCurve(rPen, pts)
+                        Using rPen As Pen = New Pen(e1.CurveColor, 10)
+                            g.DrawCurve(rPen, pts)
+                        End Using
                     Case "DRectangle"
                         Dim r As DRectangle = s
-                        Dim rPen As Pen = New Pen(r.RectColor, 1)
-                        g.DrawRectangle(rPen, r.Left, r.Top, r.Width, r.Height)
+                        Using rPen As Pen = New Pen(r.RectColor, 1)
+                            g.DrawRectangle(rPen, r.Left, r.Top, r.Width, r.Height)
+                        End Using
                 End Select
             Next s
         Catch ex As Exception
@@ -75,12 +80,16 @@ Partial Public Class WPS
                 ' Any other value, such as the one btn_Exit sets, draws no preview.
                 Select Case dType
                     Case "Line"
-                        g.DrawLine(New Pen(fcolor, 1), startpos, endpos)
+                        Using pPen As New Pen(fcolor, 1)
+                            g.DrawLine(pPen, startpos, endpos)
+                        End Using
                     Case "Ellipse"
                         ' Size is end minus start. For example, start (20,30) and end (80,70) give
                         ' width 60 and height 40. Dragging up or to the left gives negative
                         ' values.
-                        g.DrawEllipse(New Pen(fcolor, 1), startpos.X, startpos.Y, endpos.X - startpos.X, endpos.Y - startpos.Y)
+                        Using pPen As New Pen(fcolor, 1)
+                            g.DrawEllipse(pPen, startpos.X, startpos.Y, endpos.X - startpos.X, endpos.Y - startpos.Y)
+                        End Using
                     Case "Curve"
                         ' Draw current Curve
                         Dim pts(myl.Count - 1) As Point
@@ -89,7 +98,9 @@ Partial Public Class WPS
                             pts(i) = pt
                             i += 1
                         Next pt
-                        g.DrawCurve(New Pen(fcolor, 1), pts)
+                        Using pPen As New Pen(fcolor, 1)
+                            g.DrawCurve(pPen, pts)
+                        End Using
                     Case "Erase"
                         ' Draw current Erase
                         Dim pts(myl.Count - 1) As Point
@@ -100,9 +111,13 @@ Partial Public Class WPS
                         Next pt
                         ' The eraser preview uses rcolor, not fcolor, at the same 10-pixel width
                         ' as stored erase strokes.
-                        g.DrawCurve(New Pen(rcolor, 10), pts)
+                        Using pPen As New Pen(rcolor, 10)
+                            g.DrawCurve(pPen, pts)
+                        End Using
                     Case "Rect"
-                        g.DrawRectangle(New Pen(fcolor, 1), startpos.X, startpos.Y, endpos.X - startpos.X, endpos.Y - startpos.Y)
+                        Using pPen As New Pen(fcolor, 1)
+                            g.DrawRectangle(pPen, Math.Min(startpos.X, endpos.X), Math.Min(startpos.Y, endpos.Y), Math.Abs(endpos.X - startpos.X), Math.Abs(endpos.Y - startpos.Y))
+                        End Using
                 End Select
             End If
         Catch ex As Exception
