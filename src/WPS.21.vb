@@ -12,9 +12,10 @@ Partial Public Class WPS
     Private Sub ComboBox27_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox27.SelectedIndexChanged
         ' Comparing the String Text with an Integer is numeric, so Text is converted to a number
         ' first. For example, "12" and "012" both match 12. Text that cannot be read as a number,
-        ' such as an empty string, raises InvalidCastException. And evaluates both sides, so this
-        ' conversion runs even when RadioButton9 is unchecked. Matching is on Text, not
+        ' such as an empty string, leaves the handler before any block. And evaluates both sides,
+        ' so this conversion runs even when RadioButton9 is unchecked. Matching is on Text, not
         ' SelectedIndex, so reordering the list items does not change which block runs.
+        If Not IsNumeric(ComboBox27.Text) Then Exit Sub
         If ComboBox27.Text = 12 And RadioButton9.Checked = True Then 'UNDERCUT
             ' The typed text is copied, not the converted number, so "012" lands in TextBox118 as
             ' "012". The assignment raises TextChanged on TextBox118 only when the value differs
