@@ -176,8 +176,8 @@ Partial Public Class WPS
             TextBox160.Clear()
         End If
         ' From 131 to 138 every field in the set is marked green and nothing is emptied. Text left
-        ' in TextBox151 or TextBox160 by an earlier selection therefore stays. Apart from
-        ' TextBox164 with 135, these blocks set the same fields.
+        ' in TextBox151 or TextBox160 by an earlier selection therefore stays. These blocks set
+        ' the same fields.
         If ComboBox29.Text = 131 And RadioButton9.Checked = True Then
             TextBox150.Text = ComboBox29.Text
             TextBox4.BackColor = Drawing.Color.GreenYellow
@@ -253,8 +253,7 @@ Partial Public Class WPS
             TextBox172.BackColor = Drawing.Color.GreenYellow
             TextBox173.BackColor = Drawing.Color.GreenYellow
         End If
-        ' Unlike every other block, 135 does not set TextBox164. Its color stays whatever an
-        ' earlier selection or the closing pass left, for example white if the user had filled it.
+        ' 135 marks the same fields green as the other blocks from 131 to 138.
         If ComboBox29.Text = 135 And RadioButton9.Checked = True Then
             TextBox150.Text = ComboBox29.Text
             TextBox4.BackColor = Drawing.Color.GreenYellow
@@ -269,6 +268,7 @@ Partial Public Class WPS
             TextBox160.BackColor = Drawing.Color.GreenYellow
             TextBox161.BackColor = Drawing.Color.GreenYellow
             TextBox163.BackColor = Drawing.Color.GreenYellow
+            TextBox164.BackColor = Drawing.Color.GreenYellow
             TextBox165.BackColor = Drawing.Color.GreenYellow
             TextBox166.BackColor = Drawing.Color.GreenYellow
             TextBox167.BackColor = Drawing.Color.GreenYellow
