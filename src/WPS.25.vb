@@ -13,6 +13,8 @@ Partial Public Class WPS
     ''' preset, such as 0, 19 or an empty box, leaves the sixteen fields as they were.
     ''' </summary>
     Private Sub TextBox174_TextChanged(sender As System.Object, e As System.EventArgs) Handles TextBox174.TextChanged
+        ' Text that is not a number matches no preset and leaves the fields as they were.
+        If Not IsNumeric(TextBox174.Text) Then Exit Sub
         ' The emptiness test must stay ahead of the comparison. AndAlso skips the comparison when
         ' the box is empty, so a cleared box never reaches the conversion of its text to a number.
         ' Because that comparison is numeric and not textual, "01" also selects preset 1.
