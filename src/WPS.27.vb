@@ -60,9 +60,10 @@ Partial Public Class WPS
         If ComboBox26R.SelectedIndex <> 0 And RadioButton2.BackColor = System.Drawing.Color.Silver Then RadioButton2.BackColor = System.Drawing.Color.GreenYellow
         If RadioButton2.Checked = True Then RadioButton2.BackColor = System.Drawing.Color.Silver
         ' Text is compared with an Integer, so the string is converted to a number first. "16" and
-        ' "16.0" both match, while empty or non-numeric text raises InvalidCastException here,
-        ' with no Try around it. Only 10, 16, 20, 30 and 40 fill defaults; any other value leaves
+        ' "16.0" both match, while empty or non-numeric text leaves the handler before the
+        ' comparisons. Only 10, 16, 20, 30 and 40 fill defaults; any other value leaves
         ' all eight fields as they were.
+        If Not IsNumeric(ComboBox26R.Text) Then Exit Sub
         If ComboBox26R.Text = 10 Then
             ' Size 10 is the only row with 20 in TextBox209R/210R and 3 in TextBox216R; from 16 up
             ' those are 30 and 5. TextBox208R stays 4 for every size, and the other four fields
@@ -177,6 +178,24 @@ Partial Public Class WPS
         Label135.Focus()
     End Sub
 
+    ' The blank sketch file shown last. It is deleted once another blank file replaces it.
+    Private blankSketchFile As String
+
+    ''' <summary>
+    ''' Shows a blank sketch file through ImageLocation, which rotation reads, and deletes the blank
+    ''' file shown before it.
+    ''' </summary>
+    Private Sub ShowBlankSketch(ByVal file As String)
+        PictureBox1.ImageLocation = file
+        If blankSketchFile IsNot Nothing Then
+            Try
+                System.IO.File.Delete(blankSketchFile)
+            Catch ex As IOException
+            End Try
+        End If
+        blankSketchFile = file
+    End Sub
+
     ' WPS 
     ' De grafiska funktioner som används i skissen
     Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button28.Click
@@ -186,9 +205,10 @@ Partial Public Class WPS
         strTempFile = System.IO.Path.GetTempFileName
         ' A new bitmap is blank and fully transparent; it is written to the file so the picture
         ' box shows it through ImageLocation.
-        Dim bm As New Bitmap(356, 230)
-        bm.Save(strTempFile)
-        PictureBox1.ImageLocation = strTempFile
+        Using bm As New Bitmap(356, 230)
+            bm.Save(strTempFile)
+        End Using
+        ShowBlankSketch(strTempFile)
         PictureBox1.Controls.Clear()
         PictureBox1.Invalidate()
         dType = False
