@@ -64,7 +64,11 @@ Partial Public Class WPS
         ReDim Preserve points(2)
         Me.PictureBox1.SizeMode = PictureBoxSizeMode.Zoom
         gr.DrawImage(bmp1, points)
+        gr.Dispose()
+        bmp1.Dispose()
+        Dim oldImage As Image = Me.PictureBox1.Image
         Me.PictureBox1.Image = bmp2
+        If oldImage IsNot Nothing Then oldImage.Dispose()
 
     End Sub
 
@@ -253,7 +257,9 @@ Partial Public Class WPS
             DrawText(sender)
         End If
 
-        Dim w As Size = TextRenderer.MeasureText(DirectCast(sender, TextBox).Text, New Font("Arial", CType(ComboBox30.SelectedItem, Single)))
+        Dim measureFont As New Font("Arial", CType(ComboBox30.SelectedItem, Single))
+        Dim w As Size = TextRenderer.MeasureText(DirectCast(sender, TextBox).Text, measureFont)
+        measureFont.Dispose()
 
         ' A box only grows once the text is wider than 100 px, and only while its right edge stays
         ' 5 px inside PictureBox1.
@@ -334,7 +340,9 @@ Partial Public Class WPS
 
     Private Sub btnTabort_Click()
 
-        For Each cntrl As Object In PictureBox1.Controls
+        Dim allControls(PictureBox1.Controls.Count - 1) As Control
+        PictureBox1.Controls.CopyTo(allControls, 0)
+        For Each cntrl As Object In allControls
             If TypeOf cntrl Is Label Then
                 If Not DirectCast(cntrl, Label).BorderStyle.Equals(BorderStyle.None) Then PictureBox1.Controls.Remove(cntrl)
             ElseIf TypeOf cntrl Is TextBox Then
@@ -422,6 +430,9 @@ Partial Public Class WPS
                 bp = New Bitmap(pb.Image)
                 bp.Save(strTmp)
                 pb.ImageLocation = strTmp
+                For i As Integer = pb.Controls.Count - 1 To 0 Step -1
+                    pb.Controls(i).Dispose()
+                Next
                 pb.Controls.Clear()
             Catch ex As Exception
 
@@ -506,12 +517,12 @@ Partial Public Class WPS
             SELECTEDSHOLDERPATH.Arguments = DOC ' Filen som ska öppnas
 
 
-            ' Any failure to start the editor is caught and ignored, so the user gets no message.
+            ' Any failure to start the editor is caught and reported to the user.
             System.Diagnostics.Process.Start(SELECTEDSHOLDERPATH)
 
 
         Catch ex As Exception
-
+            MessageBox.Show("Kan inte öppna dokumentet")
         End Try
 
     End Sub
@@ -728,6 +739,18 @@ Partial Public Class WPS
             Label57.Text = "Moreover"
 
 
+        ElseIf Label57.Text = "Other" Then
+
+
+            Label57.Text = "Pulse times"
+
+
+        ElseIf Label57.Text = "Pulse times" Then
+
+
+            Label57.Text = "Other"
+
+
         End If
     End Sub
 
@@ -751,7 +774,9 @@ Partial Public Class WPS
         ' the file's own extension.
         If OFD.ShowDialog = Windows.Forms.DialogResult.OK AndAlso Not OFD.FileName.Equals(String.Empty) Then
 
-            PictureBox2.Image = Bitmap.FromFile(OFD.FileName)
+            Using srcImage As Image = Bitmap.FromFile(OFD.FileName)
+                PictureBox2.Image = New Bitmap(srcImage)
+            End Using
 
             ' The logo is copied into the application base directory under its original file name.
             ' Only that name is stored in settings.
@@ -776,9 +801,10 @@ Partial Public Class WPS
         Try
             ' A relative path resolves against the current working directory, not the program
             ' folder. An existing file is overwritten.
-            Dim sw As New System.IO.StreamWriter("Tbt_Material_standard.txt")
-            sw.Write(Tbt_material_standard.Text)
-            sw.Close()
+            Using sw As New System.IO.StreamWriter("Tbt_Material_standard.txt")
+                sw.Write(Tbt_material_standard.Text)
+                sw.Close()
+            End Using
             MessageBox.Show("Spara OK", "Notera", MessageBoxButtons.OK)
         Catch ex As Exception
             MessageBox.Show("Error save", "Varning", MessageBoxButtons.OK)
