@@ -10,13 +10,14 @@ Partial Public Class WPS
         ' only values that start with "S355 ".
         Dim _SökMaterial_nr As String = CType(sender, TextBox).Text.TrimStart
 
-        If _SökMaterial_nr IsNot String.Empty Then
+        If _SökMaterial_nr <> String.Empty Then
             ' Setting Filter replaces the EN source's previous filter, so the material number,
             ' designation and group searches never combine and only the box typed in last applies.
-            ' Doubling each apostrophe keeps a typed quote from ending the string literal. The
-            ' trailing % makes this a prefix match, so "1.43" shows 1.4301 and 1.4307.
-            EN_grundmaterialBindingSource.Filter = "Material_nr Like'" & _SökMaterial_nr.Replace("'", "''") & "%'"
-
+            ' EscapeLike keeps a typed quote or wildcard literal. The trailing % makes this a prefix
+            ' match, so "1.43" shows 1.4301 and 1.4307. An emptied box shows every row again.
+            EN_grundmaterialBindingSource.Filter = "Material_nr Like'" & EscapeLike(_SökMaterial_nr) & "%'"
+        Else
+            EN_grundmaterialBindingSource.RemoveFilter()
         End If
 
     End Sub
@@ -24,9 +25,10 @@ Partial Public Class WPS
     Private Sub Sök_material_betecning_TextChanged(sender As Object, e As EventArgs) Handles Sök_material_beteckning.TextChanged
         Dim _SökBeteckning As String = CType(sender, TextBox).Text.TrimStart
 
-        If _SökBeteckning IsNot String.Empty Then
-            EN_grundmaterialBindingSource.Filter = "Beteckning Like'" & _SökBeteckning.Replace("'", "''") & "%'"
-
+        If _SökBeteckning <> String.Empty Then
+            EN_grundmaterialBindingSource.Filter = "Beteckning Like'" & EscapeLike(_SökBeteckning) & "%'"
+        Else
+            EN_grundmaterialBindingSource.RemoveFilter()
         End If
 
     End Sub
@@ -34,58 +36,71 @@ Partial Public Class WPS
     Private Sub Sök_material_grupp_TextChanged(sender As Object, e As EventArgs) Handles Sök_material_grupp.TextChanged
         Dim _SökGrupp As String = CType(sender, TextBox).Text.TrimStart
 
-        If _SökGrupp IsNot String.Empty Then
-            EN_grundmaterialBindingSource.Filter = "Grupp Like'" & _SökGrupp.Replace("'", "''") & "%'"
-
+        If _SökGrupp <> String.Empty Then
+            EN_grundmaterialBindingSource.Filter = "Grupp Like'" & EscapeLike(_SökGrupp) & "%'"
+        Else
+            EN_grundmaterialBindingSource.RemoveFilter()
         End If
 
     End Sub
 
     Private Sub tbt_Sök_Uns_TextChanged(sender As Object, e As EventArgs) Handles tbt_Sök_Uns.TextChanged
         Dim _Uns As String = CType(sender, TextBox).Text.TrimStart
-        If _Uns IsNot String.Empty Then
+        If _Uns <> String.Empty Then
             ' The composition and EN group searches use the same ASME source, and each sets Filter
             ' outright, so the latest search replaces the others.
-            ASME_grundmaterialBindingSource.Filter = "Uns_number Like'" & _Uns.Replace("'", "''") & "%'"
+            ASME_grundmaterialBindingSource.Filter = "Uns_number Like'" & EscapeLike(_Uns) & "%'"
+        Else
+            ASME_grundmaterialBindingSource.RemoveFilter()
         End If
 
     End Sub
 
     Private Sub tbt_Sök_composition_TextChanged(sender As Object, e As EventArgs) Handles tbt_Sök_composition.TextChanged
         Dim _Composition As String = CType(sender, TextBox).Text.TrimStart
-        If _Composition IsNot String.Empty Then
-            ASME_grundmaterialBindingSource.Filter = "Nominal_composition Like'" & _Composition.Replace("'", "''") & "%'"
+        If _Composition <> String.Empty Then
+            ASME_grundmaterialBindingSource.Filter = "Nominal_composition Like'" & EscapeLike(_Composition) & "%'"
+        Else
+            ASME_grundmaterialBindingSource.RemoveFilter()
         End If
     End Sub
 
     Private Sub tbt_Sök_EN_TextChanged(sender As Object, e As EventArgs) Handles tbt_Sök_EN.TextChanged
         Dim _EN As String = CType(sender, TextBox).Text.TrimStart
-        If _EN IsNot String.Empty Then
-            ASME_grundmaterialBindingSource.Filter = "Grupp_EN Like'" & _EN.Replace("'", "''") & "%'"
+        If _EN <> String.Empty Then
+            ASME_grundmaterialBindingSource.Filter = "Grupp_EN Like'" & EscapeLike(_EN) & "%'"
+        Else
+            ASME_grundmaterialBindingSource.RemoveFilter()
         End If
     End Sub
 
     Private Sub tbt_Sök_tillverkare_TextChanged(sender As Object, e As EventArgs) Handles tbt_Sök_tillverkare.TextChanged
 
         Dim _tillvarkare As String = CType(sender, TextBox).Text.TrimStart
-        If _tillvarkare IsNot String.Empty Then
+        If _tillvarkare <> String.Empty Then
             ' The manufacturer, designation and group type searches share this source, and each
             ' replaces the filter set by the others.
-            TillsatsmaterialBindingSource.Filter = "Tillverkare Like'" & _tillvarkare.Replace("'", "''") & "%'"
+            TillsatsmaterialBindingSource.Filter = "Tillverkare Like'" & EscapeLike(_tillvarkare) & "%'"
+        Else
+            TillsatsmaterialBindingSource.RemoveFilter()
         End If
     End Sub
 
     Private Sub tbt_Sök_elektrod_beteckning_TextChanged(sender As Object, e As EventArgs) Handles tbt_Sök_elektrod_beteckning.TextChanged
         Dim _beteckning As String = CType(sender, TextBox).Text.TrimStart
-        If _beteckning IsNot String.Empty Then
-            TillsatsmaterialBindingSource.Filter = "Beteckning Like'" & _beteckning.Replace("'", "''") & "%'"
+        If _beteckning <> String.Empty Then
+            TillsatsmaterialBindingSource.Filter = "Beteckning Like'" & EscapeLike(_beteckning) & "%'"
+        Else
+            TillsatsmaterialBindingSource.RemoveFilter()
         End If
     End Sub
 
     Private Sub tbt_Sök_grupp_TextChanged(sender As Object, e As EventArgs) Handles tbt_Sök_grupp.TextChanged
         Dim _grupp As String = CType(sender, TextBox).Text.TrimStart
-        If _grupp IsNot String.Empty Then
-            TillsatsmaterialBindingSource.Filter = "Grupp_typ Like'" & _grupp.Replace("'", "''") & "%'"
+        If _grupp <> String.Empty Then
+            TillsatsmaterialBindingSource.Filter = "Grupp_typ Like'" & EscapeLike(_grupp) & "%'"
+        Else
+            TillsatsmaterialBindingSource.RemoveFilter()
         End If
     End Sub
 
