@@ -16,6 +16,8 @@ Partial Public Class WPS
         For Each c In TabPage2.Controls
             If TypeOf (c) Is TextBox Then
                 c.Text = vbNullString
+                ' A box that a long text switched to Arial 8 gets the tab's font back.
+                c.ResetFont()
             End If
             ' Setting the selected tab does not depend on the loop variable, so the tab is brought
             ' to front on every pass, even when TabPage2 has no controls.
@@ -281,6 +283,7 @@ Partial Public Class WPS
         For Each c In TabPage2.Controls
             If TypeOf (c) Is TextBox Then
                 c.Text = vbNullString
+                c.ResetFont()
             End If
             TabControl1.SelectedTab = TabPage2
         Next
@@ -362,8 +365,7 @@ Partial Public Class WPS
                 tb12_TextBox12.Font = New System.Drawing.Font("Arial", 8, FontStyle.Regular)
             End If
             ' "(MXA100,MXA100XP *)" is 19 characters, one over the limit of 18, so this box always
-            ' switches to Arial 8 here. Clearing resets only Text, so the smaller font stays on
-            ' the box for later selections.
+            ' switches to Arial 8 here. The clearing loop sets the font back.
             If tb13_TextBox13.TextLength > 18 Then
                 tb13_TextBox13.Font = New System.Drawing.Font("Arial", 8, FontStyle.Regular)
             End If
@@ -521,7 +523,7 @@ Partial Public Class WPS
             tb23_TextBox23.Text = "DW 309L/LP,309MoL/MoLP "
             tb24_TextBox24.Text = "329A/AP"
             ' "DW 309L/LP,309MoL/MoLP " is 23 characters with its trailing space, so it is over 18
-            ' and the box always gets Arial 8 here. The font is not set back by the clearing loop.
+            ' and the box always gets Arial 8 here. The clearing loop sets the font back.
             If tb23_TextBox23.TextLength > 18 Then
                 tb23_TextBox23.Font = New System.Drawing.Font("Arial", 8, FontStyle.Regular)
             End If
