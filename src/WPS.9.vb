@@ -28,11 +28,12 @@ Partial Public Class WPS
     Private Sub TabortbilderToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TabortbilderToolStripMenuItem.Click
         Dim Image1 As Bitmap
         ' Clearing works by saving a blank 356x230 bitmap to a new temp file and loading it
-        ' through ImageLocation. Each call leaves one more file in the temp folder.
+        ' through ImageLocation. The blank file shown before it is deleted.
         Dim BlankURL As String = System.IO.Path.GetTempFileName()
         Image1 = New Bitmap(356, 230)
         Image1.Save(BlankURL)
-        PictureBox1.ImageLocation = BlankURL
+        Image1.Dispose()
+        ShowBlankSketch(BlankURL)
         ' Clearing child controls and invalidating repaints the box with only the blank image.
         PictureBox1.Controls.Clear()
 
@@ -77,7 +78,8 @@ Partial Public Class WPS
         Dim BlankURL As String = System.IO.Path.GetTempFileName()
         Image1 = New Bitmap(356, 230)
         Image1.Save(BlankURL)
-        PictureBox1.ImageLocation = BlankURL
+        Image1.Dispose()
+        ShowBlankSketch(BlankURL)
         PictureBox1.Controls.Clear()
 
         PictureBox1.Invalidate()
