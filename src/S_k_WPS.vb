@@ -186,77 +186,98 @@ Public Class Sök_WPS
     End Sub
 
     ''' <summary>
-    ''' Each box replaces the whole Filter, so only one criterion applies at a time. Doubling single
-    ''' quotes keeps typed text a literal inside the filter expression, and the trailing % makes it
-    ''' a prefix match. For example, typing O'Br gives Företag like'O''Br%'.
+    ''' Each box replaces the whole Filter, so only one criterion applies at a time. EscapeLike
+    ''' keeps typed text a literal inside the filter expression, and the trailing % makes it a
+    ''' prefix match. For example, typing O'Br gives Företag like'O''Br%'. An emptied box shows all
+    ''' rows.
     ''' </summary>
     Private Sub ToolStripTextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripTextBox1.TextChanged
         Dim vSearchtext As String = CType(sender, ToolStripTextBox).Text.TrimStart()
-        If vSearchtext IsNot String.Empty Then
-            KundBindingSource.Filter = "Företag like'" + vSearchtext.Replace("'", "''") + "%'"
+        If vSearchtext <> String.Empty Then
+            KundBindingSource.Filter = "Företag like'" + EscapeLike(vSearchtext) + "%'"
+        Else
+            KundBindingSource.RemoveFilter()
         End If
     End Sub
 
     Private Sub ToolStripTextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripTextBox2.TextChanged
         Dim vSearchtext As String = CType(sender, ToolStripTextBox).Text.TrimStart()
-        If vSearchtext IsNot String.Empty Then
-            KundBindingSource.Filter = "pWPS like'" + vSearchtext.Replace("'", "''") + "%'"
+        If vSearchtext <> String.Empty Then
+            KundBindingSource.Filter = "pWPS like'" + EscapeLike(vSearchtext) + "%'"
+        Else
+            KundBindingSource.RemoveFilter()
         End If
     End Sub
 
     Private Sub ToolStripTextBox3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripTextBox3.TextChanged
         Dim vSearchtext As String = CType(sender, ToolStripTextBox).Text.TrimStart()
-        If vSearchtext IsNot String.Empty Then
-            KundBindingSource.Filter = "WPS like'" + vSearchtext.Replace("'", "''") + "%'"
+        If vSearchtext <> String.Empty Then
+            KundBindingSource.Filter = "WPS like'" + EscapeLike(vSearchtext) + "%'"
+        Else
+            KundBindingSource.RemoveFilter()
         End If
     End Sub
 
     Private Sub ToolStripTextBox4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripTextBox4.TextChanged
         Dim vSearchtext As String = CType(sender, ToolStripTextBox).Text.TrimStart()
-        If vSearchtext IsNot String.Empty Then
-            KundBindingSource.Filter = "WPQR1 like'" + vSearchtext.Replace("'", "''") + "%'"
+        If vSearchtext <> String.Empty Then
+            KundBindingSource.Filter = "WPQR1 like'" + EscapeLike(vSearchtext) + "%'"
+        Else
+            KundBindingSource.RemoveFilter()
         End If
     End Sub
 
     Private Sub ToolStripTextBox5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripTextBox5.TextChanged
         Dim vSearchtext As String = CType(sender, ToolStripTextBox).Text.TrimStart()
-        If vSearchtext IsNot String.Empty Then
-            KundBindingSource.Filter = "Tjocklek1 like'" + vSearchtext.Replace("'", "''") + "%'"
+        If vSearchtext <> String.Empty Then
+            KundBindingSource.Filter = "Tjocklek1 like'" + EscapeLike(vSearchtext) + "%'"
+        Else
+            KundBindingSource.RemoveFilter()
         End If
     End Sub
 
     Private Sub ToolStripTextBox6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripTextBox6.TextChanged
         Dim vSearchtext As String = CType(sender, ToolStripTextBox).Text.TrimStart()
-        If vSearchtext IsNot String.Empty Then
-            KundBindingSource.Filter = "Tjocklek2 like'" + vSearchtext.Replace("'", "''") + "%'"
+        If vSearchtext <> String.Empty Then
+            KundBindingSource.Filter = "Tjocklek2 like'" + EscapeLike(vSearchtext) + "%'"
+        Else
+            KundBindingSource.RemoveFilter()
         End If
     End Sub
 
     Private Sub ToolStripTextBox7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripTextBox7.TextChanged
         Dim vSearchtext As String = CType(sender, ToolStripTextBox).Text.TrimStart()
-        If vSearchtext IsNot String.Empty Then
-            KundBindingSource.Filter = "Diameter like'" + vSearchtext.Replace("'", "''") + "%'"
+        If vSearchtext <> String.Empty Then
+            KundBindingSource.Filter = "Diameter like'" + EscapeLike(vSearchtext) + "%'"
+        Else
+            KundBindingSource.RemoveFilter()
         End If
     End Sub
 
     Private Sub ToolStripTextBox8_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripTextBox8.TextChanged
         Dim vSearchtext As String = CType(sender, ToolStripTextBox).Text.TrimStart()
-        If vSearchtext IsNot String.Empty Then
-            KundBindingSource.Filter = "Mat_grupp like'" + vSearchtext.Replace("'", "''") + "%'"
+        If vSearchtext <> String.Empty Then
+            KundBindingSource.Filter = "Mat_grupp like'" + EscapeLike(vSearchtext) + "%'"
+        Else
+            KundBindingSource.RemoveFilter()
         End If
     End Sub
 
     Private Sub ToolStripTextBox9_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripTextBox9.TextChanged
         Dim vSearchtext As String = CType(sender, ToolStripTextBox).Text.TrimStart()
-        If vSearchtext IsNot String.Empty Then
-            KundBindingSource.Filter = "Standard like'" + vSearchtext.Replace("'", "''") + "%'"
+        If vSearchtext <> String.Empty Then
+            KundBindingSource.Filter = "Standard like'" + EscapeLike(vSearchtext) + "%'"
+        Else
+            KundBindingSource.RemoveFilter()
         End If
     End Sub
 
     Private Sub ToolStripTextBox10_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripTextBox10.TextChanged
         Dim vSearchtext As String = CType(sender, ToolStripTextBox).Text.TrimStart()
-        If vSearchtext IsNot String.Empty Then
-            KundBindingSource.Filter = "Noteringar like'" + vSearchtext.Replace("'", "''") + "%'"
+        If vSearchtext <> String.Empty Then
+            KundBindingSource.Filter = "Noteringar like'" + EscapeLike(vSearchtext) + "%'"
+        Else
+            KundBindingSource.RemoveFilter()
         End If
     End Sub
 End Class
