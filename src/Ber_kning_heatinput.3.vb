@@ -247,6 +247,9 @@ Partial Public Class Beräkning_heatinput
         Try
 
             If RadioButton4.Checked = True And Button2.CanSelect = True Then
+                Dim spill As Single
+                spill = CSng((CDbl(TextBox32A.Text) * CDbl(TextBox4B.Text) * 0.01))
+                Dim referens As Double = CDbl(TextBox20A.Text)
                 'Gör innanmått till utänmått
                 TextBox25A.Text = CDbl(TextBox24A.Text) + CDbl(TextBox1B.Text)
                 ' Subtracting two strings depends on implicit numeric conversion. A blank field
@@ -256,8 +259,6 @@ Partial Public Class Beräkning_heatinput
                 TextBox26A.Text = TextBox26A.Text - TextBox12B.Text
 
                 'spill
-                Dim spill As Single
-                spill = CSng((CDbl(TextBox32A.Text) * CDbl(TextBox4B.Text) * 0.01))
                 TextBox33A.Text = CDbl(TextBox32A.Text) + spill
                 TextBox32A.Text = CDbl(TextBox32A.Text) - spill
 
@@ -265,10 +266,10 @@ Partial Public Class Beräkning_heatinput
                 a1 = CSng((CDbl(TextBox25A.Text) * CDbl(TextBox27A.Text) * 0.06))
                 'beräkning för volym fyllnad på botstuk 
                 a2 = CSng((CDbl(TextBox24A.Text) * CDbl(TextBox26A.Text) * 0.06))
-                a3 = CSng((CDbl(TextBox32A.Text) / CDbl(TextBox20A.Text)))
+                a3 = CSng((CDbl(TextBox32A.Text) / referens))
                 ' a31 uses the spill-increased value and a3 the reduced one. TextBox29A is
                 ' therefore divided by the larger figure and TextBox30A by the smaller.
-                a31 = CSng((CDbl(TextBox33A.Text) / CDbl(TextBox20A.Text)))
+                a31 = CSng((CDbl(TextBox33A.Text) / referens))
 
                 'omraäkning 
 
@@ -315,6 +316,9 @@ Partial Public Class Beräkning_heatinput
 
             'Gör innanmått till utänmått
             If RadioButton5.Checked = True And Button2.CanSelect = True Then
+                Dim spill As Single
+                spill = CSng((CDbl(TextBox32A.Text) * CDbl(TextBox4B.Text) * 0.01))
+                Dim referens As Double = CDbl(TextBox20A.Text)
 
                 ' TextBox25A and TextBox27A must be derived before TextBox24A and TextBox26A are
                 ' reduced on the following lines.
@@ -324,8 +328,6 @@ Partial Public Class Beräkning_heatinput
                 TextBox26A.Text = TextBox26A.Text - TextBox12B.Text
 
                 'spill
-                Dim spill As Single
-                spill = CSng((CDbl(TextBox32A.Text) * CDbl(TextBox4B.Text) * 0.01))
                 TextBox33A.Text = CDbl(TextBox32A.Text) + spill
                 TextBox32A.Text = CDbl(TextBox32A.Text) - spill
 
@@ -333,8 +335,8 @@ Partial Public Class Beräkning_heatinput
                 a1 = CSng((CDbl(TextBox25A.Text) * CDbl(TextBox27A.Text) * 0.06))
                 'beräkning för volym fyllnad på botstuk 
                 a2 = CSng((CDbl(TextBox24A.Text) * CDbl(TextBox26A.Text) * 0.06))
-                a3 = CSng((CDbl(TextBox32A.Text) / CDbl(TextBox20A.Text)))
-                a31 = CSng((CDbl(TextBox33A.Text) / CDbl(TextBox20A.Text)))
+                a3 = CSng((CDbl(TextBox32A.Text) / referens))
+                a31 = CSng((CDbl(TextBox33A.Text) / referens))
 
                 'omraäkning 
 

@@ -176,6 +176,8 @@ Partial Public Class Beräkning_heatinput
 
         Try
             If RadioButton4.Checked = True And Button3.CanSelect Then 'lägger till breddning väggar 
+                Dim temperature260 As Single = TextBox47A.Text * TextBox4B.Text * 0.01
+                Dim referens As Double = CDbl(TextBox35A.Text)
                 ' CDbl is needed because "+" between two strings would join them, so "10" and "2"
                 ' would give "102". TextBox40A must also be set before TextBox39A is reduced on
                 ' the next line.
@@ -184,15 +186,14 @@ Partial Public Class Beräkning_heatinput
                 TextBox39A.Text = TextBox39A.Text - TextBox11B.Text
                 TextBox42A.Text = CDbl(TextBox41A.Text) + CDbl(TextBox2B.Text)
                 TextBox41A.Text = TextBox41A.Text - TextBox12B.Text
-                Dim temperature260 As Single = TextBox47A.Text * TextBox4B.Text * 0.01
                 TextBox48A.Text = TextBox47A.Text + temperature260 'lägger till översträngning 
                 TextBox47A.Text = TextBox47A.Text - temperature260 'översrängningen vid svetsmängd första lagret 
                 Dim temraisaSmältbadArea As Single = TextBox40A.Text * TextBox42A.Text * 0.06 'area rak smältbad
                 Dim temraisaSmältbadArea1295 As Single
                 Dim temraisaVestArea As Single = TextBox39A.Text * TextBox41A.Text * 0.06 'vinklad
                 Dim temraisaSmältbadArea256 As Single
-                temraisaSmältbadArea256 = TextBox47A.Text / TextBox35A.Text
-                temraisaSmältbadArea1295 = TextBox48A.Text / TextBox35A.Text
+                temraisaSmältbadArea256 = TextBox47A.Text / referens
+                temraisaSmältbadArea1295 = TextBox48A.Text / referens
                 TextBox44A.Text = temraisaSmältbadArea / temraisaSmältbadArea1295
                 TextBox45A.Text = temraisaVestArea / temraisaSmältbadArea256
                 TextBox44A.Text = FormatNumber(TextBox44A.Text, 1)
@@ -218,21 +219,22 @@ Partial Public Class Beräkning_heatinput
 
         Try
             If RadioButton5.Checked = True And Button3.CanSelect Then 'lägger till breddning väggar
+                Dim temperature260 As Single = TextBox47A.Text * TextBox4B.Text * 0.01
+                Dim referens As Double = CDbl(TextBox35A.Text)
                 ' Same steps as under RadioButton4, except that TextBox3B and Label3B are left as
                 ' they are.
                 TextBox40A.Text = CDbl(TextBox39A.Text) + CDbl(TextBox1B.Text)
                 TextBox39A.Text = TextBox39A.Text - TextBox11B.Text
                 TextBox42A.Text = CDbl(TextBox41A.Text) + CDbl(TextBox2B.Text)
                 TextBox41A.Text = TextBox41A.Text - TextBox12B.Text
-                Dim temperature260 As Single = TextBox47A.Text * TextBox4B.Text * 0.01
                 TextBox48A.Text = TextBox47A.Text + temperature260 'lägger till översträngning 
                 TextBox47A.Text = TextBox47A.Text - temperature260 'översrängningen vid svetsmängd första lagret 
                 Dim temraisaSmältbadArea As Single = TextBox40A.Text * TextBox42A.Text * 0.06 'area rak smältbad
                 Dim temraisaSmältbadArea1295 As Single
                 Dim temraisaVestArea As Single = TextBox39A.Text * TextBox41A.Text * 0.06
                 Dim temraisaSmältbadArea256 As Single
-                temraisaSmältbadArea256 = TextBox47A.Text / TextBox35A.Text
-                temraisaSmältbadArea1295 = TextBox48A.Text / TextBox35A.Text
+                temraisaSmältbadArea256 = TextBox47A.Text / referens
+                temraisaSmältbadArea1295 = TextBox48A.Text / referens
                 TextBox44A.Text = temraisaSmältbadArea / temraisaSmältbadArea1295
                 TextBox45A.Text = temraisaVestArea / temraisaSmältbadArea256
                 TextBox44A.Text = FormatNumber(TextBox44A.Text, 1)

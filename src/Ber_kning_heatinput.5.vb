@@ -165,6 +165,10 @@ Partial Public Class Beräkning_heatinput
         End Try
         Try
             If RadioButton4.Checked = True And Button4.CanSelect() Then
+                ' The spread and the reference box are read before any box is rewritten, so an
+                ' empty one stops the click before the tolerances are applied.
+                Dim Procent As Single = TextBox62A.Text * TextBox4B.Text * 0.01
+                Dim referens As Double = CDbl(TextBox50A.Text)
                 ' CDbl is needed here because + on two Text strings would join them. The
                 ' subtraction below converts implicitly.
                 TextBox55A.Text = CDbl(TextBox54A.Text) + CDbl(TextBox1B.Text)
@@ -174,9 +178,6 @@ Partial Public Class Beräkning_heatinput
                 TextBox57A.Text = CDbl(TextBox56A.Text) + CDbl(TextBox2B.Text)
                 TextBox56A.Text = TextBox56A.Text - TextBox12B.Text
 
-                ' If this or a later conversion fails, the boxes above have already been rewritten
-                ' to tolerance values. A retry would then apply the tolerances again.
-                Dim Procent As Single = TextBox62A.Text * TextBox4B.Text * 0.01
                 TextBox63A.Text = TextBox62A.Text + Procent
                 TextBox62A.Text = TextBox62A.Text - Procent
 
@@ -187,8 +188,8 @@ Partial Public Class Beräkning_heatinput
                 Dim faktor62 As Single
                 Dim faktor63 As Single
                 Dim faktor5 As Single
-                faktor62 = TextBox62A.Text / TextBox50A.Text
-                faktor63 = TextBox63A.Text / TextBox50A.Text
+                faktor62 = TextBox62A.Text / referens
+                faktor63 = TextBox63A.Text / referens
                 TextBox59A.Text = faktor6 / faktor63
                 faktor5 = TextBox54A.Text * TextBox56A.Text * 0.06
                 TextBox60A.Text = faktor5 / faktor62
@@ -217,12 +218,13 @@ Partial Public Class Beräkning_heatinput
 
         Try
             If RadioButton5.Checked = True And Button4.CanSelect() Then
+                Dim Procent As Single = TextBox62A.Text * TextBox4B.Text * 0.01
+                Dim referens As Double = CDbl(TextBox50A.Text)
                 TextBox55A.Text = CDbl(TextBox54A.Text) + CDbl(TextBox1B.Text)
                 TextBox54A.Text = TextBox54A.Text - TextBox11B.Text
                 TextBox57A.Text = CDbl(TextBox56A.Text) + CDbl(TextBox2B.Text)
                 TextBox56A.Text = TextBox56A.Text - TextBox12B.Text
 
-                Dim Procent As Single = TextBox62A.Text * TextBox4B.Text * 0.01
                 TextBox63A.Text = TextBox62A.Text + Procent
                 TextBox62A.Text = TextBox62A.Text - Procent
 
@@ -230,8 +232,8 @@ Partial Public Class Beräkning_heatinput
                 Dim faktor62 As Single
                 Dim faktor63 As Single
                 Dim faktor5 As Single
-                faktor62 = TextBox62A.Text / TextBox50A.Text
-                faktor63 = TextBox63A.Text / TextBox50A.Text
+                faktor62 = TextBox62A.Text / referens
+                faktor63 = TextBox63A.Text / referens
                 TextBox59A.Text = faktor6 / faktor63
                 faktor5 = TextBox54A.Text * TextBox56A.Text * 0.06
                 TextBox60A.Text = faktor5 / faktor62

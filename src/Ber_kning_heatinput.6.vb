@@ -197,6 +197,8 @@ Partial Public Class Beräkning_heatinput
 
         Try
             If RadioButton4.Checked = True And Button5.CanSelect = True Then
+                Dim varde As Single = TextBox77A.Text * TextBox4B.Text * 0.01
+                Dim referens As Double = CDbl(TextBox65A.Text)
 
                 ' CDbl forces numeric addition; + on two String values would join them as text.
                 ' The subtraction below needs no cast because - only works on numbers. TextBox70A
@@ -208,7 +210,6 @@ Partial Public Class Beräkning_heatinput
                 TextBox72A.Text = CDbl(TextBox71A.Text) + CDbl(TextBox2B.Text)
                 TextBox71A.Text = TextBox71A.Text - TextBox12B.Text
 
-                Dim varde As Single = TextBox77A.Text * TextBox4B.Text * 0.01
                 TextBox78A.Text = TextBox77A.Text + varde
                 TextBox77A.Text = TextBox77A.Text - varde
 
@@ -218,8 +219,8 @@ Partial Public Class Beräkning_heatinput
 
                 Dim trådmtr As Single
                 Dim trådmtr2 As Single
-                trådmtr = TextBox77A.Text / TextBox65A.Text  'kg/dm
-                trådmtr2 = TextBox78A.Text / TextBox65A.Text  'kg/dm
+                trådmtr = TextBox77A.Text / referens  'kg/dm
+                trådmtr2 = TextBox78A.Text / referens  'kg/dm
 
 
                 '***********************************************************************************************
@@ -253,6 +254,8 @@ Partial Public Class Beräkning_heatinput
 
         Try
             If RadioButton5.Checked = True And Button5.CanSelect = True Then
+                Dim varde As Single = TextBox77A.Text * TextBox4B.Text * 0.01
+                Dim referens As Double = CDbl(TextBox65A.Text)
 
                 ' CDbl keeps + numeric, and TextBox70A must be set before TextBox69A is reduced.
                 TextBox70A.Text = CDbl(TextBox69A.Text) + CDbl(TextBox1B.Text)
@@ -261,7 +264,6 @@ Partial Public Class Beräkning_heatinput
                 TextBox72A.Text = CDbl(TextBox71A.Text) + CDbl(TextBox2B.Text)
                 TextBox71A.Text = TextBox71A.Text - TextBox12B.Text
 
-                Dim varde As Single = TextBox77A.Text * TextBox4B.Text * 0.01
                 TextBox78A.Text = TextBox77A.Text + varde
                 TextBox77A.Text = TextBox77A.Text - varde
 
@@ -271,8 +273,8 @@ Partial Public Class Beräkning_heatinput
 
                 Dim trådmtr As Single
                 Dim trådmtr2 As Single
-                trådmtr = TextBox77A.Text / TextBox65A.Text  'kg/dm
-                trådmtr2 = TextBox78A.Text / TextBox65A.Text  'kg/dm
+                trådmtr = TextBox77A.Text / referens  'kg/dm
+                trådmtr2 = TextBox78A.Text / referens  'kg/dm
 
 
                 '***********************************************************************************************
