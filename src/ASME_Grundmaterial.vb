@@ -315,6 +315,7 @@ Public Class ASME_Grundmaterial
             x.Arguments = wordpadFile
             Process.Start(x)
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 

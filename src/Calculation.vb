@@ -228,7 +228,7 @@ Partial Public Class Kostnadsberäkning
             Filan.Arguments = f
             Process.Start(Filan)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub

@@ -346,11 +346,11 @@ Public Class EN_Grundmaterial
         Try
             Dim visa = New ProcessStartInfo
             visa.FileName = "Wordpad.EXE"
-            ' Launches Wordpad. A failure to start it is swallowed without a message.
+            ' Launches Wordpad. A failure to start it is shown in a message.
             visa.Arguments = f
             Process.Start(visa)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 

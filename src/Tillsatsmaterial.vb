@@ -294,7 +294,7 @@ Public Class Tillsatsmaterial
     End Sub
 
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
-        ' If Wordpad fails to start, the error is ignored silently.
+        ' If Wordpad fails to start, the error is shown in a message.
         Try
             Dim startInfo As New System.Diagnostics.ProcessStartInfo()
             startInfo.FileName = "Wordpad.EXE"
@@ -307,7 +307,7 @@ Public Class Tillsatsmaterial
             System.Diagnostics.Process.Start(startInfo)
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 

@@ -387,10 +387,10 @@ Partial Public Class Värmebehandling
             Dim Word As New ProcessStartInfo
             Word.FileName = "Wordpad.EXE"
             Word.Arguments = f
-            ' A failure to start the editor is ignored without any message.
+            ' A failure to start the editor is shown in a message.
             Process.Start(Word)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 

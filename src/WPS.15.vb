@@ -186,6 +186,7 @@ Partial Public Class WPS
             System.Diagnostics.Process.Start(wordpadStartInfo)
             ToolStrip1.BackColor = System.Drawing.Color.White
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -290,6 +291,7 @@ Partial Public Class WPS
             wordpadStartInfo.Arguments = f
             System.Diagnostics.Process.Start(wordpadStartInfo)
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
