@@ -119,7 +119,8 @@ Public Class DataTests
     End Sub
 
     ' Each search shows its matches in the grid and the bound boxes, also when it starts from the
-    ' last row and after a search that found nothing.
+    ' last row and after a search that found nothing. A typed wildcard is searched for as text, and
+    ' an emptied box shows every row again.
     <Fact>
     Public Sub SearchShowsTheMatchesInTheGridAndTheBoxes()
         Dim f = SelriLia.My.Forms.Tillsatsmaterial
@@ -133,6 +134,10 @@ Public Class DataTests
         f.SeekToolStripTextBox2.Text = "OK T"
         Assert.Equal({"OK Tigrod 12.64"}, Kolumn(f.TillsatsmaterialDataGridView, "Beteckning"))
         Assert.Equal("OK Tigrod 12.64", f.BeteckningTextBox.Text)
+        f.SeekToolStripTextBox2.Text = "OK*"
+        Assert.Empty(Kolumn(f.TillsatsmaterialDataGridView, "Beteckning"))
+        f.SeekToolStripTextBox2.Text = ""
+        Assert.Equal(f._Databas_RENSALIXDataSet.Tillsatsmaterial.Rows.Count, Kolumn(f.TillsatsmaterialDataGridView, "Beteckning").Length)
     End Sub
 
     <Fact>

@@ -31,6 +31,28 @@ Public Class HeatInputTests
         End Using
     End Sub
 
+    ' WPS mode widens the measured pass by the margins. A click with the spread box empty changes
+    ' nothing, so the click after filling it widens from the measured values.
+    <Fact>
+    Public Sub WpsModeWidensTheMeasuredPassOnce()
+        Using f = Visad()
+            f.RadioButton2.Checked = True
+            f.ComboBox1A.SelectedItem = "135"
+            f.TextBox9A.Text = "200" : f.TextBox11A.Text = "25"
+            f.TextBox3B.Text = "60" : f.TextBox14A.Text = "300"
+            Klicka(f.Button1)
+            f.RadioButton4.Checked = True
+            f.TextBox1B.Text = "20" : f.TextBox11B.Text = "20" : f.TextBox2B.Text = "2" : f.TextBox12B.Text = "2"
+            f.TextBox4B.Text = ""
+            Svara(AddressOf f.Button1.PerformClick)
+            f.TextBox4B.Text = "10"
+            Klicka(f.Button1)
+
+            Assert.Equal({180.0, 220.0, 23.0, 27.0}, {CDbl(f.TextBox9A.Text), CDbl(f.TextBox10A.Text), CDbl(f.TextBox11A.Text), CDbl(f.TextBox12A.Text)})
+            Assert.Equal({0.72, 0.88}, {CDbl(f.TextBox17A.Text), CDbl(f.TextBox18A.Text)})
+        End Using
+    End Sub
+
     <Theory>
     <InlineData("121", 1.0)>
     <InlineData("141", 0.6)>

@@ -55,6 +55,9 @@ Public Class ToolsTests
         f.btnCalculateInsvetstal.PerformClick()
         Assert.Equal("0,08", f.txtInsvetstalA.Text)
         Assert.Equal("5,06", f.txtInsvetstalB.Text)
+        ' A field emptied by a click gives a message, not an unhandled error.
+        f.txtTrådmatningsHastighet.Text = ""
+        Svara(AddressOf f.btnCalculateInsvetstal.PerformClick)
     End Sub
 
     <Fact>
@@ -261,7 +264,10 @@ Public Class ToolsTests
         Directory.CreateDirectory(mapp)
         Try
             Dim f = Lista()
-            f.TextBox1.Text = "Kund AB" : f.TextBox9.Text = "X" : f.TextBox180c.Text = "Ok" : f.TextBox35.Text = "Notering"
+            f.TextBox1.Text = "Kund AB" : f.TextBox9.Text = "X" : f.TextBox180c.Text = "Ok" : f.TextBox35.Text = "Utkast"
+            Svara(Sub() f.ToolStripButton4.PerformClick(), Path.Combine(mapp, "lista"))
+            ' Saving again under the same name replaces the earlier sheet.
+            f.TextBox35.Text = "Notering"
             Svara(Sub() f.ToolStripButton4.PerformClick(), Path.Combine(mapp, "lista"))
             Dim g = Lista()
             Svara(Sub() g.ToolStripButton5.PerformClick(), Directory.GetFiles(mapp).Single())
