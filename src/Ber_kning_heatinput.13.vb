@@ -23,7 +23,7 @@ Partial Public Class Beräkning_heatinput
     ''' </summary>
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
 
-        Dim trashmetod As String = ""
+        Dim sparadMetod As String = ""
         Dim trashvolt As String = ""
         Try
             If RadioButton2.Checked = True And Button6.CanSelect = True Then
@@ -34,10 +34,10 @@ Partial Public Class Beräkning_heatinput
 
 
                 'Svetshastigheten räknas ut 
-                Dim pythia As Single = TextBox84A.Text * TextBox86A.Text * TextBox3B.Text / TextBox89A.Text * 0.001
+                Dim sträckenergi As Single = TextBox84A.Text * TextBox86A.Text * TextBox3B.Text / TextBox89A.Text * 0.001
                 ' The value is 84A * 86A * 3B / 89A * 0.001, scaled by 80A. For example, 200 * 25
                 ' * 90 / 300 * 0.001 = 1.5, and with 80A at 0.8 the result is 1.20.
-                TextBox92A.Text = pythia * TextBox80A.Text
+                TextBox92A.Text = sträckenergi * TextBox80A.Text
 
 
                 ' 89A must be read by the formula above before it is overwritten here. It becomes
@@ -59,11 +59,11 @@ Partial Public Class Beräkning_heatinput
         Try
             If RadioButton12.Checked = True And Button6.CanSelect = True Then
 
-                Dim pythia As Single = TextBox84A.Text * TextBox85A.Text * TextBox3B.Text / TextBox89A.Text * 0.001
+                Dim sträckenergi As Single = TextBox84A.Text * TextBox85A.Text * TextBox3B.Text / TextBox89A.Text * 0.001
                 ' The second pass starts from the same length as the first, so 89A is copied into
                 ' 90A before it is converted to a speed.
                 TextBox90A.Text = TextBox89A.Text
-                TextBox92A.Text = pythia * TextBox80A.Text
+                TextBox92A.Text = sträckenergi * TextBox80A.Text
 
                 TextBox89A.Text = TextBox89A.Text / TextBox3B.Text * 60
                 TextBox89A.Text = FormatNumber(TextBox89A.Text, 1)
@@ -71,12 +71,12 @@ Partial Public Class Beräkning_heatinput
 
                 Label14A.Text = "Svetshastighet mm min"
 
-                ' The selection is cleared here, and ComboBox6A is only set from trashmetod after
+                ' The selection is cleared here, and ComboBox6A is only set from sparadMetod after
                 ' all blocks have run.
                 ComboBox6A.SelectedItem = Nothing
                 Button6.Hide()
                 RadioButton13.Select()
-                trashmetod = "138"
+                sparadMetod = "138"
 
             End If
         Catch ex As Exception
@@ -85,8 +85,8 @@ Partial Public Class Beräkning_heatinput
         Try
             If RadioButton13.Checked = True And Button6.CanSelect = True Then
 
-                Dim pythia As Single = TextBox86A.Text * TextBox87A.Text * TextBox3B.Text / TextBox90A.Text * 0.001
-                TextBox93A.Text = pythia * TextBox80A.Text
+                Dim sträckenergi As Single = TextBox86A.Text * TextBox87A.Text * TextBox3B.Text / TextBox90A.Text * 0.001
+                TextBox93A.Text = sträckenergi * TextBox80A.Text
 
                 TextBox90A.Text = TextBox90A.Text / TextBox3B.Text * 60
                 TextBox90A.Text = FormatNumber(TextBox90A.Text, 1)
@@ -106,9 +106,9 @@ Partial Public Class Beräkning_heatinput
         Try
             If RadioButton14.Checked = True And Button6.CanSelect = True Then
 
-                Dim pythia As Single = TextBox84A.Text * TextBox85A.Text * TextBox3B.Text / TextBox89A.Text * 0.001
+                Dim sträckenergi As Single = TextBox84A.Text * TextBox85A.Text * TextBox3B.Text / TextBox89A.Text * 0.001
                 TextBox90A.Text = TextBox89A.Text
-                TextBox92A.Text = pythia * TextBox80A.Text
+                TextBox92A.Text = sträckenergi * TextBox80A.Text
 
                 TextBox89A.Text = TextBox89A.Text / TextBox3B.Text * 60
                 TextBox89A.Text = FormatNumber(TextBox89A.Text, 1)
@@ -119,7 +119,7 @@ Partial Public Class Beräkning_heatinput
                 ComboBox6A.SelectedItem = Nothing
                 Button6.Hide()
                 RadioButton15.Select()
-                trashmetod = "121"
+                sparadMetod = "121"
             End If
         Catch ex As Exception
             MsgBox("OBS Ni har förmodligen glömt att fylla i amperen,volten,svetslängd eller tid")
@@ -127,8 +127,8 @@ Partial Public Class Beräkning_heatinput
         Try
             If RadioButton15.Checked = True And Button6.CanSelect = True Then
 
-                Dim pythia As Single = TextBox86A.Text * TextBox87A.Text * TextBox3B.Text / TextBox90A.Text * 0.001
-                TextBox93A.Text = pythia * TextBox80A.Text
+                Dim sträckenergi As Single = TextBox86A.Text * TextBox87A.Text * TextBox3B.Text / TextBox90A.Text * 0.001
+                TextBox93A.Text = sträckenergi * TextBox80A.Text
                 TextBox90A.Text = TextBox90A.Text / TextBox3B.Text * 60
                 TextBox90A.Text = FormatNumber(TextBox90A.Text, 1)
                 TextBox93A.Text = FormatNumber(TextBox93A.Text, 2)
@@ -158,30 +158,30 @@ Partial Public Class Beräkning_heatinput
                 ' 4B is a percentage margin. 93A becomes the high limit and 92A the low one, so
                 ' 1.00 with 4B at 10 gives 0.90 and 1.10. 93A must be worked out before 92A is
                 ' lowered.
-                Dim pythia As Single = TextBox92A.Text * TextBox4B.Text * 0.01
-                TextBox93A.Text = TextBox92A.Text + pythia
-                TextBox92A.Text = TextBox92A.Text - pythia
+                Dim spridning As Single = TextBox92A.Text * TextBox4B.Text * 0.01
+                TextBox93A.Text = TextBox92A.Text + spridning
+                TextBox92A.Text = TextBox92A.Text - spridning
 
                 ' 0.06 is 60 * 0.001, which turns the heat-input formula round to give a speed.
                 ' For example, 200 * 25 * 0.06 = 300, and dividing by 92A / 80A = 1.0 gives 300.
-                Dim grekland As Single = TextBox85A.Text * TextBox87A.Text * 0.06
-                Dim Swe As Single = TextBox84A.Text * TextBox86A.Text * 0.06
+                Dim effektÖvre As Single = TextBox85A.Text * TextBox87A.Text * 0.06
+                Dim effektUndre As Single = TextBox84A.Text * TextBox86A.Text * 0.06
 
-                Dim pythia1 As Single = TextBox92A.Text / TextBox80A.Text
-                Dim pythia2 As Single = TextBox93A.Text / TextBox80A.Text
-                TextBox89A.Text = grekland / pythia2
-                TextBox90A.Text = Swe / pythia1
+                Dim energiUndre As Single = TextBox92A.Text / TextBox80A.Text
+                Dim energiÖvre As Single = TextBox93A.Text / TextBox80A.Text
+                TextBox89A.Text = effektÖvre / energiÖvre
+                TextBox90A.Text = effektUndre / energiUndre
                 TextBox89A.Text = FormatNumber(TextBox89A.Text, 1)
                 TextBox90A.Text = FormatNumber(TextBox90A.Text, 1)
                 TextBox92A.Text = FormatNumber(TextBox92A.Text, 2)
                 TextBox93A.Text = FormatNumber(TextBox93A.Text, 2)
                 Button6.Hide()
-                Dim lilla As Single = grekland / pythia2
-                Dim STORa As Single = Swe / pythia1
+                Dim hastighetÖvre As Single = effektÖvre / energiÖvre
+                Dim hastighetUndre As Single = effektUndre / energiUndre
                 ' After this swap, 89A always holds the smaller speed and 90A the larger.
-                If lilla >= STORa Then
-                    TextBox90A.Text = lilla
-                    TextBox89A.Text = STORa
+                If hastighetÖvre >= hastighetUndre Then
+                    TextBox90A.Text = hastighetÖvre
+                    TextBox89A.Text = hastighetUndre
                     TextBox89A.Text = FormatNumber(TextBox89A.Text, 1)
                     TextBox90A.Text = FormatNumber(TextBox90A.Text, 1)
                 End If
@@ -194,7 +194,7 @@ Partial Public Class Beräkning_heatinput
         Try
             If RadioButton4.Checked = True And Button6.CanSelect = True Then
 
-                Dim pythia As Single = TextBox92A.Text * TextBox4B.Text * 0.01
+                Dim spridning As Single = TextBox92A.Text * TextBox4B.Text * 0.01
                 Dim referens As Double = CDbl(TextBox80A.Text)
                 ' CDbl is needed because + on two strings joins them, so "200" + "20" gives
                 ' "20020", while - converts them to numbers. 1B and 2B raise 85A and 87A above the
@@ -203,26 +203,26 @@ Partial Public Class Beräkning_heatinput
                 TextBox84A.Text = TextBox84A.Text - TextBox11B.Text
                 TextBox87A.Text = CDbl(TextBox86A.Text) + CDbl(TextBox2B.Text)
                 TextBox86A.Text = TextBox86A.Text - TextBox12B.Text
-                TextBox93A.Text = TextBox92A.Text + pythia
-                TextBox92A.Text = TextBox92A.Text - pythia
+                TextBox93A.Text = TextBox92A.Text + spridning
+                TextBox92A.Text = TextBox92A.Text - spridning
                 ' beräkning 2 gällande
-                Dim grekland As Single = TextBox85A.Text * TextBox87A.Text * 0.06
-                Dim Swe As Single = TextBox84A.Text * TextBox86A.Text * 0.06
-                Dim pythia1 As Single = TextBox92A.Text / referens
-                Dim pythia2 As Single = TextBox93A.Text / referens
-                TextBox89A.Text = grekland / pythia2
-                TextBox90A.Text = Swe / pythia1
+                Dim effektÖvre As Single = TextBox85A.Text * TextBox87A.Text * 0.06
+                Dim effektUndre As Single = TextBox84A.Text * TextBox86A.Text * 0.06
+                Dim energiUndre As Single = TextBox92A.Text / referens
+                Dim energiÖvre As Single = TextBox93A.Text / referens
+                TextBox89A.Text = effektÖvre / energiÖvre
+                TextBox90A.Text = effektUndre / energiUndre
                 TextBox89A.Text = FormatNumber(TextBox89A.Text, 1)
                 TextBox90A.Text = FormatNumber(TextBox90A.Text, 1)
                 TextBox92A.Text = FormatNumber(TextBox92A.Text, 2)
                 TextBox93A.Text = FormatNumber(TextBox93A.Text, 2)
                 Button6.Hide()
 
-                Dim lilla As Single = grekland / pythia2
-                Dim STORa As Single = Swe / pythia1
-                If lilla >= STORa Then
-                    TextBox90A.Text = lilla
-                    TextBox89A.Text = STORa
+                Dim hastighetÖvre As Single = effektÖvre / energiÖvre
+                Dim hastighetUndre As Single = effektUndre / energiUndre
+                If hastighetÖvre >= hastighetUndre Then
+                    TextBox90A.Text = hastighetÖvre
+                    TextBox89A.Text = hastighetUndre
                     TextBox89A.Text = FormatNumber(TextBox89A.Text, 1)
                     TextBox90A.Text = FormatNumber(TextBox90A.Text, 1)
                     ' 3B and its label are cleared only when the swap above took place.
@@ -237,31 +237,31 @@ Partial Public Class Beräkning_heatinput
 
         Try
             If RadioButton5.Checked = True And Button6.CanSelect = True Then
-                Dim pythia As Single = TextBox92A.Text * TextBox4B.Text * 0.01
+                Dim spridning As Single = TextBox92A.Text * TextBox4B.Text * 0.01
                 Dim referens As Double = CDbl(TextBox80A.Text)
                 TextBox85A.Text = CDbl(TextBox84A.Text) + CDbl(TextBox1B.Text)
                 TextBox84A.Text = TextBox84A.Text - TextBox11B.Text
                 TextBox87A.Text = CDbl(TextBox86A.Text) + CDbl(TextBox2B.Text)
                 TextBox86A.Text = TextBox86A.Text - TextBox12B.Text
-                TextBox93A.Text = TextBox92A.Text + pythia
-                TextBox92A.Text = TextBox92A.Text - pythia
+                TextBox93A.Text = TextBox92A.Text + spridning
+                TextBox92A.Text = TextBox92A.Text - spridning
                 ' beräkning 2 gällande
-                Dim grekland As Single = TextBox85A.Text * TextBox87A.Text * 0.06
-                Dim Swe As Single = TextBox84A.Text * TextBox86A.Text * 0.06
-                Dim pythia1 As Single = TextBox92A.Text / referens
-                Dim pythia2 As Single = TextBox93A.Text / referens
-                TextBox89A.Text = grekland / pythia2
-                TextBox90A.Text = Swe / pythia1
+                Dim effektÖvre As Single = TextBox85A.Text * TextBox87A.Text * 0.06
+                Dim effektUndre As Single = TextBox84A.Text * TextBox86A.Text * 0.06
+                Dim energiUndre As Single = TextBox92A.Text / referens
+                Dim energiÖvre As Single = TextBox93A.Text / referens
+                TextBox89A.Text = effektÖvre / energiÖvre
+                TextBox90A.Text = effektUndre / energiUndre
                 TextBox89A.Text = FormatNumber(TextBox89A.Text, 1)
                 TextBox90A.Text = FormatNumber(TextBox90A.Text, 1)
                 TextBox92A.Text = FormatNumber(TextBox92A.Text, 2)
                 TextBox93A.Text = FormatNumber(TextBox93A.Text, 2)
                 Button6.Hide()
-                Dim lilla As Single = grekland / pythia2
-                Dim STORa As Single = Swe / pythia1
-                If lilla >= STORa Then
-                    TextBox90A.Text = lilla
-                    TextBox89A.Text = STORa
+                Dim hastighetÖvre As Single = effektÖvre / energiÖvre
+                Dim hastighetUndre As Single = effektUndre / energiUndre
+                If hastighetÖvre >= hastighetUndre Then
+                    TextBox90A.Text = hastighetÖvre
+                    TextBox89A.Text = hastighetUndre
                     TextBox89A.Text = FormatNumber(TextBox89A.Text, 1)
                     TextBox90A.Text = FormatNumber(TextBox90A.Text, 1)
                 End If
@@ -270,9 +270,9 @@ Partial Public Class Beräkning_heatinput
             MsgBox("OBS rensa raden och skriv in nya värden")
         End Try
         ' A process number is written only when the 12 or 14 branch ran in this click.
-        If trashmetod = "" Then
+        If sparadMetod = "" Then
         Else
-            ComboBox6A.Text = trashmetod
+            ComboBox6A.Text = sparadMetod
         End If
 
     End Sub

@@ -24,8 +24,8 @@ Partial Public Class Beräkning_heatinput
                 ' The text is converted to numbers implicitly and evaluated left to right as
                 ' ((a*b*c)/d)*0.001. For example, 200, 25, 300 and 60 give 25, which is then
                 ' scaled by TextBox35A for the wire feed.
-                Dim temperature263 As Single = TextBox39A.Text * TextBox41A.Text * TextBox3B.Text / TextBox44A.Text * 0.001
-                TextBox47A.Text = temperature263 * TextBox35A.Text 'WFS
+                Dim sträckenergi As Single = TextBox39A.Text * TextBox41A.Text * TextBox3B.Text / TextBox44A.Text * 0.001
+                TextBox47A.Text = sträckenergi * TextBox35A.Text 'WFS
                 ' This must come after the line above, which still needs the unconverted
                 ' TextBox44A as its divisor. With 60 in TextBox44A and 300 in TextBox3B it becomes
                 ' 60/300*60 = 12.
@@ -43,11 +43,11 @@ Partial Public Class Beräkning_heatinput
         Try
             ' Beräkning av rundstav efterlagning 
             If RadioButton12.Checked = True And Button3.CanSelect Then
-                Dim temperature256 As Single = TextBox39A.Text * TextBox40A.Text * TextBox3B.Text / TextBox44A.Text * 0.001
+                Dim sträckenergi As Single = TextBox39A.Text * TextBox40A.Text * TextBox3B.Text / TextBox44A.Text * 0.001
                 ' Copying TextBox44A before it is overwritten keeps the original value for the
                 ' second-wire step, which divides by TextBox45A.
                 TextBox45A.Text = TextBox44A.Text 'TS
-                TextBox47A.Text = temperature256 * TextBox35A.Text 'WFS
+                TextBox47A.Text = sträckenergi * TextBox35A.Text 'WFS
                 TextBox44A.Text = TextBox44A.Text / TextBox3B.Text * 60 'TS
                 TextBox44A.Text = FormatNumber(TextBox44A.Text, 1)
                 TextBox47A.Text = FormatNumber(TextBox47A.Text, 2)
@@ -68,8 +68,8 @@ Partial Public Class Beräkning_heatinput
 
         Try
             If RadioButton13.Checked = True And Button3.CanSelect Then
-                Dim temperature1295 As Single = TextBox41A.Text * TextBox42A.Text * TextBox3B.Text / TextBox45A.Text * 0.001
-                TextBox48A.Text = temperature1295 * TextBox35A.Text
+                Dim sträckenergi As Single = TextBox41A.Text * TextBox42A.Text * TextBox3B.Text / TextBox45A.Text * 0.001
+                TextBox48A.Text = sträckenergi * TextBox35A.Text
                 TextBox45A.Text = TextBox45A.Text / TextBox3B.Text * 60 'TS
                 TextBox45A.Text = FormatNumber(TextBox45A.Text, 1)
                 TextBox48A.Text = FormatNumber(TextBox48A.Text, 2)
@@ -88,9 +88,9 @@ Partial Public Class Beräkning_heatinput
         Try
             ' Beräkning av rundstav efterlagning 
             If RadioButton14.Checked = True And Button3.CanSelect Then
-                Dim temperature256 As Single = TextBox39A.Text * TextBox40A.Text * TextBox3B.Text / TextBox44A.Text * 0.001
+                Dim sträckenergi As Single = TextBox39A.Text * TextBox40A.Text * TextBox3B.Text / TextBox44A.Text * 0.001
                 TextBox45A.Text = TextBox44A.Text 'TS
-                TextBox47A.Text = temperature256 * TextBox35A.Text 'WFS
+                TextBox47A.Text = sträckenergi * TextBox35A.Text 'WFS
                 TextBox44A.Text = TextBox44A.Text / TextBox3B.Text * 60 'TS
                 TextBox44A.Text = FormatNumber(TextBox44A.Text, 1)
                 TextBox47A.Text = FormatNumber(TextBox47A.Text, 2)
@@ -107,8 +107,8 @@ Partial Public Class Beräkning_heatinput
 
         Try
             If RadioButton15.Checked = True And Button3.CanSelect Then
-                Dim temperature1295 As Single = TextBox41A.Text * TextBox42A.Text * TextBox3B.Text / TextBox45A.Text * 0.001
-                TextBox48A.Text = temperature1295 * TextBox35A.Text
+                Dim sträckenergi As Single = TextBox41A.Text * TextBox42A.Text * TextBox3B.Text / TextBox45A.Text * 0.001
+                TextBox48A.Text = sträckenergi * TextBox35A.Text
                 TextBox45A.Text = TextBox45A.Text / TextBox3B.Text * 60 'TS
                 TextBox45A.Text = FormatNumber(TextBox45A.Text, 1)
                 TextBox48A.Text = FormatNumber(TextBox48A.Text, 2)
@@ -135,21 +135,21 @@ Partial Public Class Beräkning_heatinput
                 ' and 20 in TextBox4B this is 2, so TextBox48A becomes 12 and TextBox47A becomes
                 ' 8. TextBox48A must be set first because it reads the unreduced TextBox47A. The
                 ' "+" between text and a Single adds numerically rather than joining text.
-                Dim temperature277 As Single = TextBox47A.Text * TextBox4B.Text * 0.01
-                TextBox48A.Text = TextBox47A.Text + temperature277 'lägger till översträngning 
-                TextBox47A.Text = TextBox47A.Text - temperature277 'översrängningen vid svetsmängd första lagret 
-                Dim temraisaSmältbadArea As Single = TextBox40A.Text * TextBox42A.Text * 0.06 'area rak smältbad
-                Dim temraisaSmältbadArea1295 As Single
-                Dim temraisaVestArea As Single = TextBox39A.Text * TextBox41A.Text * 0.06 'leta smältbad rakt och att smäbadarean inte ändras med svetshastighet
-                Dim temraisaSmältbadArea256 As Single
+                Dim spridning As Single = TextBox47A.Text * TextBox4B.Text * 0.01
+                TextBox48A.Text = TextBox47A.Text + spridning 'lägger till översträngning 
+                TextBox47A.Text = TextBox47A.Text - spridning 'översrängningen vid svetsmängd första lagret 
+                Dim effektÖvre As Single = TextBox40A.Text * TextBox42A.Text * 0.06 'area rak smältbad
+                Dim energiÖvre As Single
+                Dim effektUndre As Single = TextBox39A.Text * TextBox41A.Text * 0.06 'leta smältbad rakt och att smäbadarean inte ändras med svetshastighet
+                Dim energiUndre As Single
                 ' Dividing each feed by TextBox35A removes the scaling applied when the feeds were
                 ' computed, giving the per-wire amount that the areas are divided by.
-                temraisaSmältbadArea256 = TextBox47A.Text / TextBox35A.Text
-                temraisaSmältbadArea1295 = TextBox48A.Text / TextBox35A.Text
+                energiUndre = TextBox47A.Text / TextBox35A.Text
+                energiÖvre = TextBox48A.Text / TextBox35A.Text
                 ' The TextBox40A by TextBox42A area is divided by the second wire's amount, and
                 ' the TextBox39A by TextBox41A area by the first wire's amount.
-                TextBox44A.Text = temraisaSmältbadArea / temraisaSmältbadArea1295
-                TextBox45A.Text = temraisaVestArea / temraisaSmältbadArea256
+                TextBox44A.Text = effektÖvre / energiÖvre
+                TextBox45A.Text = effektUndre / energiUndre
                 TextBox44A.Text = FormatNumber(TextBox44A.Text, 1)
                 TextBox45A.Text = FormatNumber(TextBox45A.Text, 1)
                 TextBox47A.Text = FormatNumber(TextBox47A.Text, 2)
@@ -157,13 +157,13 @@ Partial Public Class Beräkning_heatinput
                 Button3.Hide()
                 ' The ratios are recomputed from unrounded Singles, so the comparison does not
                 ' depend on the one-decimal text written above.
-                Dim temperature3131 As Single = temraisaSmältbadArea / temraisaSmältbadArea1295
-                Dim temperature3132 As Single = temraisaVestArea / temraisaSmältbadArea256
+                Dim hastighetÖvre As Single = effektÖvre / energiÖvre
+                Dim hastighetUndre As Single = effektUndre / energiUndre
                 ' After this check TextBox44A always holds the smaller ratio and TextBox45A the
                 ' larger one; when they are equal both show the same value.
-                If temperature3131 >= temperature3132 Then
-                    TextBox45A.Text = temperature3131
-                    TextBox44A.Text = temperature3132
+                If hastighetÖvre >= hastighetUndre Then
+                    TextBox45A.Text = hastighetÖvre
+                    TextBox44A.Text = hastighetUndre
                     TextBox44A.Text = FormatNumber(TextBox44A.Text, 1)
                     TextBox45A.Text = FormatNumber(TextBox45A.Text, 1)
                 End If
@@ -176,7 +176,7 @@ Partial Public Class Beräkning_heatinput
 
         Try
             If RadioButton4.Checked = True And Button3.CanSelect Then 'lägger till breddning väggar 
-                Dim temperature260 As Single = TextBox47A.Text * TextBox4B.Text * 0.01
+                Dim spridning As Single = TextBox47A.Text * TextBox4B.Text * 0.01
                 Dim referens As Double = CDbl(TextBox35A.Text)
                 ' CDbl is needed because "+" between two strings would join them, so "10" and "2"
                 ' would give "102". TextBox40A must also be set before TextBox39A is reduced on
@@ -186,26 +186,26 @@ Partial Public Class Beräkning_heatinput
                 TextBox39A.Text = TextBox39A.Text - TextBox11B.Text
                 TextBox42A.Text = CDbl(TextBox41A.Text) + CDbl(TextBox2B.Text)
                 TextBox41A.Text = TextBox41A.Text - TextBox12B.Text
-                TextBox48A.Text = TextBox47A.Text + temperature260 'lägger till översträngning 
-                TextBox47A.Text = TextBox47A.Text - temperature260 'översrängningen vid svetsmängd första lagret 
-                Dim temraisaSmältbadArea As Single = TextBox40A.Text * TextBox42A.Text * 0.06 'area rak smältbad
-                Dim temraisaSmältbadArea1295 As Single
-                Dim temraisaVestArea As Single = TextBox39A.Text * TextBox41A.Text * 0.06 'vinklad
-                Dim temraisaSmältbadArea256 As Single
-                temraisaSmältbadArea256 = TextBox47A.Text / referens
-                temraisaSmältbadArea1295 = TextBox48A.Text / referens
-                TextBox44A.Text = temraisaSmältbadArea / temraisaSmältbadArea1295
-                TextBox45A.Text = temraisaVestArea / temraisaSmältbadArea256
+                TextBox48A.Text = TextBox47A.Text + spridning 'lägger till översträngning 
+                TextBox47A.Text = TextBox47A.Text - spridning 'översrängningen vid svetsmängd första lagret 
+                Dim effektÖvre As Single = TextBox40A.Text * TextBox42A.Text * 0.06 'area rak smältbad
+                Dim energiÖvre As Single
+                Dim effektUndre As Single = TextBox39A.Text * TextBox41A.Text * 0.06 'vinklad
+                Dim energiUndre As Single
+                energiUndre = TextBox47A.Text / referens
+                energiÖvre = TextBox48A.Text / referens
+                TextBox44A.Text = effektÖvre / energiÖvre
+                TextBox45A.Text = effektUndre / energiUndre
                 TextBox44A.Text = FormatNumber(TextBox44A.Text, 1)
                 TextBox45A.Text = FormatNumber(TextBox45A.Text, 1)
                 TextBox47A.Text = FormatNumber(TextBox47A.Text, 2)
                 TextBox48A.Text = FormatNumber(TextBox48A.Text, 2)
                 Button3.Hide()
-                Dim temperature3131 As Single = temraisaSmältbadArea / temraisaSmältbadArea1295
-                Dim temperature3132 As Single = temraisaVestArea / temraisaSmältbadArea256
-                If temperature3131 >= temperature3132 Then
-                    TextBox45A.Text = temperature3131
-                    TextBox44A.Text = temperature3132
+                Dim hastighetÖvre As Single = effektÖvre / energiÖvre
+                Dim hastighetUndre As Single = effektUndre / energiUndre
+                If hastighetÖvre >= hastighetUndre Then
+                    TextBox45A.Text = hastighetÖvre
+                    TextBox44A.Text = hastighetUndre
                     TextBox44A.Text = FormatNumber(TextBox44A.Text, 1)
                     TextBox45A.Text = FormatNumber(TextBox45A.Text, 1)
                     TextBox3B.Clear()
@@ -219,7 +219,7 @@ Partial Public Class Beräkning_heatinput
 
         Try
             If RadioButton5.Checked = True And Button3.CanSelect Then 'lägger till breddning väggar
-                Dim temperature260 As Single = TextBox47A.Text * TextBox4B.Text * 0.01
+                Dim spridning As Single = TextBox47A.Text * TextBox4B.Text * 0.01
                 Dim referens As Double = CDbl(TextBox35A.Text)
                 ' Same steps as under RadioButton4, except that TextBox3B and Label3B are left as
                 ' they are.
@@ -227,26 +227,26 @@ Partial Public Class Beräkning_heatinput
                 TextBox39A.Text = TextBox39A.Text - TextBox11B.Text
                 TextBox42A.Text = CDbl(TextBox41A.Text) + CDbl(TextBox2B.Text)
                 TextBox41A.Text = TextBox41A.Text - TextBox12B.Text
-                TextBox48A.Text = TextBox47A.Text + temperature260 'lägger till översträngning 
-                TextBox47A.Text = TextBox47A.Text - temperature260 'översrängningen vid svetsmängd första lagret 
-                Dim temraisaSmältbadArea As Single = TextBox40A.Text * TextBox42A.Text * 0.06 'area rak smältbad
-                Dim temraisaSmältbadArea1295 As Single
-                Dim temraisaVestArea As Single = TextBox39A.Text * TextBox41A.Text * 0.06
-                Dim temraisaSmältbadArea256 As Single
-                temraisaSmältbadArea256 = TextBox47A.Text / referens
-                temraisaSmältbadArea1295 = TextBox48A.Text / referens
-                TextBox44A.Text = temraisaSmältbadArea / temraisaSmältbadArea1295
-                TextBox45A.Text = temraisaVestArea / temraisaSmältbadArea256
+                TextBox48A.Text = TextBox47A.Text + spridning 'lägger till översträngning 
+                TextBox47A.Text = TextBox47A.Text - spridning 'översrängningen vid svetsmängd första lagret 
+                Dim effektÖvre As Single = TextBox40A.Text * TextBox42A.Text * 0.06 'area rak smältbad
+                Dim energiÖvre As Single
+                Dim effektUndre As Single = TextBox39A.Text * TextBox41A.Text * 0.06
+                Dim energiUndre As Single
+                energiUndre = TextBox47A.Text / referens
+                energiÖvre = TextBox48A.Text / referens
+                TextBox44A.Text = effektÖvre / energiÖvre
+                TextBox45A.Text = effektUndre / energiUndre
                 TextBox44A.Text = FormatNumber(TextBox44A.Text, 1)
                 TextBox45A.Text = FormatNumber(TextBox45A.Text, 1)
                 TextBox47A.Text = FormatNumber(TextBox47A.Text, 2)
                 TextBox48A.Text = FormatNumber(TextBox48A.Text, 2)
                 Button3.Hide()
-                Dim temperature3131 As Single = temraisaSmältbadArea / temraisaSmältbadArea1295
-                Dim temperature3132 As Single = temraisaVestArea / temraisaSmältbadArea256
-                If temperature3131 >= temperature3132 Then
-                    TextBox45A.Text = temperature3131
-                    TextBox44A.Text = temperature3132
+                Dim hastighetÖvre As Single = effektÖvre / energiÖvre
+                Dim hastighetUndre As Single = effektUndre / energiUndre
+                If hastighetÖvre >= hastighetUndre Then
+                    TextBox45A.Text = hastighetÖvre
+                    TextBox44A.Text = hastighetUndre
                     TextBox44A.Text = FormatNumber(TextBox44A.Text, 1)
                     TextBox45A.Text = FormatNumber(TextBox45A.Text, 1)
                 End If
