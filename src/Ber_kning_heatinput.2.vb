@@ -8,7 +8,7 @@ Partial Public Class Beräkning_heatinput
     ''' skipped. A block that throws before its Hide leaves the button visible for another try.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim savemete As String = ""
+        Dim sparadMetod As String = ""
         Dim kallaKontrollerad As Boolean
         Dim veda As Boolean = False
         kallaKontrollerad = False
@@ -18,13 +18,13 @@ Partial Public Class Beräkning_heatinput
                 RadioButton4.Text = "Gör om till WPS"
                 RadioButton4.BackColor = Color.GreenYellow
                 RadioButton4.ForeColor = Color.Black
-                Dim tighsval As Single
+                Dim sträckenergi As Single
                 ' The text boxes are converted to numbers implicitly. An empty or non-numeric
                 ' field throws and lands in the catch, but a zero in TextBox14A divides to
                 ' infinity without throwing. Example: 100 * 20 * 60 / 300 * 0.001 = 0.4, and with
                 ' TextBox5A = 0.6 TextBox17A becomes 0.24.
-                tighsval = (TextBox9A.Text * TextBox11A.Text * TextBox3B.Text / TextBox14A.Text * 0.001)
-                TextBox17A.Text = tighsval * TextBox5A.Text
+                sträckenergi = (TextBox9A.Text * TextBox11A.Text * TextBox3B.Text / TextBox14A.Text * 0.001)
+                TextBox17A.Text = sträckenergi * TextBox5A.Text
                 ' This overwrites TextBox14A with a speed, so it must come after the line above
                 ' that still reads it as the entered value. With 300 and 60 in TextBox3B it gives
                 ' 300 / 60 * 60 = 300, shown in mm/min per the label.
@@ -42,22 +42,22 @@ Partial Public Class Beräkning_heatinput
                 ' Set before any parsing, so even if this block fails, the RadioButton13 block
                 ' below cannot run in the same click.
                 kallaKontrollerad = True
-                Dim tighsval As Single
-                tighsval = (TextBox9A.Text * TextBox10A.Text * TextBox3B.Text / TextBox14A.Text * 0.001)
+                Dim sträckenergi As Single
+                sträckenergi = (TextBox9A.Text * TextBox10A.Text * TextBox3B.Text / TextBox14A.Text * 0.001)
                 ' Copied before TextBox14A is turned into a speed, so the second pass starts from
                 ' the same entered value.
                 TextBox15A.Text = TextBox14A.Text
-                TextBox17A.Text = tighsval * TextBox5A.Text
+                TextBox17A.Text = sträckenergi * TextBox5A.Text
                 TextBox14A.Text = TextBox14A.Text / TextBox3B.Text * 60
                 TextBox14A.Text = FormatNumber(TextBox14A.Text, 1)
                 TextBox17A.Text = FormatNumber(TextBox17A.Text, 2)
                 Label14A.Text = "Svetshastighet mm min"
-                ' Clears the selection so the value kept in savemete can be written as text at the
-                ' end of the method.
+                ' Clears the selection so the value kept in sparadMetod can be written as text at
+                ' the end of the method.
                 ComboBox1A.SelectedItem = Nothing
                 Button1.Hide()
                 RadioButton13.Select()
-                savemete = "138"
+                sparadMetod = "138"
             End If
         Catch ex As Exception
             MsgBox("OBS Ni har förmodligen glömt att fylla i amperen,volten,svetslängd eller tid")
@@ -67,9 +67,9 @@ Partial Public Class Beräkning_heatinput
             ' selected RadioButton13 in the same click.
             If RadioButton13.Checked = True And Button1.CanSelect = True And kallaKontrollerad = False Then
 
-                Dim tighsval As Single
-                tighsval = (TextBox11A.Text * TextBox12A.Text * TextBox3B.Text / TextBox15A.Text * 0.001)
-                TextBox18A.Text = tighsval * TextBox5A.Text
+                Dim sträckenergi As Single
+                sträckenergi = (TextBox11A.Text * TextBox12A.Text * TextBox3B.Text / TextBox15A.Text * 0.001)
+                TextBox18A.Text = sträckenergi * TextBox5A.Text
                 TextBox15A.Text = TextBox15A.Text / TextBox3B.Text * 60
                 TextBox15A.Text = FormatNumber(TextBox15A.Text, 1)
                 TextBox18A.Text = FormatNumber(TextBox18A.Text, 2)
@@ -87,10 +87,10 @@ Partial Public Class Beräkning_heatinput
             If RadioButton14.Checked = True And Button1.CanSelect = True Then
                 ' Plays the same role as kallaKontrollerad, for the RadioButton15 block below.
                 veda = True
-                Dim tighsval As Single
-                tighsval = (TextBox9A.Text * TextBox10A.Text * TextBox3B.Text / TextBox14A.Text * 0.001)
+                Dim sträckenergi As Single
+                sträckenergi = (TextBox9A.Text * TextBox10A.Text * TextBox3B.Text / TextBox14A.Text * 0.001)
                 TextBox15A.Text = TextBox14A.Text
-                TextBox17A.Text = tighsval * TextBox5A.Text
+                TextBox17A.Text = sträckenergi * TextBox5A.Text
                 TextBox14A.Text = TextBox14A.Text / TextBox3B.Text * 60
                 TextBox14A.Text = FormatNumber(TextBox14A.Text, 1)
                 TextBox17A.Text = FormatNumber(TextBox17A.Text, 2)
@@ -98,7 +98,7 @@ Partial Public Class Beräkning_heatinput
                 ComboBox1A.SelectedItem = Nothing
                 Button1.Hide()
                 RadioButton15.Select()
-                savemete = "121"
+                sparadMetod = "121"
 
             End If
         Catch ex As Exception
@@ -106,9 +106,9 @@ Partial Public Class Beräkning_heatinput
         End Try
         Try
             If RadioButton15.Checked = True And Button1.CanSelect = True And veda = False Then
-                Dim tighsval As Single
-                tighsval = (TextBox11A.Text * TextBox12A.Text * TextBox3B.Text / TextBox15A.Text * 0.001)
-                TextBox18A.Text = tighsval * TextBox5A.Text
+                Dim sträckenergi As Single
+                sträckenergi = (TextBox11A.Text * TextBox12A.Text * TextBox3B.Text / TextBox15A.Text * 0.001)
+                TextBox18A.Text = sträckenergi * TextBox5A.Text
                 TextBox15A.Text = TextBox15A.Text / TextBox3B.Text * 60
                 TextBox15A.Text = FormatNumber(TextBox15A.Text, 1)
                 TextBox18A.Text = FormatNumber(TextBox18A.Text, 2)
@@ -130,41 +130,42 @@ Partial Public Class Beräkning_heatinput
                 TextBox12A.Text = TextBox12A.Text
                 TextBox11A.Text = TextBox11A.Text
                 'backing
-                Dim increas1 As Single
-                ' Spreads TextBox17A by the percentage in TextBox4B. With 1.00 and 10, increas1 =
+                Dim spridning As Single
+                ' Spreads TextBox17A by the percentage in TextBox4B. With 1.00 and 10, spridning =
                 ' 0.1, TextBox18A = 1.10 and TextBox17A = 0.90. TextBox18A has to be set before
                 ' TextBox17A is lowered.
-                increas1 = TextBox17A.Text * TextBox4B.Text * 0.01
-                TextBox18A.Text = TextBox17A.Text + increas1
-                TextBox17A.Text = TextBox17A.Text - increas1
+                spridning = TextBox17A.Text * TextBox4B.Text * 0.01
+                TextBox18A.Text = TextBox17A.Text + spridning
+                TextBox17A.Text = TextBox17A.Text - spridning
                 ' tigrot
-                Dim calcEtkr As Single
+                Dim effektÖvre As Single
                 ' Speed is worked back from heat input as 0.06 * product / (heat input /
                 ' TextBox5A). With 100 and 20 the product is 2000, times 0.06 gives 120. With 1.2
                 ' / 0.6 = 2, the speed is 60.
-                calcEtkr = TextBox10A.Text * TextBox12A.Text * 0.06
-                Dim calcEtkf As Single
-                calcEtkf = TextBox9A.Text * TextBox11A.Text * 0.06
-                Dim calcErot As Single
-                calcErot = TextBox17A.Text / TextBox5A.Text
-                Dim calcErotf As Single
-                calcErotf = TextBox18A.Text / TextBox5A.Text
-                TextBox14A.Text = calcEtkr / calcErotf
-                TextBox15A.Text = calcEtkf / calcErot
+                effektÖvre = TextBox10A.Text * TextBox12A.Text * 0.06
+                Dim effektUndre As Single
+                effektUndre = TextBox9A.Text * TextBox11A.Text * 0.06
+                Dim energiUndre As Single
+                energiUndre = TextBox17A.Text / TextBox5A.Text
+                Dim energiÖvre As Single
+                energiÖvre = TextBox18A.Text / TextBox5A.Text
+                TextBox14A.Text = effektÖvre / energiÖvre
+                TextBox15A.Text = effektUndre / energiUndre
                 TextBox14A.Text = FormatNumber(TextBox14A.Text, 1)
                 TextBox15A.Text = FormatNumber(TextBox15A.Text, 1)
                 TextBox17A.Text = FormatNumber(TextBox17A.Text, 2)
                 TextBox18A.Text = FormatNumber(TextBox18A.Text, 2)
                 Button1.Hide()
-                Dim temp As Single
-                temp = calcEtkr / calcErotf
-                Dim temp2 As Single
-                temp2 = calcEtkf / calcErot
-                ' After this If, TextBox14A holds the smaller speed and TextBox15A the larger.
-                ' When temp < temp2, the assignments above already leave them in that order.
-                If temp >= temp2 Then
-                    TextBox15A.Text = temp
-                    TextBox14A.Text = temp2
+                Dim hastighetÖvre As Single
+                hastighetÖvre = effektÖvre / energiÖvre
+                Dim hastighetUndre As Single
+                hastighetUndre = effektUndre / energiUndre
+                ' After this If, TextBox14A holds the smaller speed and TextBox15A the larger. When
+                ' hastighetÖvre < hastighetUndre, the assignments above already leave them in that
+                ' order.
+                If hastighetÖvre >= hastighetUndre Then
+                    TextBox15A.Text = hastighetÖvre
+                    TextBox14A.Text = hastighetUndre
                     TextBox14A.Text = FormatNumber(TextBox14A.Text, 1)
                     TextBox15A.Text = FormatNumber(TextBox15A.Text, 1)
 
@@ -179,8 +180,8 @@ Partial Public Class Beräkning_heatinput
 
         Try
             If RadioButton4.Checked = True And Button1.CanSelect = True Then
-                Dim increas1 As Single
-                increas1 = TextBox17A.Text * TextBox4B.Text * 0.01
+                Dim spridning As Single
+                spridning = TextBox17A.Text * TextBox4B.Text * 0.01
                 Dim referens As Double = CDbl(TextBox5A.Text)
 
                 ' CDbl is needed because + on two strings would join them instead of adding them.
@@ -192,31 +193,31 @@ Partial Public Class Beräkning_heatinput
                 TextBox12A.Text = CDbl(TextBox11A.Text) + CDbl(TextBox2B.Text)
                 TextBox11A.Text = TextBox11A.Text - TextBox12B.Text
                 'backing
-                TextBox18A.Text = TextBox17A.Text + increas1
-                TextBox17A.Text = TextBox17A.Text - increas1
+                TextBox18A.Text = TextBox17A.Text + spridning
+                TextBox17A.Text = TextBox17A.Text - spridning
                 ' tigrot
-                Dim calcEtkr As Single
-                calcEtkr = TextBox10A.Text * TextBox12A.Text * 0.06
-                Dim calcEtkf As Single
-                calcEtkf = TextBox9A.Text * TextBox11A.Text * 0.06
-                Dim calcErot As Single
-                calcErot = TextBox17A.Text / referens
-                Dim calcErotf As Single
-                calcErotf = TextBox18A.Text / referens
-                TextBox14A.Text = calcEtkr / calcErotf
-                TextBox15A.Text = calcEtkf / calcErot
+                Dim effektÖvre As Single
+                effektÖvre = TextBox10A.Text * TextBox12A.Text * 0.06
+                Dim effektUndre As Single
+                effektUndre = TextBox9A.Text * TextBox11A.Text * 0.06
+                Dim energiUndre As Single
+                energiUndre = TextBox17A.Text / referens
+                Dim energiÖvre As Single
+                energiÖvre = TextBox18A.Text / referens
+                TextBox14A.Text = effektÖvre / energiÖvre
+                TextBox15A.Text = effektUndre / energiUndre
                 TextBox14A.Text = FormatNumber(TextBox14A.Text, 1)
                 TextBox15A.Text = FormatNumber(TextBox15A.Text, 1)
                 TextBox17A.Text = FormatNumber(TextBox17A.Text, 2)
                 TextBox18A.Text = FormatNumber(TextBox18A.Text, 2)
                 Button1.Hide()
-                Dim temp As Single
-                temp = calcEtkr / calcErotf
-                Dim temp2 As Single
-                temp2 = calcEtkf / calcErot
-                If temp >= temp2 Then
-                    TextBox15A.Text = temp
-                    TextBox14A.Text = temp2
+                Dim hastighetÖvre As Single
+                hastighetÖvre = effektÖvre / energiÖvre
+                Dim hastighetUndre As Single
+                hastighetUndre = effektUndre / energiUndre
+                If hastighetÖvre >= hastighetUndre Then
+                    TextBox15A.Text = hastighetÖvre
+                    TextBox14A.Text = hastighetUndre
                     TextBox14A.Text = FormatNumber(TextBox14A.Text, 1)
                     TextBox15A.Text = FormatNumber(TextBox15A.Text, 1)
                     TextBox3B.Clear()
@@ -230,8 +231,8 @@ Partial Public Class Beräkning_heatinput
 
         Try
             If RadioButton5.Checked = True And Button1.CanSelect = True Then
-                Dim increas1 As Single
-                increas1 = TextBox17A.Text * TextBox4B.Text * 0.01
+                Dim spridning As Single
+                spridning = TextBox17A.Text * TextBox4B.Text * 0.01
                 Dim referens As Double = CDbl(TextBox5A.Text)
                 ' The same widening as the RadioButton4 block, without clearing TextBox3B and
                 ' Label3B afterwards.
@@ -240,31 +241,31 @@ Partial Public Class Beräkning_heatinput
                 TextBox12A.Text = CDbl(TextBox11A.Text) + CDbl(TextBox2B.Text)
                 TextBox11A.Text = TextBox11A.Text - TextBox12B.Text
                 'backing
-                TextBox18A.Text = TextBox17A.Text + increas1
-                TextBox17A.Text = TextBox17A.Text - increas1
+                TextBox18A.Text = TextBox17A.Text + spridning
+                TextBox17A.Text = TextBox17A.Text - spridning
                 ' tigrot
-                Dim calcEtkr As Single
-                calcEtkr = TextBox10A.Text * TextBox12A.Text * 0.06
-                Dim calcEtkf As Single
-                calcEtkf = TextBox9A.Text * TextBox11A.Text * 0.06
-                Dim calcErot As Single
-                calcErot = TextBox17A.Text / referens
-                Dim calcErotf As Single
-                calcErotf = TextBox18A.Text / referens
-                TextBox14A.Text = calcEtkr / calcErotf
-                TextBox15A.Text = calcEtkf / calcErot
+                Dim effektÖvre As Single
+                effektÖvre = TextBox10A.Text * TextBox12A.Text * 0.06
+                Dim effektUndre As Single
+                effektUndre = TextBox9A.Text * TextBox11A.Text * 0.06
+                Dim energiUndre As Single
+                energiUndre = TextBox17A.Text / referens
+                Dim energiÖvre As Single
+                energiÖvre = TextBox18A.Text / referens
+                TextBox14A.Text = effektÖvre / energiÖvre
+                TextBox15A.Text = effektUndre / energiUndre
                 TextBox14A.Text = FormatNumber(TextBox14A.Text, 1)
                 TextBox15A.Text = FormatNumber(TextBox15A.Text, 1)
                 TextBox17A.Text = FormatNumber(TextBox17A.Text, 2)
                 TextBox18A.Text = FormatNumber(TextBox18A.Text, 2)
                 Button1.Hide()
-                Dim temp As Single
-                temp = calcEtkr / calcErotf
-                Dim temp2 As Single
-                temp2 = calcEtkf / calcErot
-                If temp >= temp2 Then
-                    TextBox15A.Text = temp
-                    TextBox14A.Text = temp2
+                Dim hastighetÖvre As Single
+                hastighetÖvre = effektÖvre / energiÖvre
+                Dim hastighetUndre As Single
+                hastighetUndre = effektUndre / energiUndre
+                If hastighetÖvre >= hastighetUndre Then
+                    TextBox15A.Text = hastighetÖvre
+                    TextBox14A.Text = hastighetUndre
                     TextBox14A.Text = FormatNumber(TextBox14A.Text, 1)
                     TextBox15A.Text = FormatNumber(TextBox15A.Text, 1)
 
@@ -278,8 +279,8 @@ Partial Public Class Beräkning_heatinput
 
         ' Written last, after every block has run, so the value is not lost to the
         ' ComboBox1A.SelectedItem reset inside the blocks.
-        If savemete <> "" Then
-            ComboBox1A.Text = savemete
+        If sparadMetod <> "" Then
+            ComboBox1A.Text = sparadMetod
         End If
     End Sub
 

@@ -8,7 +8,7 @@ Partial Public Class Beräkning_heatinput
     ''' checked can still run.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim pass2 As String = ""
+        Dim sparadMetod As String = ""
         Try
             If RadioButton2.Checked = True And Button2.CanSelect = True Then
 
@@ -18,15 +18,15 @@ Partial Public Class Beräkning_heatinput
                 RadioButton4.ForeColor = Color.Black
 
 
-                Dim dia As Single
+                Dim sträckenergi As Single
                 ' TextBox29A must be read here, before the speed conversion below overwrites it.
                 ' Example: 200 × 25 × 60 / 300 × 0.001 = 1.0.
-                dia = CSng((CDbl(TextBox24A.Text) * CDbl(TextBox26A.Text)) * CDbl(TextBox3B.Text) / CDbl(TextBox29A.Text) * 0.001)
+                sträckenergi = CSng((CDbl(TextBox24A.Text) * CDbl(TextBox26A.Text)) * CDbl(TextBox3B.Text) / CDbl(TextBox29A.Text) * 0.001)
 
 
                 ' The value above is scaled by TextBox20A, e.g. 1.0 × 0.8 = 0.8. It is stored
                 ' unrounded and only rounded to two decimals further down.
-                TextBox32A.Text = CDbl(dia * (CDbl(TextBox20A.Text)))
+                TextBox32A.Text = CDbl(sträckenergi * (CDbl(TextBox20A.Text)))
 
                 'omraäkning till mm
                 TextBox29A.Text = CStr(CDbl(TextBox29A.Text) / CDbl(TextBox3B.Text) * 60)
@@ -56,15 +56,15 @@ Partial Public Class Beräkning_heatinput
         Try
             If RadioButton12.Checked = True And Button2.CanSelect = True Then
 
-                Dim dia As Single
-                dia = CSng((CDbl(TextBox24A.Text) * CDbl(TextBox25A.Text)) * CDbl(TextBox3B.Text) / CDbl(TextBox29A.Text) * 0.001)
+                Dim sträckenergi As Single
+                sträckenergi = CSng((CDbl(TextBox24A.Text) * CDbl(TextBox25A.Text)) * CDbl(TextBox3B.Text) / CDbl(TextBox29A.Text) * 0.001)
 
 
                 ' The raw TextBox29A value is copied before it is converted. This lets the
                 ' RadioButton13 pass divide by the original value rather than the speed.
                 TextBox30A.Text = TextBox29A.Text
 
-                TextBox32A.Text = CDbl(dia * (CDbl(TextBox20A.Text)))
+                TextBox32A.Text = CDbl(sträckenergi * (CDbl(TextBox20A.Text)))
 
 
                 'omraäkning till mm
@@ -81,7 +81,7 @@ Partial Public Class Beräkning_heatinput
                 RadioButton13.Select()
                 ' ComboBox2A gets this value only after all blocks have run. SelectedItem is
                 ' cleared above so no earlier choice remains.
-                pass2 = "138"
+                sparadMetod = "138"
             End If
 
 
@@ -92,11 +92,11 @@ Partial Public Class Beräkning_heatinput
         Try
             If RadioButton13.Checked = True And Button2.CanSelect = True Then
 
-                Dim dia As Single
+                Dim sträckenergi As Single
                 ' This divides by the TextBox30A value copied during the RadioButton12 pass. If
                 ' that pass has not run, TextBox30A holds whatever it held before.
-                dia = CSng((CDbl(TextBox26A.Text) * CDbl(TextBox27A.Text)) * CDbl(TextBox3B.Text) / CDbl(TextBox30A.Text) * 0.001)
-                TextBox33A.Text = CDbl(dia * (CDbl(TextBox20A.Text)))
+                sträckenergi = CSng((CDbl(TextBox26A.Text) * CDbl(TextBox27A.Text)) * CDbl(TextBox3B.Text) / CDbl(TextBox30A.Text) * 0.001)
+                TextBox33A.Text = CDbl(sträckenergi * (CDbl(TextBox20A.Text)))
 
                 'omraäkning till mm
                 TextBox30A.Text = CStr(CDbl(TextBox30A.Text) / CDbl(TextBox3B.Text) * 60)
@@ -123,14 +123,14 @@ Partial Public Class Beräkning_heatinput
             If RadioButton14.Checked = True And Button2.CanSelect = True Then
 
 
-                Dim dia As Single
-                dia = CSng((CDbl(TextBox24A.Text) * CDbl(TextBox25A.Text)) * CDbl(TextBox3B.Text) / CDbl(TextBox29A.Text) * 0.001)
+                Dim sträckenergi As Single
+                sträckenergi = CSng((CDbl(TextBox24A.Text) * CDbl(TextBox25A.Text)) * CDbl(TextBox3B.Text) / CDbl(TextBox29A.Text) * 0.001)
 
                 ' The raw TextBox29A value is copied before it is converted. This lets the
                 ' RadioButton15 pass divide by the original value rather than the speed.
                 TextBox30A.Text = TextBox29A.Text
 
-                TextBox32A.Text = CDbl(dia * (CDbl(TextBox20A.Text)))
+                TextBox32A.Text = CDbl(sträckenergi * (CDbl(TextBox20A.Text)))
 
                 'omraäkning till mm
                 TextBox29A.Text = CStr(CDbl(TextBox29A.Text) / CDbl(TextBox3B.Text) * 60)
@@ -141,7 +141,7 @@ Partial Public Class Beräkning_heatinput
                 ComboBox2A.SelectedItem = Nothing
                 Button2.Hide()
                 RadioButton15.Select()
-                pass2 = "121"
+                sparadMetod = "121"
             End If
 
 
@@ -154,9 +154,9 @@ Partial Public Class Beräkning_heatinput
             If RadioButton15.Checked = True And Button2.CanSelect = True Then
 
 
-                Dim dia As Single
-                dia = CSng((CDbl(TextBox26A.Text) * CDbl(TextBox27A.Text)) * CDbl(TextBox3B.Text) / CDbl(TextBox30A.Text) * 0.001)
-                TextBox33A.Text = CDbl(dia * (CDbl(TextBox20A.Text)))
+                Dim sträckenergi As Single
+                sträckenergi = CSng((CDbl(TextBox26A.Text) * CDbl(TextBox27A.Text)) * CDbl(TextBox3B.Text) / CDbl(TextBox30A.Text) * 0.001)
+                TextBox33A.Text = CDbl(sträckenergi * (CDbl(TextBox20A.Text)))
 
                 'omraäkning till mm
                 TextBox30A.Text = CStr(CDbl(TextBox30A.Text) / CDbl(TextBox3B.Text) * 60)
@@ -190,27 +190,27 @@ Partial Public Class Beräkning_heatinput
                 TextBox27A.Text = TextBox27A.Text
                 TextBox26A.Text = TextBox26A.Text
 
-                'spill
-                Dim spill As Single
+                'spridning
+                Dim spridning As Single
                 ' Spill is TextBox4B percent of TextBox32A. For example, 1.00 with 5 gives 0.05,
                 ' so TextBox33A becomes 1.05 and TextBox32A becomes 0.95. TextBox33A must be set
                 ' first, because the next line overwrites TextBox32A.
-                spill = CSng((CDbl(TextBox32A.Text) * CDbl(TextBox4B.Text) * 0.01))
-                TextBox33A.Text = CDbl(TextBox32A.Text) + spill
-                TextBox32A.Text = CDbl(TextBox32A.Text) - spill
+                spridning = CSng((CDbl(TextBox32A.Text) * CDbl(TextBox4B.Text) * 0.01))
+                TextBox33A.Text = CDbl(TextBox32A.Text) + spridning
+                TextBox32A.Text = CDbl(TextBox32A.Text) - spridning
 
-                Dim a1, a2, a3 As Single
+                Dim effektÖvre, effektUndre, energiUndre As Single
                 ' For example, 12 × 9 × 0.06 = 6.48.
-                a1 = CSng((CDbl(TextBox25A.Text) * CDbl(TextBox27A.Text) * 0.06))
+                effektÖvre = CSng((CDbl(TextBox25A.Text) * CDbl(TextBox27A.Text) * 0.06))
                 'beräkning för volym fyllnad på botstuk 
-                a2 = CSng((CDbl(TextBox24A.Text) * CDbl(TextBox26A.Text) * 0.06))
-                a3 = CSng((CDbl(TextBox32A.Text) / CDbl(TextBox20A.Text)))
+                effektUndre = CSng((CDbl(TextBox24A.Text) * CDbl(TextBox26A.Text) * 0.06))
+                energiUndre = CSng((CDbl(TextBox32A.Text) / CDbl(TextBox20A.Text)))
 
                 'omraäkning 
-                Dim p2 As String
-                p2 = CStr(CDbl(TextBox33A.Text) / CDbl(TextBox20A.Text))
-                TextBox29A.Text = CStr(a1 / CDbl(p2))
-                TextBox30A.Text = CStr(a2 / a3)
+                Dim energiÖvre As String
+                energiÖvre = CStr(CDbl(TextBox33A.Text) / CDbl(TextBox20A.Text))
+                TextBox29A.Text = CStr(effektÖvre / CDbl(energiÖvre))
+                TextBox30A.Text = CStr(effektUndre / energiUndre)
 
                 'resultat
                 TextBox29A.Text = FormatNumber(TextBox29A.Text, 1)
@@ -221,16 +221,17 @@ Partial Public Class Beräkning_heatinput
 
                 Button2.Hide()
 
-                Dim a11, a22 As Single
-                a11 = CSng(a1 / CDbl(p2))
-                a22 = CSng(a2 / a3)
+                Dim hastighetÖvre, hastighetUndre As Single
+                hastighetÖvre = CSng(effektÖvre / CDbl(energiÖvre))
+                hastighetUndre = CSng(effektUndre / energiUndre)
 
                 ' The swap leaves TextBox29A holding the smaller result and TextBox30A the larger.
-                ' When a11 < a22, the values written above are already in that order.
-                If a11 >= a22 Then
+                ' When hastighetÖvre < hastighetUndre, the values written above are already in that
+                ' order.
+                If hastighetÖvre >= hastighetUndre Then
 
-                    TextBox30A.Text = CStr(a11)
-                    TextBox29A.Text = CStr(a22)
+                    TextBox30A.Text = CStr(hastighetÖvre)
+                    TextBox29A.Text = CStr(hastighetUndre)
                     TextBox29A.Text = FormatNumber(TextBox29A.Text, 1)
                     TextBox30A.Text = FormatNumber(TextBox30A.Text, 1)
 
@@ -247,8 +248,8 @@ Partial Public Class Beräkning_heatinput
         Try
 
             If RadioButton4.Checked = True And Button2.CanSelect = True Then
-                Dim spill As Single
-                spill = CSng((CDbl(TextBox32A.Text) * CDbl(TextBox4B.Text) * 0.01))
+                Dim spridning As Single
+                spridning = CSng((CDbl(TextBox32A.Text) * CDbl(TextBox4B.Text) * 0.01))
                 Dim referens As Double = CDbl(TextBox20A.Text)
                 'Gör innanmått till utänmått
                 TextBox25A.Text = CDbl(TextBox24A.Text) + CDbl(TextBox1B.Text)
@@ -258,23 +259,24 @@ Partial Public Class Beräkning_heatinput
                 TextBox27A.Text = CDbl(TextBox26A.Text) + CDbl(TextBox2B.Text)
                 TextBox26A.Text = TextBox26A.Text - TextBox12B.Text
 
-                'spill
-                TextBox33A.Text = CDbl(TextBox32A.Text) + spill
-                TextBox32A.Text = CDbl(TextBox32A.Text) - spill
+                'spridning
+                TextBox33A.Text = CDbl(TextBox32A.Text) + spridning
+                TextBox32A.Text = CDbl(TextBox32A.Text) - spridning
 
-                Dim a1, a2, a3, a31 As Single
-                a1 = CSng((CDbl(TextBox25A.Text) * CDbl(TextBox27A.Text) * 0.06))
+                Dim effektÖvre, effektUndre, energiUndre, energiÖvre As Single
+                effektÖvre = CSng((CDbl(TextBox25A.Text) * CDbl(TextBox27A.Text) * 0.06))
                 'beräkning för volym fyllnad på botstuk 
-                a2 = CSng((CDbl(TextBox24A.Text) * CDbl(TextBox26A.Text) * 0.06))
-                a3 = CSng((CDbl(TextBox32A.Text) / referens))
-                ' a31 uses the spill-increased value and a3 the reduced one. TextBox29A is
-                ' therefore divided by the larger figure and TextBox30A by the smaller.
-                a31 = CSng((CDbl(TextBox33A.Text) / referens))
+                effektUndre = CSng((CDbl(TextBox24A.Text) * CDbl(TextBox26A.Text) * 0.06))
+                energiUndre = CSng((CDbl(TextBox32A.Text) / referens))
+                ' energiÖvre uses the widened value and energiUndre the reduced one.
+                ' TextBox29A is therefore divided by the larger figure and TextBox30A by the
+                ' smaller.
+                energiÖvre = CSng((CDbl(TextBox33A.Text) / referens))
 
                 'omraäkning 
 
-                TextBox29A.Text = CStr(a1 / a31)
-                TextBox30A.Text = CStr(a2 / a3)
+                TextBox29A.Text = CStr(effektÖvre / energiÖvre)
+                TextBox30A.Text = CStr(effektUndre / energiUndre)
 
                 'resultat
                 TextBox29A.Text = FormatNumber(TextBox29A.Text, 1)
@@ -285,14 +287,14 @@ Partial Public Class Beräkning_heatinput
 
                 Button2.Hide()
 
-                Dim a33, a222 As Single
-                a33 = CSng(a1 / a31)
-                a222 = CSng(a2 / a3)
+                Dim hastighetÖvre, hastighetUndre As Single
+                hastighetÖvre = CSng(effektÖvre / energiÖvre)
+                hastighetUndre = CSng(effektUndre / energiUndre)
 
-                If a33 >= a222 Then
+                If hastighetÖvre >= hastighetUndre Then
 
-                    TextBox30A.Text = CStr(a33)
-                    TextBox29A.Text = CStr(a222)
+                    TextBox30A.Text = CStr(hastighetÖvre)
+                    TextBox29A.Text = CStr(hastighetUndre)
                     TextBox29A.Text = FormatNumber(TextBox29A.Text, 1)
                     TextBox30A.Text = FormatNumber(TextBox30A.Text, 1)
                     TextBox3B.Clear()
@@ -316,8 +318,8 @@ Partial Public Class Beräkning_heatinput
 
             'Gör innanmått till utänmått
             If RadioButton5.Checked = True And Button2.CanSelect = True Then
-                Dim spill As Single
-                spill = CSng((CDbl(TextBox32A.Text) * CDbl(TextBox4B.Text) * 0.01))
+                Dim spridning As Single
+                spridning = CSng((CDbl(TextBox32A.Text) * CDbl(TextBox4B.Text) * 0.01))
                 Dim referens As Double = CDbl(TextBox20A.Text)
 
                 ' TextBox25A and TextBox27A must be derived before TextBox24A and TextBox26A are
@@ -327,21 +329,21 @@ Partial Public Class Beräkning_heatinput
                 TextBox27A.Text = CDbl(TextBox26A.Text) + CDbl(TextBox2B.Text)
                 TextBox26A.Text = TextBox26A.Text - TextBox12B.Text
 
-                'spill
-                TextBox33A.Text = CDbl(TextBox32A.Text) + spill
-                TextBox32A.Text = CDbl(TextBox32A.Text) - spill
+                'spridning
+                TextBox33A.Text = CDbl(TextBox32A.Text) + spridning
+                TextBox32A.Text = CDbl(TextBox32A.Text) - spridning
 
-                Dim a1, a2, a3, a31 As Single
-                a1 = CSng((CDbl(TextBox25A.Text) * CDbl(TextBox27A.Text) * 0.06))
+                Dim effektÖvre, effektUndre, energiUndre, energiÖvre As Single
+                effektÖvre = CSng((CDbl(TextBox25A.Text) * CDbl(TextBox27A.Text) * 0.06))
                 'beräkning för volym fyllnad på botstuk 
-                a2 = CSng((CDbl(TextBox24A.Text) * CDbl(TextBox26A.Text) * 0.06))
-                a3 = CSng((CDbl(TextBox32A.Text) / referens))
-                a31 = CSng((CDbl(TextBox33A.Text) / referens))
+                effektUndre = CSng((CDbl(TextBox24A.Text) * CDbl(TextBox26A.Text) * 0.06))
+                energiUndre = CSng((CDbl(TextBox32A.Text) / referens))
+                energiÖvre = CSng((CDbl(TextBox33A.Text) / referens))
 
                 'omraäkning 
 
-                TextBox29A.Text = CStr(a1 / a31)
-                TextBox30A.Text = CStr(a2 / a3)
+                TextBox29A.Text = CStr(effektÖvre / energiÖvre)
+                TextBox30A.Text = CStr(effektUndre / energiUndre)
 
                 'resultat
                 TextBox29A.Text = FormatNumber(TextBox29A.Text, 1)
@@ -353,14 +355,14 @@ Partial Public Class Beräkning_heatinput
                 Button2.Hide()
 
 
-                Dim a33, a222 As Single
-                a33 = CSng(a1 / a31)
-                a222 = CSng(a2 / a3)
+                Dim hastighetÖvre, hastighetUndre As Single
+                hastighetÖvre = CSng(effektÖvre / energiÖvre)
+                hastighetUndre = CSng(effektUndre / energiUndre)
 
-                If a33 >= a222 Then
+                If hastighetÖvre >= hastighetUndre Then
 
-                    TextBox30A.Text = CStr(a33)
-                    TextBox29A.Text = CStr(a222)
+                    TextBox30A.Text = CStr(hastighetÖvre)
+                    TextBox29A.Text = CStr(hastighetUndre)
                     TextBox29A.Text = FormatNumber(TextBox29A.Text, 1)
                     TextBox30A.Text = FormatNumber(TextBox30A.Text, 1)
 
@@ -373,10 +375,10 @@ Partial Public Class Beräkning_heatinput
             MsgBox("OBS  rensa raden och skriv in nya värden")
         End Try
 
-        ' Only the RadioButton12 and RadioButton14 passes set pass2. In every other case
+        ' Only the RadioButton12 and RadioButton14 passes set sparadMetod. In every other case
         ' ComboBox2A keeps its current text.
-        If pass2 <> "" Then
-            ComboBox2A.Text = pass2
+        If sparadMetod <> "" Then
+            ComboBox2A.Text = sparadMetod
         End If
     End Sub
 End Class

@@ -13,7 +13,7 @@ Partial Public Class Beräkning_heatinput
   ''' still run. Any failed conversion, such as an empty box, ends in that block's message box.
   ''' </summary>
   Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Dim value2 As String = ""
+        Dim sparadMetod As String = ""
         Try
             'osa i intervall om man svetsar första lagret och det är brett mellan grithkanterna
             If RadioButton2.Checked = True And Button3.CanSelect Then
@@ -59,7 +59,7 @@ Partial Public Class Beräkning_heatinput
                 RadioButton13.Select()
                 ' This value reaches ComboBox3A only at the end of the method, after SelectedItem
                 ' has been cleared above.
-                value2 = "138"
+                sparadMetod = "138"
             End If
         Catch ex As Exception
             'kul med fel för jag vet hur de uppstod
@@ -98,7 +98,7 @@ Partial Public Class Beräkning_heatinput
                 ComboBox3A.SelectedItem = Nothing 'tar bort svetsläget 
                 Button3.Hide()
                 RadioButton15.Select()
-                value2 = "121"
+                sparadMetod = "121"
             End If
         Catch ex As Exception
             'kul med fel för jag vet hur de uppstod
@@ -258,8 +258,8 @@ Partial Public Class Beräkning_heatinput
         ' This is set last so the value survives the clearing of ComboBox3A.SelectedItem in the
         ' RadioButton12 and RadioButton14 blocks. It stays empty unless one of those blocks
         ' completed.
-        If value2 <> "" Then
-            ComboBox3A.Text = value2
+        If sparadMetod <> "" Then
+            ComboBox3A.Text = sparadMetod
         End If
     End Sub
 

@@ -8,7 +8,7 @@ Partial Public Class Beräkning_heatinput
     ''' remaining blocks be tested.
     ''' </summary>
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        Dim temp As String = ""
+        Dim sparadMetod As String = ""
 
         Try
             If RadioButton2.Checked = True And Button5.CanSelect = True Then
@@ -17,14 +17,14 @@ Partial Public Class Beräkning_heatinput
                 RadioButton4.BackColor = Color.GreenYellow
                 RadioButton4.ForeColor = Color.Black
                 'Beräkning Puts(S/s) =Volts*Ampere*EtaFakt/S (J/mm)*0.001=(kJ/mm)
-                Dim S1 As Single
+                Dim sträckenergi As Single
                 ' Text is converted to numbers implicitly, so empty or non-numeric input throws
                 ' and lands in the catch. A zero divisor does not throw: Double division gives
                 ' infinity or NaN. Example: 25 * 200 * 0.8 / 300 * 0.001 = 0.0133, then multiplied
                 ' by TextBox65A.
-                S1 = TextBox69A.Text * TextBox71A.Text * TextBox3B.Text / TextBox74A.Text * 0.001
+                sträckenergi = TextBox69A.Text * TextBox71A.Text * TextBox3B.Text / TextBox74A.Text * 0.001
                 '*0.001 för att omvandla till kJ/mm
-                TextBox77A.Text = S1 * TextBox65A.Text
+                TextBox77A.Text = sträckenergi * TextBox65A.Text
                 'Beräkning av svetshastighet s (mm/min) = s (m/s) * 60
                 TextBox74A.Text = TextBox74A.Text / TextBox3B.Text * 60
                 TextBox74A.Text = FormatNumber(TextBox74A.Text, 1)
@@ -39,23 +39,23 @@ Partial Public Class Beräkning_heatinput
         Try
             If RadioButton12.Checked = True And Button5.CanSelect = True Then
                 'Beräkning Puts(S/s) =Volts*Ampere*EtaFakt/S (J/mm)*0.001=(kJ/mm)
-                Dim S1 As Single
-                S1 = TextBox69A.Text * TextBox70A.Text * TextBox3B.Text / TextBox74A.Text * 0.001
+                Dim sträckenergi As Single
+                sträckenergi = TextBox69A.Text * TextBox70A.Text * TextBox3B.Text / TextBox74A.Text * 0.001
                 '*0.001 för att omvandla till kJ/mm
                 TextBox75A.Text = TextBox74A.Text
-                TextBox77A.Text = S1 * TextBox65A.Text
+                TextBox77A.Text = sträckenergi * TextBox65A.Text
                 'Beräkning av svetshastighet s (mm/min) = s (m/s) * 60
                 TextBox74A.Text = TextBox74A.Text / TextBox3B.Text * 60
                 TextBox74A.Text = FormatNumber(TextBox74A.Text, 1)
                 TextBox77A.Text = FormatNumber(TextBox77A.Text, 2)
                 Me.Label14A.Text = "Svetshastighet mm min"
-                ' Clearing the selection empties the combo text; temp puts the process number back
-                ' at the end of the handler.
+                ' Clearing the selection empties the combo text; sparadMetod puts the process number
+                ' back at the end of the handler.
                 ComboBox5A.SelectedItem = Nothing
                 Button5.Hide()
                 ' Moves focus to the second-pass option for the next pass.
                 RadioButton13.Select()
-                temp = "138"
+                sparadMetod = "138"
             End If
         Catch er As Exception
             MsgBox("OBS Ni har förmodligen glömt att fylla i amperen,volten,svetslängd eller tid")
@@ -66,11 +66,11 @@ Partial Public Class Beräkning_heatinput
 
             If RadioButton13.Checked = True And Button5.CanSelect = True Then
                 'Beräkning Puts(S/s) =Volts*Ampere*EtaFakt/S (J/mm)*0.001=(kJ/mm)
-                Dim S1 As Single
+                Dim sträckenergi As Single
                 ' Reads TextBox75A, which the first pass filled with its unconverted value.
-                S1 = TextBox71A.Text * TextBox72A.Text * TextBox3B.Text / TextBox75A.Text * 0.001
+                sträckenergi = TextBox71A.Text * TextBox72A.Text * TextBox3B.Text / TextBox75A.Text * 0.001
                 '*0.001 för att omvandla till kJ/mm
-                TextBox78A.Text = S1 * TextBox65A.Text
+                TextBox78A.Text = sträckenergi * TextBox65A.Text
                 'Beräkning av svetshastighet s (mm/min) = s (m/s) * 60
                 TextBox75A.Text = TextBox75A.Text / TextBox3B.Text * 60
                 TextBox75A.Text = FormatNumber(TextBox75A.Text, 1)
@@ -89,11 +89,11 @@ Partial Public Class Beräkning_heatinput
         Try
 
             If RadioButton14.Checked = True And Button5.CanSelect = True Then
-                Dim S1 As Single
-                S1 = TextBox69A.Text * TextBox70A.Text * TextBox3B.Text / TextBox74A.Text * 0.001
+                Dim sträckenergi As Single
+                sträckenergi = TextBox69A.Text * TextBox70A.Text * TextBox3B.Text / TextBox74A.Text * 0.001
                 '*0.001 för att omvandla till kJ/mm
                 TextBox75A.Text = TextBox74A.Text
-                TextBox77A.Text = S1 * TextBox65A.Text
+                TextBox77A.Text = sträckenergi * TextBox65A.Text
                 'Beräkning av svetshastighet s (mm/min) = s (m/s) * 60
                 TextBox74A.Text = TextBox74A.Text / TextBox3B.Text * 60
                 TextBox74A.Text = FormatNumber(TextBox74A.Text, 1)
@@ -102,7 +102,7 @@ Partial Public Class Beräkning_heatinput
                 ComboBox5A.SelectedItem = Nothing
                 Button5.Hide()
                 RadioButton15.Select()
-                temp = "121"
+                sparadMetod = "121"
             End If
         Catch er As Exception
             MsgBox("OBS Ni har förmodligen glömt att fylla i amperen,volten,svetslängd eller tid")
@@ -112,10 +112,10 @@ Partial Public Class Beräkning_heatinput
         Try
 
             If RadioButton15.Checked = True And Button5.CanSelect = True Then
-                Dim S1 As Single
-                S1 = TextBox71A.Text * TextBox72A.Text * TextBox3B.Text / TextBox75A.Text * 0.001
+                Dim sträckenergi As Single
+                sträckenergi = TextBox71A.Text * TextBox72A.Text * TextBox3B.Text / TextBox75A.Text * 0.001
                 '*0.001 för att omvandla till kJ/mm
-                TextBox78A.Text = S1 * TextBox65A.Text
+                TextBox78A.Text = sträckenergi * TextBox65A.Text
                 'Beräkning av svetshastighet s (mm/min) = s (m/s) * 60
                 TextBox75A.Text = TextBox75A.Text / TextBox3B.Text * 60
                 TextBox75A.Text = FormatNumber(TextBox75A.Text, 1)
@@ -142,45 +142,45 @@ Partial Public Class Beräkning_heatinput
 
 
 
-                ' Spreads the heat input by the percentage in TextBox4B. Example: 1.50 with 10
-                ' gives varde 0.15, so the upper value 1.65 goes to TextBox78A and the lower value
+                ' Spreads the heat input by the percentage in TextBox4B. Example: 1.50 with 10 gives
+                ' spridning 0.15, so the upper value 1.65 goes to TextBox78A and the lower value
                 ' 1.35 to TextBox77A. TextBox78A is written first because both results must come
                 ' from the original TextBox77A.
-                Dim varde As Single = TextBox77A.Text * TextBox4B.Text * 0.01
-                TextBox78A.Text = TextBox77A.Text + varde
-                TextBox77A.Text = TextBox77A.Text - varde
+                Dim spridning As Single = TextBox77A.Text * TextBox4B.Text * 0.01
+                TextBox78A.Text = TextBox77A.Text + spridning
+                TextBox77A.Text = TextBox77A.Text - spridning
 
 
                 ' Example: 200 * 25 * 0.06 = 300.
-                Dim Volume2 As Single = TextBox70A.Text * TextBox72A.Text * 0.06
-                Dim Volume1 As Single = TextBox69A.Text * TextBox71A.Text * 0.06
+                Dim effektÖvre As Single = TextBox70A.Text * TextBox72A.Text * 0.06
+                Dim effektUndre As Single = TextBox69A.Text * TextBox71A.Text * 0.06
 
-                Dim trådmtr As Single
-                Dim trådmtr2 As Single
+                Dim energiUndre As Single
+                Dim energiÖvre As Single
                 ' A zero in TextBox65A gives infinity here rather than an exception.
-                trådmtr = TextBox77A.Text / TextBox65A.Text  'kg/dm
-                trådmtr2 = TextBox78A.Text / TextBox65A.Text  'kg/dm
+                energiUndre = TextBox77A.Text / TextBox65A.Text  'kg/dm
+                energiÖvre = TextBox78A.Text / TextBox65A.Text  'kg/dm
 
 
                 '***********************************************************************************************
                 '****************JÄMFÖR********HÖGSTA VÄRDET PÅ OMGÅNGSVOLYM MED TRÅDMÄNGD**********************
 
-                TextBox74A.Text = Volume2 / trådmtr2 'dm3 per /
-                TextBox75A.Text = Volume1 / trådmtr 'dm3 per /
+                TextBox74A.Text = effektÖvre / energiÖvre 'dm3 per /
+                TextBox75A.Text = effektUndre / energiUndre 'dm3 per /
                 TextBox74A.Text = FormatNumber(TextBox74A.Text, 1)
                 TextBox75A.Text = FormatNumber(TextBox75A.Text, 1)
                 TextBox77A.Text = FormatNumber(TextBox77A.Text, 2)
                 TextBox78A.Text = FormatNumber(TextBox78A.Text, 2)
                 Button5.Hide()
 
-                Dim volnum3 As Single = Volume2 / trådmtr2
-                Dim volnum4 As Single = Volume1 / trådmtr
+                Dim hastighetÖvre As Single = effektÖvre / energiÖvre
+                Dim hastighetUndre As Single = effektUndre / energiUndre
 
                 ' After this, TextBox75A always holds the larger ratio and TextBox74A the smaller,
                 ' whichever pass produced it.
-                If volnum3 >= volnum4 Then
-                    TextBox75A.Text = volnum3
-                    TextBox74A.Text = volnum4
+                If hastighetÖvre >= hastighetUndre Then
+                    TextBox75A.Text = hastighetÖvre
+                    TextBox74A.Text = hastighetUndre
                     TextBox74A.Text = FormatNumber(TextBox74A.Text, 1)
                     TextBox75A.Text = FormatNumber(TextBox75A.Text, 1)
                 End If
@@ -197,7 +197,7 @@ Partial Public Class Beräkning_heatinput
 
         Try
             If RadioButton4.Checked = True And Button5.CanSelect = True Then
-                Dim varde As Single = TextBox77A.Text * TextBox4B.Text * 0.01
+                Dim spridning As Single = TextBox77A.Text * TextBox4B.Text * 0.01
                 Dim referens As Double = CDbl(TextBox65A.Text)
 
                 ' CDbl forces numeric addition; + on two String values would join them as text.
@@ -210,37 +210,37 @@ Partial Public Class Beräkning_heatinput
                 TextBox72A.Text = CDbl(TextBox71A.Text) + CDbl(TextBox2B.Text)
                 TextBox71A.Text = TextBox71A.Text - TextBox12B.Text
 
-                TextBox78A.Text = TextBox77A.Text + varde
-                TextBox77A.Text = TextBox77A.Text - varde
+                TextBox78A.Text = TextBox77A.Text + spridning
+                TextBox77A.Text = TextBox77A.Text - spridning
 
 
-                Dim Volume2 As Single = TextBox70A.Text * TextBox72A.Text * 0.06
-                Dim Volume1 As Single = TextBox69A.Text * TextBox71A.Text * 0.06
+                Dim effektÖvre As Single = TextBox70A.Text * TextBox72A.Text * 0.06
+                Dim effektUndre As Single = TextBox69A.Text * TextBox71A.Text * 0.06
 
-                Dim trådmtr As Single
-                Dim trådmtr2 As Single
-                trådmtr = TextBox77A.Text / referens  'kg/dm
-                trådmtr2 = TextBox78A.Text / referens  'kg/dm
+                Dim energiUndre As Single
+                Dim energiÖvre As Single
+                energiUndre = TextBox77A.Text / referens  'kg/dm
+                energiÖvre = TextBox78A.Text / referens  'kg/dm
 
 
                 '***********************************************************************************************
                 '****************JÄMFÖR********HÖGSTA VÄRDET PÅ OMGÅNGSVOLYM MED TRÅDMÄNGD**********************
 
-                TextBox74A.Text = Volume2 / trådmtr2 'dm3 per /
-                TextBox75A.Text = Volume1 / trådmtr 'dm3 per /
+                TextBox74A.Text = effektÖvre / energiÖvre 'dm3 per /
+                TextBox75A.Text = effektUndre / energiUndre 'dm3 per /
                 TextBox74A.Text = FormatNumber(TextBox74A.Text, 1)
                 TextBox75A.Text = FormatNumber(TextBox75A.Text, 1)
                 TextBox77A.Text = FormatNumber(TextBox77A.Text, 2)
                 TextBox78A.Text = FormatNumber(TextBox78A.Text, 2)
                 Button5.Hide()
 
-                Dim volnum3 As Single = Volume2 / trådmtr2
-                Dim volnum4 As Single = Volume1 / trådmtr
+                Dim hastighetÖvre As Single = effektÖvre / energiÖvre
+                Dim hastighetUndre As Single = effektUndre / energiUndre
 
 
-                If volnum3 >= volnum4 Then
-                    TextBox75A.Text = volnum3
-                    TextBox74A.Text = volnum4
+                If hastighetÖvre >= hastighetUndre Then
+                    TextBox75A.Text = hastighetÖvre
+                    TextBox74A.Text = hastighetUndre
                     TextBox74A.Text = FormatNumber(TextBox74A.Text, 1)
                     TextBox75A.Text = FormatNumber(TextBox75A.Text, 1)
                     TextBox3B.Clear()
@@ -254,7 +254,7 @@ Partial Public Class Beräkning_heatinput
 
         Try
             If RadioButton5.Checked = True And Button5.CanSelect = True Then
-                Dim varde As Single = TextBox77A.Text * TextBox4B.Text * 0.01
+                Dim spridning As Single = TextBox77A.Text * TextBox4B.Text * 0.01
                 Dim referens As Double = CDbl(TextBox65A.Text)
 
                 ' CDbl keeps + numeric, and TextBox70A must be set before TextBox69A is reduced.
@@ -264,37 +264,37 @@ Partial Public Class Beräkning_heatinput
                 TextBox72A.Text = CDbl(TextBox71A.Text) + CDbl(TextBox2B.Text)
                 TextBox71A.Text = TextBox71A.Text - TextBox12B.Text
 
-                TextBox78A.Text = TextBox77A.Text + varde
-                TextBox77A.Text = TextBox77A.Text - varde
+                TextBox78A.Text = TextBox77A.Text + spridning
+                TextBox77A.Text = TextBox77A.Text - spridning
 
 
-                Dim Volume2 As Single = TextBox70A.Text * TextBox72A.Text * 0.06
-                Dim Volume1 As Single = TextBox69A.Text * TextBox71A.Text * 0.06
+                Dim effektÖvre As Single = TextBox70A.Text * TextBox72A.Text * 0.06
+                Dim effektUndre As Single = TextBox69A.Text * TextBox71A.Text * 0.06
 
-                Dim trådmtr As Single
-                Dim trådmtr2 As Single
-                trådmtr = TextBox77A.Text / referens  'kg/dm
-                trådmtr2 = TextBox78A.Text / referens  'kg/dm
+                Dim energiUndre As Single
+                Dim energiÖvre As Single
+                energiUndre = TextBox77A.Text / referens  'kg/dm
+                energiÖvre = TextBox78A.Text / referens  'kg/dm
 
 
                 '***********************************************************************************************
                 '****************JÄMFÖR********HÖGSTA VÄRDET PÅ OMGÅNGSVOLYM MED TRÅDMÄNGD**********************
 
-                TextBox74A.Text = Volume2 / trådmtr2 'dm3 per /
-                TextBox75A.Text = Volume1 / trådmtr 'dm3 per /
+                TextBox74A.Text = effektÖvre / energiÖvre 'dm3 per /
+                TextBox75A.Text = effektUndre / energiUndre 'dm3 per /
                 TextBox74A.Text = FormatNumber(TextBox74A.Text, 1)
                 TextBox75A.Text = FormatNumber(TextBox75A.Text, 1)
                 TextBox77A.Text = FormatNumber(TextBox77A.Text, 2)
                 TextBox78A.Text = FormatNumber(TextBox78A.Text, 2)
                 Button5.Hide()
 
-                Dim volnum3 As Single = Volume2 / trådmtr2
-                Dim volnum4 As Single = Volume1 / trådmtr
+                Dim hastighetÖvre As Single = effektÖvre / energiÖvre
+                Dim hastighetUndre As Single = effektUndre / energiUndre
 
 
-                If volnum3 >= volnum4 Then
-                    TextBox75A.Text = volnum3
-                    TextBox74A.Text = volnum4
+                If hastighetÖvre >= hastighetUndre Then
+                    TextBox75A.Text = hastighetÖvre
+                    TextBox74A.Text = hastighetUndre
                     TextBox74A.Text = FormatNumber(TextBox74A.Text, 1)
                     TextBox75A.Text = FormatNumber(TextBox75A.Text, 1)
                 End If
@@ -306,9 +306,9 @@ Partial Public Class Beräkning_heatinput
             MsgBox("OBS  rensa raden och skriv in nya värden")
         End Try
         ' Checked after every block has run, so the process number set by a first pass survives
-        ' the cleared combo selection. Only the first-pass steps set temp.
-        If temp <> "" Then
-            ComboBox5A.Text = temp
+        ' the cleared combo selection. Only the first-pass steps set sparadMetod.
+        If sparadMetod <> "" Then
+            ComboBox5A.Text = sparadMetod
         End If
     End Sub
 
