@@ -327,7 +327,6 @@ Partial Public Class Lista1
         OpenFileDialog1.Title = "OpenFile"
         If OpenFileDialog1.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then Exit Sub
         Try
-            OpenFileDialog1.OpenFile().Close()
             ' The file name is used as chosen, with no ".txt" added, so load picks the saved file
             ' by its full name.
             StreamReader = File.OpenText(OpenFileDialog1.FileName)
