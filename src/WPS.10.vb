@@ -179,9 +179,10 @@ Partial Public Class WPS
         End If
 
         ' And does not short-circuit in VB, so CDbl(ComboBox23R.Text) runs even when RadioButton3
-        ' is off, and this test is outside any Try. Thickness text that does not parse throws out
-        ' of the handler here. The comparison is exact, so only text that parses to 40 matches.
+        ' is off, and this test is outside any Try. Thickness text that does not parse ends the
+        ' handler here. The comparison is exact, so only text that parses to 40 matches.
         ' All thickness tests read the same text, so at most one thickness group below draws.
+        If Not IsNumeric(ComboBox23R.Text) Then Exit Sub
         If RadioButton3.Checked = True And CDbl(ComboBox23R.Text) = 40 Then
             Try
 

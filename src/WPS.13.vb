@@ -119,9 +119,10 @@ Partial Public Class WPS
             End Try
         End If
 
-        ' This CDbl sits outside any Try, so a non-numeric thickness raises an exception out of
-        ' this handler. Bead layers exist only for thicknesses 10, 16, 20, 30 and 40; any other
-        ' value leaves just the outline.
+        ' This CDbl sits outside any Try, so a non-numeric thickness ends the handler before it.
+        ' Bead layers exist only for thicknesses 10, 16, 20, 30 and 40; any other value leaves
+        ' just the outline.
+        If Not IsNumeric(ComboBox26R.Text) Then Exit Sub
         If RadioButton2.Checked = True And CDbl(ComboBox26R.Text) = 10 Then
             Try
                 Dim kreuz As Image = PictureBox1.Image

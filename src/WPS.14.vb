@@ -159,9 +159,11 @@ Partial Public Class WPS
 
         'PICTUREBOX 018
 
+        If Not IsNumeric(ComboBox23R.Text) Then Exit Sub
         If RadioButton3.Checked = True And ComboBox23R.Text = 18 Then
             ' Pass layouts exist only for the thicknesses 18, 20, 25, 30, 35 and 40, and the text
-            ' is compared as a number. Any other value gets the outline with no passes.
+            ' is compared as a number. Any other number gets the outline with no passes; text that
+            ' is no number ends the handler above.
             Try
                 ' This draws onto the bitmap made by the outline block. If that block failed
                 ' before assigning it, the image is Nothing, FromImage throws and the Catch skips
