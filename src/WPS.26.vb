@@ -7,10 +7,10 @@ Partial Public Class WPS
     ''' fills row 1 again. Pasting "12" in one step fills only row 12.
     ''' </summary>
     Private Sub TextBox199_TextChanged(sender As Object, e As EventArgs) Handles TextBox199.TextChanged
-        ' The left test compares the string with Nothing, which Visual Basic treats as an empty
-        ' string. It passes only when the box holds text. Because AndAlso stops on a false left
-        ' side, an empty box never reaches the numeric comparison, which cannot convert an empty
-        ' string.
+        ' The numeric comparisons below cannot convert an empty or non-numeric text, so such a
+        ' text leaves the handler here. The left tests compare the string with Nothing, which
+        ' Visual Basic treats as an empty string.
+        If Not IsNumeric(TextBox199.Text) Then Exit Sub
         If TextBox199.Text > Nothing AndAlso TextBox199.Text = 1 Then
             ' Rows 1 to 6 are on this form, 16 boxes per row in consecutive runs. Row n starts at
             ' TextBox(67 + 16 × (n − 1)). For example, row 1 is TextBox67 to TextBox82 and row 3

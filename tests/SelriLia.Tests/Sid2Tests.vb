@@ -36,6 +36,8 @@ Public Class Sid2Tests
         For k = 0 To 15
             Assert.Equal("r8k" & k, Ruta(33 + k).Text)
         Next
+        ' A letter typed in the row box fills no row and throws nothing.
+        wps.TextBox199.Text = "9a"
     End Sub
 
     ' Mono prints only to an installed (CUPS) printer, so the page is drawn the way a print
