@@ -225,11 +225,12 @@ Partial Public Class WPS
                     PrintDocument1.Print()
                     ' Page two prints only when TextBox10 has at least one character and Label137
                     ' is not empty. It is sent straight to its own PrintDocument after page one,
-                    ' without showing a dialog.
+                    ' without showing a dialog, on the printer chosen for page one.
                     If Me.TextBox10.TextLength >= 1 AndAlso Not String.IsNullOrEmpty(Label137.Text) Then
                         Dim todialog2 As New PrintDialog
                         todialog2.Document = WPS_sid2.PrintDocument2
                         If result = DialogResult.OK Then
+                            WPS_sid2.PrintDocument2.PrinterSettings = todialog.PrinterSettings
                         End If
                         WPS_sid2.PrintDocument2.PrintController = New Printing.StandardPrintController
                         WPS_sid2.PrintDocument2.Print()
