@@ -50,8 +50,8 @@ Partial Public Class Schaeffler
             myPenBlue = New Pen(Color.Blue, 2)
             myPenGreen = New Pen(Color.Green, 2)
 
-            'VÄRDE A : X:9,1*18,75+66,  Y: 55-10,4*17
-            Dim firstX As Single = 66 + TextBox9A.Text * 18.75
+            'VÄRDE A : X:9,1*18,2+66,  Y: 55-10,4*17
+            Dim firstX As Single = 66 + TextBox9A.Text * 18.2
             ' 55 * 10 is 550, the pixel row for a vertical value of zero. The value is subtracted
             ' because bitmap rows grow downward: 10.4 gives 550 - 176.8 = 373.2. Text times a
             ' number converts the text with the current culture. Empty or non-numeric text throws
@@ -95,8 +95,8 @@ Partial Public Class Schaeffler
             'CALCULATION MIDDLE POINT OF LINE B : on my drawing, end point at line A becomes the starting point of line B.
             Dim x4B As Single = 1 * ((secondX) / 2 + (firstX / 2))
             Dim y4B As Single = 1 * ((secondY) / 2 + (firstY / 2))
-            ' Point C uses origin 67, x scale 18.2 and y scale 17, while A and B use their own
-            ' scales. The same value 9.1 lands at x 236.6 for A, 231.6 for B and 232.6 for C.
+            ' Point C uses origin 67, x scale 18.2 and y scale 17, while A and B use origin 66 and
+            ' their own y scales. The same value 9.1 lands at x 231.6 for A and B and 232.6 for C.
             Dim x1 As Single = 67 + (TextBox9C.Text * 18.2)
             Dim y1 As Single = 55 * 10 - TextBox10C.Text * 17
             'DRAWING LINE B
@@ -213,8 +213,8 @@ Partial Public Class Schaeffler
 
             myPenYe = New Pen(Color.Yellow, 2)
 
-            'VÄRDE A : X:9,1*18,75+66,  Y: 55-10,4*17
-            Dim firstX As Single = 66 + TextBox9A.Text * 18.75
+            'VÄRDE A : X:9,1*18,2+66,  Y: 55-10,4*17
+            Dim firstX As Single = 66 + TextBox9A.Text * 18.2
             Dim firstY As Single = 55 * 10 - TextBox10A.Text * 17
 
             'VÄRDE B: X:9,1*18,2+66,  Y :55-10,4*16,9
@@ -344,8 +344,8 @@ Partial Public Class Schaeffler
             myPenGreen = New Pen(Color.Green, 2)
 
             font_Verdana8 = New System.Drawing.Font("Microsoft Sans Serif", 8)
-            'VÄRDE A : X:9,1*18,75+66,  Y: 55-10,4*17
-            Dim firstX As Single = 66 + TextBox9A.Text * 18.75
+            'VÄRDE A : X:9,1*18,2+66,  Y: 55-10,4*17
+            Dim firstX As Single = 66 + TextBox9A.Text * 18.2
             Dim firstY As Single = 55 * 10 - TextBox10A.Text * 17
 
             'VÄRDE B: X:9,1*18,2+66,  Y :55-10,4*16,9
@@ -483,8 +483,8 @@ Partial Public Class Schaeffler
             myPenBlue = New Pen(Color.Blue, 2)
             myPenGreen = New Pen(Color.Green, 2)
 
-            'VÄRDE A : X:9,1*18,75+66,  Y: 55-10,4*17
-            Dim firstX As Single = 66 + TextBox9A.Text * 18.75
+            'VÄRDE A : X:9,1*18,2+66,  Y: 55-10,4*17
+            Dim firstX As Single = 66 + TextBox9A.Text * 18.2
             Dim firstY As Single = 55 * 10 - TextBox10A.Text * 17
 
             'VÄRDE B: X:9,1*18,2+66,  Y :55-10,4*16,9
@@ -622,8 +622,8 @@ Partial Public Class Schaeffler
             myPenGreen = New Pen(Color.Green, 2)
 
             font_Verdana8 = New System.Drawing.Font("Microsoft Sans Serif", 8)
-            'VÄRDE A : X:9,1*18,75+66,  Y: 55-10,4*17
-            Dim firstX As Single = 66 + TextBox9A.Text * 18.75
+            'VÄRDE A : X:9,1*18,2+66,  Y: 55-10,4*17
+            Dim firstX As Single = 66 + TextBox9A.Text * 18.2
             Dim firstY As Single = 55 * 10 - TextBox10A.Text * 17
 
             'VÄRDE B: X:9,1*18,2+66,  Y :55-10,4*16,9

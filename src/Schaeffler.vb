@@ -321,10 +321,10 @@ Partial Public Class Schaeffler
                 Dim DEx, DEy, DEx1, DEy1, QEx, QeY, REx, REy, REx1, REy1, TEx, TEy, TEx1, TEy1 As Single
                 ' Multiplying Text by a number compiles only with Option Strict Off and converts
                 ' with the current culture, so the box must hold text Button4 wrote; an empty or
-                ' non-numeric box throws and lands in the catch. The scales differ slightly
-                ' between A, B and C (18.75 or 18.2 px per unit in x, 17 or 16.9 in y), so the
-                ' same equivalent lands a few pixels apart.
-                Dim INteckningsx As Single = 66 + (TextBox9A.Text * 18.75)
+                ' non-numeric box throws and lands in the catch. A, B and C share the grid's x
+                ' scale of 18.2 px per unit; the y scales differ slightly (17 or 16.9), so the same
+                ' Ni equivalent lands a pixel or two apart.
+                Dim INteckningsx As Single = 66 + (TextBox9A.Text * 18.2)
                 ' y grows downward, so the Ni equivalent is subtracted from baseline 550: Ni
                 ' equivalent 10 gives 550 - 170 = 380, next to the grid line at 382.
                 Dim INteckningsy As Single = 550 - (TextBox10A.Text * 17)
@@ -487,7 +487,7 @@ Partial Public Class Schaeffler
             Dim Textrit As Font = New Font("Microsoft Sans Serif", 8)
             Dim AEy As Single
             Dim DEx, DEx1, DEy, DEy1, QEx, QeY, QeX1, QeY1, REx, REy, REx1, REy1, TEx, TEy, TEx1, TEy1, AEx, AEx1, AEy1 As Single
-            Dim INteckningsx As Single = 66 + (TextBox9A.Text * 18.75)
+            Dim INteckningsx As Single = 66 + (TextBox9A.Text * 18.2)
             Dim INteckningsy As Single = 550 - (TextBox10A.Text * 17)
             Dim INteckningsx1 As Single = 66 + (TextBox9B.Text * 18.2)
             Dim INteckningsy1 As Single = 550 - (TextBox10B.Text * 16.9)

@@ -134,6 +134,22 @@ Public Class ToolsTests
             Next
         Next
         Assert.True(ritat > 0)
+
+        ' Base metal A of B's steel is marked on B's point (Cr-equivalent 19,3), on the same
+        ' x scale as the grid, and no red marker lies to the right of it.
+        For Each k In {"1", "2", "3", "4", "5", "6", "7", "8"}
+            f.Controls.Find("TextBox" & k & "A", True)(0).Text = f.Controls.Find("TextBox" & k & "B", True)(0).Text
+        Next
+        f.Button4.PerformClick()
+        f.Button6.PerformClick()
+        bild = DirectCast(f.PictureBox1.Image, Bitmap)
+        x = CInt(66 + CDbl(f.TextBox9B.Text) * 18.2) : y = CInt(550 - CDbl(f.TextBox10B.Text) * 16.9)
+        For i = x + 7 To x + 18
+            For j = y - 6 To y + 6
+                Dim p = bild.GetPixel(i, j)
+                Assert.False(p.A > 0 AndAlso p.R > 150 AndAlso p.G < 100 AndAlso p.B < 100, "rött vid " & i & "," & j)
+            Next
+        Next
     End Sub
 
     <Fact>
