@@ -71,6 +71,9 @@ Public Class MainFormTests
         Assert.True(Ritad(v, 80, 90, Color.Black))
         Assert.True(Ritad(v, 80, 150, Color.Black))
         Assert.False(Ritad(v, 80, 60, Color.Black))
+        ' An emptied thickness draws no passes and throws nothing out of the V and N buttons.
+        VFog(w, "", "2", "2")
+        Svara(Sub() Skicka(w.N_funktion1, "OnClick", EventArgs.Empty))
     End Sub
 
     <Fact>
@@ -191,6 +194,8 @@ Public Class MainFormTests
         Assert.Equal("0", w.TextBox206R.Text)
         Assert.Equal("0", w.TextBox207R.Text)
         Assert.True(Ritad(Bild(w), 80, 90, Color.Black))
+        w.ComboBox26R.Text = ""
+        w.Xfog_Kfog1.PerformClick()
     End Sub
 
     <Fact>
